@@ -1,0 +1,2 @@
+Partial Class AssnHistoryDataSet
+End Class

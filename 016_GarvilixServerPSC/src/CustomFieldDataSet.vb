@@ -1,0 +1,5 @@
+Partial Class CustomFieldDataSet
+    Partial Public Class CustomFieldsDataTable
+    End Class
+
+End Class

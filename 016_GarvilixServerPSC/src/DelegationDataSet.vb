@@ -1,0 +1,2 @@
+Partial Class DelegationDataSet
+End Class

@@ -1,0 +1,2 @@
+Partial Class ImportTimesheetDataSet
+End Class

@@ -1,0 +1,2 @@
+Partial Class StatusTransactionDataSet
+End Class
