@@ -3489,7 +3489,8 @@ namespace Garvilix.Server.HDA
         {
             try
             {
-                return (datasetApps)_sqldata.GetDataSet("odb_GetAppsByWindowsAccount", CommandType.StoredProcedure, windowsAccount);
+                DataSet dtsApps = new datasetApps();
+                return (datasetApps)_sqldata.GetDataSet("odb_GetAppsByWindowsAccount", CommandType.StoredProcedure, new object[] { windowsAccount }, ref dtsApps);
             }
             catch (Exception ex)
             {

@@ -297,14 +297,14 @@ namespace Garvilix.Server.HDA
 			return dts;
 		}
 
-		public DataSet GetDataSet(string strSPName, object[] Params)
+		public DataSet GetDataSet(string strSPName, params object[] Params)
 		{
 			return GetDataSet(strSPName, 
 				System.Data.CommandType.StoredProcedure, Params);
 		}
 
 		public DataSet GetDataSet(string strSPName, System.Data.CommandType SQLCommandType, 
-			object[] Params)
+			params object[] Params)
 		{
 			DataSet dataSet = null;
 			System.Data.SqlClient.SqlCommand sqlCommand = null;
@@ -382,13 +382,13 @@ namespace Garvilix.Server.HDA
 		}
 
 		public object ExecuteScalar(string strSQL, 
-			System.Data.CommandType SQLCommandType)
+			System.Data.CommandType SQLCommandType = CommandType.Text)
 		{
 			return ExecuteScalar(strSQL, SQLCommandType, null);
 		}
 
 		public object ExecuteScalar(string strSQL, 
-			System.Data.CommandType SQLCommandType, object[] @params)
+			System.Data.CommandType SQLCommandType, params object[] @params)
 		{
 			System.Data.SqlClient.SqlCommand sqlCommand = null;
 			object objRet = null;
@@ -437,7 +437,7 @@ namespace Garvilix.Server.HDA
 		/// <param name="Params">The params</param>
 		/// <exception cref="System.Data.Common.DbException">May throw Deadlock exception</exception>
 		public int ExecuteNonQuery(string strSQL, 
-			System.Data.CommandType SQLCommandType, object[] Params)
+			System.Data.CommandType SQLCommandType, params object[] Params)
 		{
 			System.Data.SqlClient.SqlCommand sqlCommand = null;
 			int i = 0;

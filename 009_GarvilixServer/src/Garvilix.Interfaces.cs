@@ -8,6 +8,10 @@ namespace Garvilix.Server {
         Update = 2,
         
         Delete = 3,
+
+        New = Create,
+
+        Linked = Create,
     }
     
     public enum AppointmentType {
@@ -33,6 +37,10 @@ namespace Garvilix.Server {
         MoveFirstSplitToFutureStandard = 0,
         
         MoveFirstSplitToFutureWithinLimitDays = 1,
+
+        Unlimited = MoveFirstSplitToFutureStandard,
+
+        Limited = MoveFirstSplitToFutureWithinLimitDays,
     }
 
     /// <summary>
@@ -48,6 +56,14 @@ namespace Garvilix.Server {
         olOutOfOffice = 3,
         
         olTentative = 1,
+
+        Free = olFree,
+
+        Busy = olBusy,
+
+        Tentative = olTentative,
+
+        OutOfOffice = olOutOfOffice,
     }
     
     public enum Caller {
@@ -57,6 +73,18 @@ namespace Garvilix.Server {
         WebService = 1,
         
         Tests = 2,
+
+        Application = 3,
+
+        Manager = 4,
+
+        WindowsService = WinService,
+
+        Service = WinService,
+
+        Web = WebService,
+
+        Test = Tests,
     }
 
     public enum CancelSubscriptionResult {
@@ -75,6 +103,8 @@ namespace Garvilix.Server {
         UnexspectedError = 5,
         
         ExceptionOccurs = 10,
+
+        OK = CancelSuccess,
     }
     
     public enum DBType {
@@ -82,11 +112,15 @@ namespace Garvilix.Server {
         SQL = 0,
         
         Access = 1,
+
+        SQLDB = SQL,
     }
     
     /// <summary>
     /// Numbering starts at 2; 0 and 1 are not assigned, so a zero-initialised field holds no named
-    /// member.
+    /// member. The names compared as text with the ExchangeInterface setting (AZURE, OAuth,
+    /// Schedule, GarvilixWindowsService, GRAPH) each have a value of their own, so ToString gives
+    /// exactly that name; a case-insensitive parse of "GRAPH" finds Graph first (lower value).
     /// </summary>
     public enum ESCType {
         
@@ -97,6 +131,28 @@ namespace Garvilix.Server {
         EWS365 = 4,
         
         Graph = 5,
+
+        AZURE = 6,
+
+        OAuth = 7,
+
+        Schedule = 8,
+
+        GarvilixWindowsService = 9,
+
+        GRAPH = 10,
+
+        ODB = GarvilixClient,
+
+        OutlookObjectsDB = GarvilixClient,
+
+        Outlook = GarvilixClient,
+
+        ExchangeWebServices2007 = EWS,
+
+        ExchangeWebServices2010 = EWS365,
+
+        ExchangeGraph = Graph,
     }
 
     public enum ExchangeAuthenticationType {
@@ -121,6 +177,14 @@ namespace Garvilix.Server {
         EsSoon = 1,
         
         EsExpired = 2,
+
+        Valid = EsNone,
+
+        IndeterminatableSoon = EsSoon,
+
+        Indeterminatable = EsExpired,
+
+        Error = EsExpired,
     }
     
     public enum GraphPermissionMode {
@@ -403,9 +467,23 @@ namespace Garvilix.Server {
             UnexspectedError = 5,
 
             ExceptionOccurs = 10,
+
+            NoDelete = 4,
+
+            SubscriptionNotFound = DoNotExists,
+
+            Exception = ExceptionOccurs,
         }
 
         public enum ChangeType {
+
+            /// <summary>
+            /// New and Created name the same values as AddedInPSC and AddedInESC; declared first,
+            /// they leave ToString to the longer names.
+            /// </summary>
+            New = AddedInPSC,
+
+            Created = AddedInESC,
 
             AddedInPSC = 1,
 
@@ -650,6 +728,12 @@ namespace Garvilix.Server {
         Appointment = 0,
 
         Undefined = 256,
+
+        AllDayAppointment = 2,
+
+        App = Appointment,
+
+        ItemAppointment = Appointment,
     }
     
     /// <summary>
@@ -665,8 +749,19 @@ namespace Garvilix.Server {
         Warning = 2,
         
         Verbose = 3,
+
+        /// <summary>
+        /// Same level as Information. ToString of a value with two names picks one by a binary
+        /// search over the sorted values; declared before Information, it leaves that name to 4.
+        /// </summary>
+        Notice = Information,
         
         Information = 4,
+
+        /// <summary>
+        /// A LogLevel setting that lets every entry pass; no entry is written at this level.
+        /// </summary>
+        All = 5,
     }
     
     public enum MappingType {
@@ -676,6 +771,12 @@ namespace Garvilix.Server {
         MappingFound = 1,
         
         DuplicateMappings = 2,
+
+        NoMap = NoMapping,
+
+        Unique = MappingFound,
+
+        Multi = DuplicateMappings,
     }
     
     /// <summary>
@@ -689,6 +790,10 @@ namespace Garvilix.Server {
         LogWarning = 1,
         
         LogInformation = 2,
+
+        IgnoreAndStopSync = LogWarning,
+
+        IgnoreAndContinueSync = LogInformation,
     }
 
     public enum MyTaskMode
@@ -696,7 +801,9 @@ namespace Garvilix.Server {
 
         AssignmentOwnerAndResource = 0,
 
-        AssignmentOwnerOnly = 1
+        AssignmentOwnerOnly = 1,
+
+        AllAssignments = AssignmentOwnerAndResource,
     }
 
     public enum OwnerType
@@ -704,7 +811,11 @@ namespace Garvilix.Server {
 
         MyItem = 0,
 
-        ForeignItem = 1
+        ForeignItem = 1,
+
+        current = MyItem,
+
+        others = ForeignItem,
     }
     
     /// <summary>
@@ -756,6 +867,12 @@ namespace Garvilix.Server {
         EsSoon = 10,
         
         EsExpired = 15,
+
+        OK = EsNone,
+
+        LicenseExpiresSoon = EsSoon,
+
+        LicenseExpired = EsExpired,
     }
     
     public enum SplitMode {
@@ -765,6 +882,12 @@ namespace Garvilix.Server {
         FlexStartNoBreak = 1,
         
         FlexStartWithBreak = 2,
+
+        SplitStartOnRegularInterval = FixStartWithBreak,
+
+        SplitWorkInterval = FlexStartNoBreak,
+
+        SplitStartOnBreakStart = FlexStartWithBreak,
     }
     
     public enum SplitStartOnTaskStartMode {
@@ -772,6 +895,10 @@ namespace Garvilix.Server {
         FirstDayWithoutBreakIfLessThan8Hours = 0,
         
         FirstDayWithBreak = 1,
+
+        SplitDurationExceptionByDayWork = FirstDayWithoutBreakIfLessThan8Hours,
+
+        SplitStartOnBreakStart = FirstDayWithBreak,
     }
 
     /// <summary>
@@ -833,6 +960,30 @@ namespace Garvilix.Server {
         StartRemWorkNextMidnight = 2,
         
         ActualWorkExplicit = 3,
+
+        /// <summary>
+        /// Used only inside the rules; matches none of the configured modes.
+        /// </summary>
+        Append = 4,
+
+        /// <summary>
+        /// Used only inside the rules; matches none of the configured modes.
+        /// </summary>
+        WithoutFinish = 5,
+
+        AllUpToCalcDate = StartRemWorkLastMidnight,
+
+        BeforeMidnight = StartRemWorkLastMidnight,
+
+        UpdateFromToday = StartRemWorkLastMidnight,
+
+        UpdateAll = ActualWorkOnly,
+
+        AllUpToCalcDateOtherWorkRemaining = StartRemWorkNextMidnight,
+
+        UpdateCompleted = StartRemWorkNextMidnight,
+
+        AllDirectly = ActualWorkExplicit,
     }
     
     public enum WorkType {
@@ -842,6 +993,24 @@ namespace Garvilix.Server {
         RemWork = 1,
         
         SchWork = 2,
+
+        ActualWork = ActWork,
+
+        Backward = ActWork,
+
+        TimephasedNormalWork = ActWork,
+
+        RemainingWork = RemWork,
+
+        Forward = RemWork,
+
+        Work = SchWork,
+
+        All = SchWork,
+
+        Total = SchWork,
+
+        TimePhasedRegularWork = SchWork,
     }
     
     public enum WriteBackMode {
@@ -849,5 +1018,22 @@ namespace Garvilix.Server {
         TaskUpdateByPercentComplete = 0,
 
         TaskUpdateByActualWork = 1,
+    }
+
+    /// <summary>
+    /// Name under which the rules read the WriteBackMode setting: proportional to total work is
+    /// the update by percent complete.
+    /// </summary>
+    public enum WriteBackModes {
+
+        WriteBackProportionalToTotalWork = (int)WriteBackMode.TaskUpdateByPercentComplete,
+    }
+
+    /// <summary>
+    /// Name under which the rules read the ProjectServerComponent setting.
+    /// </summary>
+    public enum PSComponent {
+
+        PSComponentServerCaseSchedule = (int)PSCType.PrC,
     }
 }

@@ -1,6 +1,5 @@
 using System;
 using System.Linq;
-using Garvilix.Server.Interfaces;
 
 namespace Garvilix.Server.Model
 {

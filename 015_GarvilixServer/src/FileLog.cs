@@ -79,13 +79,13 @@ namespace Garvilix.Server
         }
 
         /// <summary>
-        /// Appends a backslash only if one is missing, e.g. C:\App becomes C:\App\.
+        /// Appends the directory separator only if one is missing, e.g. C:\App becomes C:\App\.
         /// </summary>
         internal static string AddBs(string folder)
         {
-            if (!folder.EndsWith("\\"))
+            if (!folder.EndsWith(Path.DirectorySeparatorChar.ToString()))
             {
-                return folder + "\\";
+                return folder + Path.DirectorySeparatorChar;
             }
             else
             {
@@ -135,7 +135,7 @@ namespace Garvilix.Server
 
         public static void Maintenance(ConfigData.ConfigRow serverSettings)
         {
-            // The path ends in a backslash, so FileInfo.Directory is the LOG folder itself.
+            // The path ends in a separator, so FileInfo.Directory is the LOG folder itself.
             FileInfo fi = new FileInfo(AddBs(GetServerPath() + C_Diagnostic_Log_FolderName));
             if (fi.Directory.Exists)
             {

@@ -13,6 +13,7 @@ namespace SolbeNex.Garvilix.License
         SignatureInvalid,
         Expired,
         NotFound,
+        License_Valid = Ok,
     }
 
     public class License : System.Collections.IEnumerable
