@@ -80,7 +80,10 @@ namespace Garvilix.Server {
 
         WindowsService = WinService,
 
-        Service = WinService,
+        /// <summary>
+        /// The caller that loads the licence in HSC: the web service and the sync service's start.
+        /// </summary>
+        Service = WebService,
 
         Web = WebService,
 
