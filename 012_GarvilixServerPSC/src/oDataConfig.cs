@@ -84,7 +84,7 @@ namespace Garvilix.Server.PSC
             _url = conf.PwaUrl;
             // The server counts as Project Online only when the stored component byte matches the
             // ProjectOnline enum value.
-            _projectOnline = (conf.ProjectServerComponent == (byte) DB.ProjectServerTypysEnum.ProjectOnline);
+            _projectOnline = (conf.ProjectServerComponent == (byte) PSCType.oDataOnline);
             _url = conf.PwaUrl;
 
             if (conf.IsPwaUsernameNull())

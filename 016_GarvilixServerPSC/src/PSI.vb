@@ -67,7 +67,7 @@ Public Class PSI
         Throw New NotSupportedException(System.Reflection.MethodBase.GetCurrentMethod().Name)
     End Function
 
-    Friend Function GetProjIdAndTaskUIDFromWassnID(wassnId As Integer, ByRef projId As Integer, ByRef taskUid As Integer) As Boolean
+    Friend Function GetProjIdAndTaskUIDFromWassnID(wassnId As Integer, ByRef projId As Integer, ByRef taskUid As Integer) As Boolean Implements IPSC.GetProjIdAndTaskUIDFromWassnID
         'keep this for backward compatibility to PSS
         Throw New NotSupportedException(System.Reflection.MethodBase.GetCurrentMethod().Name)
     End Function
@@ -421,7 +421,7 @@ Public Class PSI
     ''' <summary>Initialises PSI. App.config is used for configuration</summary>
     ''' <param name="traceLog"></param>
     ''' <param name="connectToServer">If true perform test connect to PSI server. If false connect is deferred</param>
-    Friend Sub Init(ByRef traceLog As ITraceLog, conf As ConfigData.ConfigRow, connectToServer As Boolean)
+    Friend Sub Init(ByRef traceLog As ITraceLog, conf As ConfigData.ConfigRow, connectToServer As Boolean) Implements IPSC.Init
         _ServerSettings = conf
 
         _traceLog = traceLog
@@ -655,7 +655,7 @@ Public Class PSI
         Throw New NotImplementedException()
     End Sub
 
-    Public Sub AssignmentDelete(rowAbo As datasetAbos.AbosRow)
+    Public Sub AssignmentDelete(rowAbo As datasetAbos.AbosRow) Implements IPSC.AssignmentDelete
         Throw New NotImplementedException()
     End Sub
 
@@ -948,7 +948,7 @@ Public Class PSI
         For Each row As StatusingTimephasedActualsDataSet.AssignmentTimephasedDataRow In tds.AssignmentTimephasedData.Rows
             Dim tdValue As Decimal
             Select Case tdWorkType
-                Case WorkType.Work
+                Case WorkType.SchWork
                     ' EAssignmentTimephasedWork.AssignmentWork
                     tdValue = CType(row.AssignmentWork, Decimal)
                 Case WorkType.ActWork
@@ -1281,7 +1281,7 @@ Public Class PSI
 
 #Region "Project WS"
 
-    Public Function ProjectsRead() As Projects
+    Public Function ProjectsRead() As Projects Implements IPSC.ProjectsRead
         Dim dsProject As ProjectDataSet = ReadProjects()
 
         Dim projects As New Projects()
@@ -1399,7 +1399,7 @@ Public Class PSI
     Private Function ReadProjects() As ProjectDataSet
         Try
 
-            Using project As Project = GetWebServiceProxy(Of Project)(ProjectWebServicePath)
+            Using project As ProjectWebSvc.Project = GetWebServiceProxy(Of ProjectWebSvc.Project)(ProjectWebServicePath)
                 Dim datasetProject = New ProjectDataSet()
 
                 Return project.ReadProjectList()
@@ -1411,7 +1411,7 @@ Public Class PSI
 
     Private Function ProjectRead(projUid As Guid, store As ProjectWebSvc.DataStoreEnum) As ProjectDataSet
         Try
-            Using project As Project = GetWebServiceProxy(Of Project)(ProjectWebServicePath)
+            Using project As ProjectWebSvc.Project = GetWebServiceProxy(Of ProjectWebSvc.Project)(ProjectWebServicePath)
                 Dim datasetProject As New ProjectDataSet()
 
                 Return project.ReadProject(projUid, store)
@@ -1427,7 +1427,7 @@ Public Class PSI
 
     Private Sub PublishProject(projUid As Guid)
         Try
-            Using project As Project = GetWebServiceProxy(Of Project)(ProjectWebServicePath)
+            Using project As ProjectWebSvc.Project = GetWebServiceProxy(Of ProjectWebSvc.Project)(ProjectWebServicePath)
                 Dim jobGuid As Guid = System.Guid.NewGuid()
 
                 Dim jobName As String = String.Empty
@@ -2107,7 +2107,7 @@ Public Class PSI
 
 
             Dim names As String() = System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceNames
-            For Each str In names
+            For Each str As String In names
                 Dim i As Integer = 0
             Next
 
@@ -2780,7 +2780,7 @@ Public Class PSI
         Throw New NotImplementedException()
     End Function
 
-    Public Function ResourcesRead() As IEnumerable(Of Garvilix.DBModelFramework.Resources)
+    Public Function ResourcesRead() As IEnumerable(Of Garvilix.DBModelFramework.Resources) Implements IPSC.ResourcesRead
         Throw New NotImplementedException()
     End Function
 End Class

@@ -9,7 +9,7 @@ using System.Runtime.CompilerServices;
 using System.Runtime.InteropServices;
 using System.Text;
 using Garvilix.Server;
-using Garvilix.Server.ConfigData;
+using static Garvilix.Server.ConfigData;
 using SolbeNex.Data;
 using SolbeNex.DirectoryServices;
 using SolbeNex.DirectoryServices.Constants;
@@ -569,6 +569,21 @@ namespace SolbeNex.ActiveDirectory
         }
 
         /// <summary>
+        /// Gets the domain entries the Find functions search: the children of the serverless
+        /// "LDAP:" or "GC:" root, or, when a server is configured, that server's default naming
+        /// context (Mono cannot enumerate the serverless roots).
+        /// </summary>
+        /// <param name="defaultLdapObject">The serverless root.</param>
+        /// <returns></returns>
+        private IEnumerable GetDomainEntries(DirectoryEntry defaultLdapObject)
+        {
+            if (_Server == null)
+                return defaultLdapObject.Children;
+
+            return new[] { new DirectoryEntry("LDAP://" + _Server) };
+        }
+
+        /// <summary>
         /// Finds the user by email address.
         /// </summary>
         /// <param name="primaryEmailAddress">The primary email address.</param>
@@ -599,7 +614,7 @@ namespace SolbeNex.ActiveDirectory
             // The "LDAP:" or "GC:" provider root lists the naming roots that can be searched.
             using (DirectoryEntry defaultLdapObject = new DirectoryEntry(ldapPrefix))
             {
-                foreach (DirectoryEntry childEntry in defaultLdapObject.Children)
+                foreach (DirectoryEntry childEntry in GetDomainEntries(defaultLdapObject))
                 {
                     // Only the first child is searched: whether it finds a user or not, the loop
                     // never continues to another child.
@@ -618,7 +633,9 @@ namespace SolbeNex.ActiveDirectory
 
                             if (result != null)
                             {
-                                return result.GetDirectoryEntry();
+                                // A new entry for the path: under Mono the result's own entry shares the
+                                // searcher's connection, which leaving this using closes.
+                                return new DirectoryEntry(result.Path);
                             }
                             else
                             {
@@ -657,7 +674,7 @@ namespace SolbeNex.ActiveDirectory
             // Same single-root pattern as the email lookup: the first child decides the result.
             using (DirectoryEntry defaultLdapObject = new DirectoryEntry(ldapPrefix))
             {
-                foreach (DirectoryEntry childEntry in defaultLdapObject.Children)
+                foreach (DirectoryEntry childEntry in GetDomainEntries(defaultLdapObject))
                 {
                     using (DirectoryEntry domainEntry = childEntry)
                     {
@@ -673,7 +690,9 @@ namespace SolbeNex.ActiveDirectory
 
                             if (result != null)
                             {
-                                return result.GetDirectoryEntry();
+                                // A new entry for the path: under Mono the result's own entry shares the
+                                // searcher's connection, which leaving this using closes.
+                                return new DirectoryEntry(result.Path);
                             }
                             else
                             {
@@ -710,7 +729,7 @@ namespace SolbeNex.ActiveDirectory
             // Same single-root pattern as the email lookup: the first child decides the result.
             using (DirectoryEntry defaultLdapObject = new DirectoryEntry(ldapPrefix))
             {
-                foreach (DirectoryEntry childEntry in defaultLdapObject.Children)
+                foreach (DirectoryEntry childEntry in GetDomainEntries(defaultLdapObject))
                 {
                     using (DirectoryEntry domainEntry = childEntry)
                     {
@@ -725,7 +744,9 @@ namespace SolbeNex.ActiveDirectory
 
                             if (result != null)
                             {
-                                return result.GetDirectoryEntry();
+                                // A new entry for the path: under Mono the result's own entry shares the
+                                // searcher's connection, which leaving this using closes.
+                                return new DirectoryEntry(result.Path);
                             }
                             else
                             {
