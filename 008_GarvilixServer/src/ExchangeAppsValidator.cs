@@ -4,7 +4,6 @@ using System.Data;
 using System.Linq;
 using System.Text;
 using Garvilix.Server.Exceptions;
-using DataSetAppsTableAdapters;
 using Garvilix.Server.Mail;
 
 namespace Garvilix.Server
@@ -189,7 +188,7 @@ namespace Garvilix.Server
                     _traceLog.Error(mex, msg);
                     if (_serverSettings.UserNotificationsEnabled)
                     {
-                        mailService.SendValidationErrorNotification(app, userCtx, msg + mex.Message, Mail.Service.ValidationErrorType.Other);
+                        mailService.SendValidationErrorNotification(app, userCtx, msg + mex.Message, Mail.Service.ValidationErrorType.MultidayAppointment);
                     }
                     mailService.AddErrorToSummary(TraceLog.GetSensitiveDataString(userCtx.WindowsAccount, userCtx.User.UserGUID.ToString(), _serverSettings.LogSensitiveData, false), msg + mex.Message);
                     // Deleting a row removes it from the view; since i counts down, the rows still
@@ -235,7 +234,7 @@ namespace Garvilix.Server
                     _traceLog.Warning(ex, msg);
                     if (_serverSettings.UserNotificationsEnabled)
                     {
-                        mailService.SendValidationErrorNotification(app, userCtx, msg + ex.Message, Mail.Service.ValidationErrorType.ConCurrency);
+                        mailService.SendValidationErrorNotification(app, userCtx, msg + ex.Message, Mail.Service.ValidationErrorType.ItemOverlap);
                     }
                     mailService.AddErrorToSummary(TraceLog.GetSensitiveDataString(userCtx.WindowsAccount, userCtx.User.UserGUID.ToString(), _serverSettings.LogSensitiveData, false), msg + ex.Message);
                     // Only this row is dropped; the rows it overlaps with stay and may still be
@@ -249,7 +248,7 @@ namespace Garvilix.Server
                     _traceLog.Warning(ex, msg);
                     if (_serverSettings.UserNotificationsEnabled)
                     {
-                        mailService.SendValidationErrorNotification(app, userCtx, msg + ex.Message, Mail.Service.ValidationErrorType.ExceedingTime);
+                        mailService.SendValidationErrorNotification(app, userCtx, msg + ex.Message, Mail.Service.ValidationErrorType.MaxWorkPerDayExceeded);
                     }
                     mailService.AddErrorToSummary(TraceLog.GetSensitiveDataString(userCtx.WindowsAccount, userCtx.User.UserGUID.ToString(), _serverSettings.LogSensitiveData, false), msg + ex.Message);
                     dvApps[i].Delete();

@@ -11,22 +11,14 @@ using System.Text;
 using System.Threading;
 using System.Threading.Tasks;
 using System.Xml.Linq;
-using Garvilix.Interfaces.ProjectServerConnector.Entities.Extensions;
-using Garvilix.Mail;
 using Garvilix.Server.ESC;
 using Garvilix.Server.Exceptions;
-using Garvilix.Server.Extensions;
 using Garvilix.Server.HDA;
-using Garvilix.Server.HDA.DAL;
-using Garvilix.Server.HDA.DAL.SQL;
 using Garvilix.Server.Mail;
 using Garvilix.Server.Model;
 using Garvilix.Server.PSC;
-using Garvilix.Server.PSC.DAL.PSClientSV46;
-using Garvilix.Shared.Logging;
 using SolbeNex.ActiveDirectory;
 using SolbeNex.Garvilix.License;
-using SolbeNex.Garvilix.Server.Helper;
 using Microsoft.VisualBasic.CompilerServices;
 using CompareMethod = Microsoft.VisualBasic.CompareMethod;
 using DateAndTime = Microsoft.VisualBasic.DateAndTime;
@@ -758,7 +750,7 @@ namespace Garvilix.Server
         /// freshly re-read HSC apps, and their rules are applied. Last comes auto update, the
         /// submit and notifications. The user context is committed only when everything succeeded.
         /// </summary>
-        private void DoCycle(ref IUserSynchronizationContext userCtx, Guid psGuid, bool autoUpdate, int userIndex, int userCount, string userQueueType)
+        internal void DoCycle(ref IUserSynchronizationContext userCtx, Guid psGuid, bool autoUpdate, int userIndex, int userCount, string userQueueType)
         {
             // This is set by every catch block, so the finally block rolls back any partial
             // changes to the user context.
@@ -937,7 +929,7 @@ namespace Garvilix.Server
                     // exception thrown by Commit is still handled by the catch blocks below.
                     userCtx.Commit();
                     stopWatchOneUser.Stop();
-                    _traceLog.Force($"Sync for user {TraceLog.GetSensitiveDataString(userCtx.WindowsAccount, m_serverSettings.LogSensitiveData)} completed successfully in {(stopWatchOneUser.Elapsed).ToGarvilixFormat()}");
+                    _traceLog.Force($"Sync for user {TraceLog.GetSensitiveDataString(userCtx.WindowsAccount, m_serverSettings.LogSensitiveData)} completed successfully in {(stopWatchOneUser.Elapsed).ToGarvilixFormat()}", LogEntryType.Information);
                 }
             }
             catch (EscAuthorizationException ex)
@@ -1291,7 +1283,7 @@ namespace Garvilix.Server
                 return;
             }
 
-            Mail.Service.EscPermissionRequestMailType authRequestMailType = Mail.Service.EscPermissionRequestMailType.Initial;
+            Mail.Service.EscPermissionRequestMailType authRequestMailType = Mail.Service.EscPermissionRequestMailType.welcomePleaseGiveConsent;
             // The mail variant depends on the inner exception. Insufficient privileges and invalid
             // grant select the partial-privilege mail, an expired token selects the token mail,
             // and anything else selects the initial mail.
@@ -1302,11 +1294,11 @@ namespace Garvilix.Server
                 if (ex.InnerException is GRAPH.Exceptions.InsufficientPrivilegesException |
                     ex.InnerException is GRAPH.Exceptions.InvalidGrantException)
                 {
-                    authRequestMailType = Mail.Service.EscPermissionRequestMailType.WithPartiallyInsufficientPrivileged;
+                    authRequestMailType = Mail.Service.EscPermissionRequestMailType.additionalPermissions;
                 }
                 else if (ex.InnerException is GRAPH.Exceptions.TokenExpiredException)
                 {
-                    authRequestMailType = Mail.Service.EscPermissionRequestMailType.TokenExpired;
+                    authRequestMailType = Mail.Service.EscPermissionRequestMailType.credentialsRefresh;
                 }
             }
 
@@ -1863,7 +1855,7 @@ namespace Garvilix.Server
                                 try
                                 {
                                     using (var adLayer = new ADLayer(m_serverSettings, m_serverSettings.ActiveDirectoryDomainController,
-                                m_serverSettings.UseTlsForActiveDirectoryAccess, m_serverSettings.ExchangeUsername, m_serverSettings.ExchangePassword))
+                                m_serverSettings.UseTlsForActiveDirectoryAccess, m_serverSettings.ExchangeUsername, m_serverSettings.ExchangePassword, true))
                                     {
                                         // The SAM account name is the part after the last
                                         // backslash. An account without a backslash is used whole.

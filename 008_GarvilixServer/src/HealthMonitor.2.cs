@@ -5,7 +5,6 @@ using System.Linq;
 using System.Threading;
 using Garvilix.Server.PSC;
 using Garvilix.Common;
-using Garvilix.Common.Entities;
 using Garvilix.Common.Extensions;
 
 namespace Garvilix.Server

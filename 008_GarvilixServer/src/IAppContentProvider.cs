@@ -1,6 +1,5 @@
 using SolbeNex.ActiveDirectory;
 using Microsoft.VisualBasic;
-using PSLib;
 using System;
 
 namespace Garvilix.Server

@@ -1,5 +1,4 @@
 using Garvilix.DBModelFramework;
-using DataSetUsersTableAdapters;
 using System;
 using System.Collections.Generic;
 using System.Linq;

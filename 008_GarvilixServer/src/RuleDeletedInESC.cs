@@ -1,7 +1,6 @@
 using Microsoft.VisualBasic;
 using System;
 using System.Net;
-using System.Windows.Forms;
 
 namespace Garvilix.Server
 {
@@ -68,15 +67,15 @@ namespace Garvilix.Server
 
                     // An unsplit app is handled by cancelling its subscription; split apps need
                     // their split parts corrected instead.
-                    if (!hscApp.IsSplitted)
+                    if (!get_IsSplitted(hscApp))
                     {
                         m_HSC.CancelSubscriptionbyAboGuid(hscApp.ALL_ABOGUID, true);
                     }
-                    else if (m_serverSettings.WriteBack && hscApp.IsMyTask)
+                    else if (m_serverSettings.WriteBack && get_IsMyTask(hscApp))
                     {
                         DeleteInASandPSBySplitPartsWithEvent(hscApps, hscApp, oldApps, (ConfigDataDAL.UpdateMode)Conversions.ToInteger(m_serverSettings.UpdateMode));
                     }
-                    else if (!m_serverSettings.WriteBack && hscApp.IsMyTask && hscApp.IsAbsenceTask)
+                    else if (!m_serverSettings.WriteBack && get_IsMyTask(hscApp) && get_IsAbsenceTask(hscApp))
                     {
                         // Without write-back only absence tasks are pushed back, and always in
                         // WithoutFinish mode regardless of the configured update mode.
@@ -135,7 +134,7 @@ namespace Garvilix.Server
             try
             {
 
-                if (hscApp.IsAbsenceTask)
+                if (get_IsAbsenceTask(hscApp))
                 {
                     // All-day absences pass true as the last argument and others pass false; apart
                     // from that the two calls are identical.

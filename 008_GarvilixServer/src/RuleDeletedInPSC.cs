@@ -46,7 +46,7 @@ namespace Garvilix.Server
                 // With the safety switch on, the deletion is discarded: the project-server app is
                 // recreated and the absence work written again, and the calendar item is left
                 // untouched.
-                if (hscApp.AbsenceSafetySwitchEnabled && hscApp.IsAbsenceTask)
+                if (get_AbsenceSafetySwitchEnabled(hscApp) && get_IsAbsenceTask(hscApp))
                 {
                     var sb = new StringBuilder();
                     sb.AppendFormat("Work for absence task '{0}' has been deleted in Project Server. ", TryGetTaskNameOrSubject(hscApp));
@@ -57,7 +57,7 @@ namespace Garvilix.Server
                     var userGuid = new Guid("37126375-EFB2-4C52-B9B6-D1572360DDBB");
                     m_HSC.PscAppCreate(hscApp, userCtx.CycleNumber, userGuid);
                     var absenceCtx = userCtx;
-                    m_HSC.UpdateAbsenceTaskInPSC(ref absenceCtx, hscApp, hscApp.IsMyTask, m_rowChange.LastChange, false);
+                    m_HSC.UpdateAbsenceTaskInPSC(ref absenceCtx, hscApp, get_IsMyTask(hscApp), m_rowChange.LastChange, false);
                     userCtx = absenceCtx;
                     return;
                 }
@@ -66,23 +66,23 @@ namespace Garvilix.Server
                 {
                     // Split parts are recomputed only for own, split, non-absence tasks when
                     // write-back is on.
-                    if (m_serverSettings.WriteBack && hscApp.IsMyTask && hscApp.IsSplitted && !hscApp.IsAbsenceTask)
+                    if (m_serverSettings.WriteBack && get_IsMyTask(hscApp) && get_IsSplitted(hscApp) && !get_IsAbsenceTask(hscApp))
                     {
                         var splitCtx = userCtx;
                         m_HSC.UpdateInPSCBySplitPartsWithEvent(ref splitCtx, hscApp, false, (ConfigDataDAL.UpdateMode)Conversions.ToInteger(m_serverSettings.UpdateMode), m_rowChange.LastChange, false);
                         userCtx = splitCtx;
                     }
 
-                    if (hscApp.IsAbsenceTask)
+                    if (get_IsAbsenceTask(hscApp))
                     {
                         var updateCtx = userCtx;
-                        m_HSC.UpdateAbsenceTaskInPSC(ref updateCtx, hscApp, hscApp.IsMyTask, m_rowChange.LastChange, false);
+                        m_HSC.UpdateAbsenceTaskInPSC(ref updateCtx, hscApp, get_IsMyTask(hscApp), m_rowChange.LastChange, false);
                         userCtx = updateCtx;
                     }
 
                     // This warning is added only for one body layout; the app is read again so the
                     // warning uses the current stored row.
-                    if (hscApp.IsAbsenceTask && m_serverSettings.BodyLayoutFor == "Jalvenix")
+                    if (get_IsAbsenceTask(hscApp) && m_serverSettings.BodyLayoutFor == "Jalvenix")
                     {
                         var apps = m_HSC.HscAppRead(hscApp.APP_GUID);
                         m_HSC.mailService.AddAbsenceSafetySwitchWarning(hscApp.APP_GUID, apps.Apps[0], "Deleted by Project Manager on " + System.DateTime.Now.ToString("dd.MM.yyyy hh:mm"));

@@ -81,7 +81,7 @@ namespace Garvilix.Server
                 {
                     // IsMyTask throws when there is no web assignment; in that case the rule stops
                     // without writing history or running base.Action.
-                    myTask = hscApp.IsMyTask;
+                    myTask = get_IsMyTask(hscApp);
                 }
                 catch (Exception)
                 {
@@ -95,7 +95,7 @@ namespace Garvilix.Server
                     // INTERNE ÜBERSETZUNGEN IN DIE ANDERE DB BSP: FINISH WORK
                     // ggf. müssen auch die Splits berechnet werden
                     //******************************************************************
-                    if (!hscApp.IsAbsenceTask)
+                    if (!get_IsAbsenceTask(hscApp))
                     {
                         //Wenn zurück geschrieben werden soll:
                         if (m_serverSettings.WriteBack)
@@ -103,7 +103,7 @@ namespace Garvilix.Server
                             //einen Unterschied machen zwischen Tasks und Cases.
                             //Die bisFunktion gibts bei Case nicht.
 
-                            if (!hscApp.IsSplitted)
+                            if (!get_IsSplitted(hscApp))
                             {
                                 // Tasks get their work recalculated; other item types only take
                                 // the allowed properties, applied to a clone of the old state.
@@ -269,7 +269,7 @@ namespace Garvilix.Server
                 if (hscApp.APP_START.Date != hscOldApp.APP_START.Date || hscApp.APP_END.Date != hscOldApp.APP_END.Date)
                     needToDeleteOldEvent = true;
 
-                if (hscApp.IsAbsenceTask)
+                if (get_IsAbsenceTask(hscApp))
                 {
                     // The old absence is written with its own all-day flag, and the new one always
                     // with false.

@@ -64,7 +64,7 @@ namespace Garvilix.Server
                 AppUpdateByDiffGram(hscApp, ref hasStartOrFinishChanged);
                 // The non-short-circuit & has the same result here because both operands are plain
                 // booleans.
-                if (hscApp.IsAbsenceTask  & hasStartOrFinishChanged && hscApp.AbsenceSafetySwitchEnabled)
+                if (get_IsAbsenceTask(hscApp)  & hasStartOrFinishChanged && get_AbsenceSafetySwitchEnabled(hscApp))
                 {
                     //- the change is discarded
                     //- in PSC is sufficient work until finish
@@ -82,7 +82,7 @@ namespace Garvilix.Server
                     // work is recomputed from the old row.
                     m_HSC.PscAppUpdate(hscOldApps);
                     var absenceCtx = userCtx;
-                    m_HSC.UpdateAbsenceTaskInPSC(ref absenceCtx, hscOldApp, hscOldApp.IsMyTask, m_rowChange.LastChange, false);
+                    m_HSC.UpdateAbsenceTaskInPSC(ref absenceCtx, hscOldApp, get_IsMyTask(hscOldApp), m_rowChange.LastChange, false);
                     userCtx = absenceCtx;
                     return;
                 }
@@ -96,17 +96,17 @@ namespace Garvilix.Server
 
                 //If PSC is in PSAllgemeine Sync mode, we get problems on delete of esc app, since hsc delete will take place twice
 
-                if (m_serverSettings.WriteBack && hscApp.IsMyTask && hscApp.IsSplitted && !hscApp.IsAbsenceTask)
+                if (m_serverSettings.WriteBack && get_IsMyTask(hscApp) && get_IsSplitted(hscApp) && !get_IsAbsenceTask(hscApp))
                 {
                     var splitCtx = userCtx;
                     m_HSC.UpdateInPSCBySplitPartsWithEvent(ref splitCtx, hscApp, false, (ConfigDataDAL.UpdateMode)Conversions.ToInteger(m_serverSettings.UpdateMode), m_rowChange.LastChange, false);
                     userCtx = splitCtx;
                 }
 
-                if (hscApp.IsAbsenceTask)
+                if (get_IsAbsenceTask(hscApp))
                 {
                     var updateCtx = userCtx;
-                    m_HSC.UpdateAbsenceTaskInPSC(ref updateCtx, hscApp, hscApp.IsMyTask, m_rowChange.LastChange, false);
+                    m_HSC.UpdateAbsenceTaskInPSC(ref updateCtx, hscApp, get_IsMyTask(hscApp), m_rowChange.LastChange, false);
                     userCtx = updateCtx;
                 }
 

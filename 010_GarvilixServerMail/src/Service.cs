@@ -331,7 +331,7 @@ namespace Garvilix.Server.Mail
         {
             get
             {
-                return global::Ops.Servers.FileLog.GetFilenameFromLogwriter(_traceLog.GetLogWriters());
+                return global::Garvilix.Server.FileLog.GetFilenameFromLogwriter(_traceLog.GetLogWriters());
             }
         }
 
@@ -571,10 +571,10 @@ namespace Garvilix.Server.Mail
             {
                 path2 = System.IO.Path.GetDirectoryName(a.Location);
             }
-            path2 = path2 + path;
+            path2 = (path2 + path).Replace('\\', System.IO.Path.DirectorySeparatorChar);
             #endregion
 
-            LinkedResource lnkRes = new LinkedResource(path2 + @"\" + imageFileName, "image/png");
+            LinkedResource lnkRes = new LinkedResource(System.IO.Path.Combine(path2, imageFileName), "image/png");
             lnkRes.ContentId = contentId;
             return lnkRes;
         }
