@@ -15,9 +15,9 @@ namespace Garvilix.Server.PSC
         void Rollback();
 
         void DeleteProjectPlan(Guid projectGuid);
-        Projects GetProject(Guid projectGuid);
-        IEnumerable<Projects> GetProjects(Guid userGuid);
-        IEnumerable<Projects> GetProjects();
+        DBModelFramework.Projects GetProject(Guid projectGuid);
+        IEnumerable<DBModelFramework.Projects> GetProjects(Guid userGuid);
+        IEnumerable<DBModelFramework.Projects> GetProjects();
         bool IsProjectPublished(Guid projectGuid);
         /// <summary>
         /// Returns 1 for online, with claims-based authentication, and 0 for on-premises.

@@ -6,6 +6,8 @@ using System.Linq;
 using System.Xml.Linq;
 using System.Xml.XPath;
 using Garvilix.DBModelFramework;
+using OutlookType = Garvilix.Server.ItemType;
+using UpdateStatus = Garvilix.Server.PSC.StatusUpdateStatus;
 
 namespace Garvilix.Server.PSC
 {

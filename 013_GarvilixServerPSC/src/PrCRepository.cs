@@ -135,9 +135,9 @@ namespace Garvilix.Server.PSC
 
         #region Projects
 
-        public Projects GetProject(Guid projectGuid)
+        public DBModelFramework.Projects GetProject(Guid projectGuid)
         {
-            Projects project = null;
+            DBModelFramework.Projects project = null;
             ExecuteInDatabaseContext(() =>
             {
                 project = db.Projects.Where(p => p.ProjectGUID == projectGuid).FirstOrDefault();
@@ -145,9 +145,9 @@ namespace Garvilix.Server.PSC
             return project;
         }
 
-        public IEnumerable<Projects> GetProjects()
+        public IEnumerable<DBModelFramework.Projects> GetProjects()
         {
-            List<Projects> projects = null;
+            List<DBModelFramework.Projects> projects = null;
             ExecuteInDatabaseContext(() =>
             {
                 projects = db.Projects.ToList();
@@ -155,9 +155,9 @@ namespace Garvilix.Server.PSC
             return projects;
         }
 
-        public IEnumerable<Projects> GetProjects(Guid userGuid)
+        public IEnumerable<DBModelFramework.Projects> GetProjects(Guid userGuid)
         {
-            List<Projects> projects = null;
+            List<DBModelFramework.Projects> projects = null;
             ExecuteInDatabaseContext(() =>
             {
                 // Projects the user reaches through at least one resource. A user with several

@@ -4,7 +4,6 @@ using System.Linq;
 using Garvilix.DBModelFramework;
 using Garvilix.Server.PSC;
 using System.Data;
-using Garvilix.Interfaces;
 
 namespace Garvilix.Server.PSC
 {
@@ -36,19 +35,19 @@ namespace Garvilix.Server.PSC
             _prcRepository.DeleteProject(projectGuid);
         }
 
-        public Projects GetProject(Guid projectGuid)
+        public DBModelFramework.Projects GetProject(Guid projectGuid)
         {
             var project = _prcRepository.GetProject(projectGuid);
             return project;
         }
 
-        public IEnumerable<Projects> GetProjects(Guid userGuid)
+        public IEnumerable<DBModelFramework.Projects> GetProjects(Guid userGuid)
         {
             var projects = _prcRepository.GetProjects(userGuid);
             return projects;
         }
 
-        public IEnumerable<Projects> GetProjects()
+        public IEnumerable<DBModelFramework.Projects> GetProjects()
         {
             var projects = _prcRepository.GetProjects();
             return projects;

@@ -1,4 +1,3 @@
-using Garvilix.Interfaces;
 
 namespace Garvilix.Server.PSC
 {

@@ -1,6 +1,5 @@
 using System;
 using Garvilix.DBModelFramework;
-using Garvilix.Interfaces;
 
 namespace Garvilix.Server.PSC
 {

@@ -1,6 +1,5 @@
 using System.Threading.Tasks;
 using Garvilix.DBModelFramework;
-using Garvilix.Interfaces;
 
 namespace Garvilix.Server.PSC
 {
@@ -10,7 +9,7 @@ namespace Garvilix.Server.PSC
     /// </summary>
     public abstract class UpdateItemBase
     {
-        public Projects Project { get; set; }
+        public DBModelFramework.Projects Project { get; set; }
         public Tasks Task { get; set; }
         public Resources Resource { get; set; }
         public Assignments Assignment { get; set; }

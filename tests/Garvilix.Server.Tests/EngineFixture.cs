@@ -1,0 +1,218 @@
+using System;
+using System.Collections.Generic;
+using System.Data.SqlClient;
+using System.Diagnostics;
+using System.IO;
+using System.Net;
+using System.Net.Sockets;
+using System.Reflection;
+using Garvilix.Stubs.Graph;
+using Newtonsoft.Json.Linq;
+
+namespace Garvilix.Server.Tests
+{
+    /// <summary>
+    /// Starts the SQL Server stand-in (stubs/SqlServer, run with dotnet) with the schema of 007 and
+    /// the Graph stand-in in this process, writes config.xml (the shipped sample of the service,
+    /// pointed at them) into the test folder, which is the engine's application folder, and builds
+    /// one HSC over them. The engine is created as Caller.Tests, so no licence is loaded.
+    /// </summary>
+    public class EngineFixture : IDisposable
+    {
+        public const string Tenant = "tests.example";
+
+        public readonly string ConnectionString;
+        public readonly MailboxStore Store;
+        public readonly List<string> Log = new List<string>();
+        public readonly HSC Hsc;
+        public ITraceLog TraceLog;
+        private readonly Process _sqlServer;
+        private readonly GraphServer _graph;
+        private readonly string _dbFile;
+
+        public EngineFixture()
+        {
+            var root = AppDomain.CurrentDomain.BaseDirectory;
+            while (!File.Exists(Path.Combine(root, "Garvilix.sln"))) { root = Path.GetDirectoryName(root.TrimEnd('/', '\\')); }
+
+            var port = FreePort();
+            _dbFile = Path.GetTempFileName();
+            var start = new ProcessStartInfo("dotnet", string.Format("\"{0}\" --port {1} --db \"{2}\" --schema \"{3}\"",
+                Path.Combine(root, "stubs", "SqlServer", "bin", "Debug", "SqlServer.dll"), port, _dbFile, Path.Combine(root, "007_GarvilixServerHDA", "sql")))
+            {
+                UseShellExecute = false,
+                RedirectStandardError = true
+            };
+            _sqlServer = Process.Start(start);
+            while (!_sqlServer.StandardError.ReadLine().Contains("listening")) { }
+            ConnectionString = string.Format("Data Source=127.0.0.1,{0};Initial Catalog=GarvilixServer;User ID=garvilix;Password=garvilix", port);
+
+            Store = MailboxStore.Parse(@"{ ""clients"": [ { ""tenant"": ""tests.example"", ""clientId"": ""sync"", ""clientSecret"": ""s1"",
+                ""roles"": [ ""User.Read.All"", ""MailboxSettings.ReadWrite"", ""Calendars.ReadWrite"", ""Tasks.ReadWrite.All"" ] } ] }");
+            _graph = new GraphServer(Store, FreePort());
+            _graph.Start();
+            Environment.SetEnvironmentVariable("GARVILIX_GRAPH_URL", _graph.BaseUrl);
+            Environment.SetEnvironmentVariable("GARVILIX_LOGIN_URL", _graph.BaseUrl);
+
+            var config = new ConfigData();
+            config.ReadXml(Path.Combine(root, "008_GarvilixServer", "Service", "config.xml"));
+            var row = config.Config[0];
+            row.AppPath = AppDomain.CurrentDomain.BaseDirectory;
+            row.ConnectionStringGarvilixServerDB = ConnectionString;
+            row.ConnectionStringProjectServerDB = ConnectionString;
+            row.ExchangeUsername = "sync@" + Tenant;
+            row.ExchangePassword = "s1";
+            row.DiagnosticLoggingEnabled = false;
+            row.LogLevel = (int)LogEntryType.Information;
+            row.UserManagementEnabled = false;
+            config.WriteXml(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Helper.CONFIG_FILE_NAME));
+
+            TraceLog = new TraceLog(Caller.Tests);
+            ((TraceLog)TraceLog).GetLogWriters().Add(new ListWriter(Log));
+            var helper = new Helper(ref TraceLog);
+            Hsc = new HSC(Caller.Tests, ref helper, ref TraceLog);
+            TraceLog.UpdateConfig(Hsc.ServerSettings);
+
+            // DoAllCycles sets these lists behind the licence check, before the users are synced.
+            foreach (var field in new[] { "_testusers", "_AutoLinkFilterDeactivatedForUsers" })
+            {
+                typeof(HSC).GetField(field, BindingFlags.NonPublic | BindingFlags.Instance).SetValue(Hsc, new List<string>());
+            }
+        }
+
+        private static int FreePort()
+        {
+            var probe = new TcpListener(IPAddress.Loopback, 0);
+            probe.Start();
+            var port = ((IPEndPoint)probe.LocalEndpoint).Port;
+            probe.Stop();
+            return port;
+        }
+
+        public int Execute(string sql, params object[] values)
+        {
+            using (var connection = new SqlConnection(ConnectionString))
+            using (var command = new SqlCommand(sql, connection))
+            {
+                connection.Open();
+                for (int i = 0; i < values.Length; i++)
+                {
+                    command.Parameters.AddWithValue("@p" + i, values[i] ?? DBNull.Value);
+                }
+                return command.ExecuteNonQuery();
+            }
+        }
+
+        public object Scalar(string sql, params object[] values)
+        {
+            using (var connection = new SqlConnection(ConnectionString))
+            using (var command = new SqlCommand(sql, connection))
+            {
+                connection.Open();
+                for (int i = 0; i < values.Length; i++)
+                {
+                    command.Parameters.AddWithValue("@p" + i, values[i] ?? DBNull.Value);
+                }
+                return command.ExecuteScalar();
+            }
+        }
+
+        /// <summary>
+        /// A user with its own mailbox, settings for the Exchange (Graph) connector and appointments,
+        /// and one PrC project in which it is a resource with one assignment of 8 hours today; split
+        /// turns the splitting of the user's own tasks on.
+        /// </summary>
+        public SyncUser NewUser(bool split = false)
+        {
+            var u = new SyncUser();
+            var name = "user" + Guid.NewGuid().ToString("N").Substring(0, 8);
+            u.WindowsAccount = "TESTS\\" + name;
+            u.EMail = name + "@" + Tenant;
+            lock (Store.Sync)
+            {
+                u.Mailbox = Store.AddMailbox(new JObject(new JProperty("displayName", name), new JProperty("mail", u.EMail),
+                    new JProperty("userPrincipalName", u.EMail), new JProperty("timeZone", "UTC")));
+            }
+
+            u.UserGuid = Guid.NewGuid();
+            Execute("INSERT INTO dbo.Users (UserGUID, Username, WindowsAccount) VALUES (@p0, @p1, @p2)", u.UserGuid, name, u.WindowsAccount);
+            Execute("INSERT INTO dbo.UserClientSettings (UserGUID, WindowsAccount, EMailAddress, GroupwareConnector, CreateTaskAsOutlookType, " +
+                    "SplitMyTasks, SplitOtherTasks, AutoLinkMyTasks, AutoLinkDays, AutoUnlinkMyTasks, AutoUnlinkDays, SendChangesToServer, CleanupEnabled, CleanupDays, SyncMode) " +
+                    "VALUES (@p0, @p1, @p2, 'Exchange', 0, @p3, @p3, 1, 30, 0, 0, 1, 0, 30, 0)", u.UserGuid, u.WindowsAccount, u.EMail, split);
+
+            u.ProjectGuid = Guid.NewGuid();
+            u.ResourceGuid = Guid.NewGuid();
+            u.TaskGuid = Guid.NewGuid();
+            u.AssignmentGuid = Guid.NewGuid();
+            u.TaskName = "Task " + name;
+            var start = DateTime.Today.AddHours(8);
+            var finish = DateTime.Today.AddHours(17);
+            Execute("INSERT INTO PrC.Projects (ProjectGUID, ProjectName, ProjectLastPublished) VALUES (@p0, @p1, @p2)", u.ProjectGuid, "Project " + name, DateTime.Now);
+            Execute("INSERT INTO PrC.Resources (ResourceGUID, ProjectGUID, ResourceName, ResourceEmailAddress, ResourceWindowsAccount) VALUES (@p0, @p1, @p2, @p3, @p4)",
+                u.ResourceGuid, u.ProjectGuid, name, u.EMail, u.WindowsAccount);
+            Execute("INSERT INTO PrC.Tasks (TaskGUID, ProjectGUID, TaskName, TaskStartDate, TaskFinishDate, TaskWork, TaskActualWork, TaskRemainingWork, TaskIsPublished, TaskIsSummary, WebAppDone) " +
+                    "VALUES (@p0, @p1, @p2, @p3, @p4, 8, 0, 8, 1, 0, 0)", u.TaskGuid, u.ProjectGuid, u.TaskName, start, finish);
+            Execute("INSERT INTO PrC.Assignments (AssignmentGUID, TaskGUID, ResourceGUID, AssignmentStartDate, AssignmentFinishDate, AssignmentWork, AssignmentActualWork, AssignmentRemainingWork, ProjectGUID) " +
+                    "VALUES (@p0, @p1, @p2, @p3, @p4, 8, 0, 8, @p1)", u.AssignmentGuid, u.TaskGuid, u.ResourceGuid, start, finish);
+            // The time-phased work of the assignment: 8 hours today (values in minutes * 1000 as PrC stores them).
+            Execute("INSERT INTO PrC.AssignmentTDs (AssignmentTDGUID, AssignmentGUID, AssignmentTDDate, AssignmentTDWorkValue, IsActual) VALUES (@p0, @p1, @p2, 480000, 0)",
+                Guid.NewGuid(), u.AssignmentGuid, DateTime.Today);
+            return u;
+        }
+
+        /// <summary>
+        /// One per-user cycle (what DoAllCycles runs for each user behind the licence check).
+        /// </summary>
+        public void SyncUser(SyncUser u)
+        {
+            var user = Hsc.IHDA.UserRead(u.UserGuid).Users[0];
+            var userCtx = Hsc.CreateAndInitUserContext(user);
+            Hsc.DoCycle(ref userCtx, Guid.NewGuid(), false, 0, 1, "Regular");
+        }
+
+        public void Dispose()
+        {
+            Hsc.Dispose();
+            _graph.Dispose();
+            if (!_sqlServer.HasExited)
+            {
+                _sqlServer.Kill();
+            }
+            _sqlServer.Dispose();
+            File.Delete(_dbFile);
+        }
+    }
+
+    public class SyncUser
+    {
+        public Guid UserGuid, ProjectGuid, ResourceGuid, TaskGuid, AssignmentGuid;
+        public string WindowsAccount, EMail, TaskName;
+        public Mailbox Mailbox;
+    }
+
+    /// <summary>
+    /// Keeps the engine's log lines for the assertions.
+    /// </summary>
+    public class ListWriter : ITraceWriter
+    {
+        private readonly List<string> _lines;
+
+        public ListWriter(List<string> lines) { _lines = lines; }
+
+        public void SetUserCtx(ref IUserSynchronizationContext userCtx) { }
+
+        public void SetRunGuid(Guid runGuid) { }
+
+        public void WriteTrace(Exception ex, string message, LogEntryType traceLevel)
+        {
+            lock (_lines) { _lines.Add(traceLevel + ": " + message + " " + ex); }
+        }
+
+        public void WriteMessage(string message, LogEntryType traceLevel)
+        {
+            lock (_lines) { _lines.Add(traceLevel + ": " + message); }
+        }
+
+        public void Dispose() { }
+    }
+}

@@ -1,0 +1,73 @@
+using System;
+using System.Linq;
+using Xunit;
+
+namespace Garvilix.Server.Tests
+{
+    [CollectionDefinition("engine")]
+    public class EngineCollection : ICollectionFixture<EngineFixture> { }
+
+    /// <summary>
+    /// The per-user cycle behind the licence check, over the HDA plug-in on the SQL Server
+    /// stand-in, the PrC project-server connector on the same database and the Graph connector.
+    /// </summary>
+    [Collection("engine")]
+    public class SyncCycleTests
+    {
+        private readonly EngineFixture _engine;
+
+        public SyncCycleTests(EngineFixture engine)
+        {
+            _engine = engine;
+        }
+
+        [Fact]
+        public void AssignmentFromProjectServerBecomesAppointmentInMailbox()
+        {
+            var user = _engine.NewUser();
+
+            _engine.SyncUser(user);
+
+            var events = user.Mailbox.Events.Where(e => ((string)e["subject"] ?? "").Contains(user.TaskName)).ToList();
+            Assert.True(events.Count > 0, string.Join("\n", _engine.Log));
+            Assert.True(Convert.ToInt32(_engine.Scalar("SELECT COUNT(*) FROM dbo.Apps WHERE ALL_UserGuid = @p0", user.UserGuid)) > 0);
+        }
+
+        [Fact]
+        public void AppointmentChangedInMailboxIsSetBackWhenItsWorkIsNotWrittenBack()
+        {
+            // Unsplit appointments take no work back: the rule writes the stored item over the
+            // edited one.
+            var user = _engine.NewUser();
+            _engine.SyncUser(user);
+            var appointment = user.Mailbox.Events.Single(e => ((string)e["subject"] ?? "").Contains(user.TaskName));
+            string end;
+            lock (_engine.Store.Sync)
+            {
+                end = (string)appointment["end"]["dateTime"];
+                appointment["end"]["dateTime"] = DateTime.Parse(end).AddHours(-2).ToString("yyyy-MM-ddTHH:mm:ss.fffffff");
+            }
+
+            _engine.SyncUser(user);
+
+            appointment = user.Mailbox.Events.Single(e => ((string)e["subject"] ?? "").Contains(user.TaskName));
+            Assert.Equal(DateTime.Parse(end), DateTime.Parse((string)appointment["end"]["dateTime"]));
+        }
+
+        [Fact]
+        public void CycleStopsAtTheLicenceCheckWithoutLicence()
+        {
+            var user = _engine.NewUser();
+            var cycle = Convert.ToInt64(_engine.Scalar("SELECT CurrentSyncCycle FROM dbo.SyncCycle"));
+
+            _engine.Hsc.DoAllCycles();
+
+            lock (_engine.Log)
+            {
+                Assert.Contains(_engine.Log, l => l.Contains("License is expired"));
+            }
+            Assert.Equal(cycle, Convert.ToInt64(_engine.Scalar("SELECT CurrentSyncCycle FROM dbo.SyncCycle")));
+            Assert.DoesNotContain(user.Mailbox.Events, e => ((string)e["subject"] ?? "").Contains(user.TaskName));
+        }
+    }
+}
