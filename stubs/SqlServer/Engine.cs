@@ -117,6 +117,7 @@ namespace Garvilix.Stubs.SqlServer
             c.CreateFunction("getutcdate", () => Values.FormatDate(DateTime.UtcNow));
             c.CreateFunction("newid", () => Guid.NewGuid().ToString());
             c.CreateFunction<object, object>("dtnorm", v => IsNull(v) ? null : Values.Coerce(v, SqlType.DateTime), true);
+            c.CreateFunction<object, object>("dtnorm2", v => IsNull(v) ? null : Values.Coerce(v, new SqlType(SqlKind.DateTime2, 0, 0, 7)), true);
             c.CreateFunction<object, object>("dtdate", v => IsNull(v) ? null : Values.Coerce(v, new SqlType(SqlKind.Date)), true);
             c.CreateFunction<object, object>("toguid", v => IsNull(v) ? null : Values.Coerce(v, SqlType.Guid), true);
             c.CreateFunction<object, object>("tobit", v => IsNull(v) ? null : Values.Coerce(v, SqlType.Bit), true);
@@ -299,7 +300,7 @@ namespace Garvilix.Stubs.SqlServer
             if (dates.Count > 0)
             {
                 string prefix = schema.Equals("dbo", StringComparison.OrdinalIgnoreCase) ? "main." : Translator.Quote(schema) + ".";
-                string set = string.Join(", ", dates.Select(c => Translator.Quote(c.Name) + " = " + (c.Type.Kind == SqlKind.Date ? "dtdate(" : "dtnorm(") + Translator.Quote(c.Name) + ")"));
+                string set = string.Join(", ", dates.Select(c => Translator.Quote(c.Name) + " = " + (c.Type.Kind == SqlKind.Date ? "dtdate(" : c.Type.Kind == SqlKind.DateTime2 ? "dtnorm2(" : "dtnorm(") + Translator.Quote(c.Name) + ")"));
                 string upd = "UPDATE " + Translator.Quote(name) + " SET " + set + " WHERE rowid = NEW.rowid; END";
                 Exec(s.Conn, "CREATE TRIGGER " + prefix + Translator.Quote("dtins_" + name) + " AFTER INSERT ON " + Translator.Quote(name) + " BEGIN " + upd);
                 Exec(s.Conn, "CREATE TRIGGER " + prefix + Translator.Quote("dtupd_" + name) + " AFTER UPDATE OF " + string.Join(", ", dates.Select(c => Translator.Quote(c.Name))) + " ON " + Translator.Quote(name) + " BEGIN " + upd);
@@ -950,6 +951,7 @@ namespace Garvilix.Stubs.SqlServer
             if (msg.Contains("syntax error")) return new SqlError(102, "Incorrect syntax (" + msg + ").", 15);
             if ((rc & 0xff) == raw.SQLITE_BUSY || (rc & 0xff) == raw.SQLITE_LOCKED) return new SqlError(1222, "Lock request time out period exceeded. (" + msg + ")");
             if (msg.StartsWith("Exception") || msg.Contains("Conversion failed")) return new SqlError(8114, msg);
+            if (msg.Contains("resulted in an out-of-range value")) return new SqlError(242, msg);
             return new SqlError(50000, msg);
         }
 

@@ -965,7 +965,8 @@ namespace Garvilix.Stubs.SqlServer
                 case SqlKind.Int: case SqlKind.BigInt: case SqlKind.SmallInt: case SqlKind.TinyInt: return "CAST(" + expr + " AS INTEGER)";
                 case SqlKind.Bit: return "tobit(" + expr + ")";
                 case SqlKind.Decimal: case SqlKind.Float: case SqlKind.Real: return "CAST(" + expr + " AS REAL)";
-                case SqlKind.DateTime: case SqlKind.DateTime2: return "dtnorm(" + expr + ")";
+                case SqlKind.DateTime: return "dtnorm(" + expr + ")";
+                case SqlKind.DateTime2: return "dtnorm2(" + expr + ")";
                 case SqlKind.Date: return "dtdate(" + expr + ")";
                 case SqlKind.Guid: return "toguid(" + expr + ")";
                 case SqlKind.VarBinary: case SqlKind.Binary: return "CAST(" + expr + " AS BLOB)";

@@ -168,6 +168,8 @@ namespace Garvilix.Stubs.SqlServer
         public static DateTime Round300(DateTime d)
         {
             long t300 = TimeToTicks300(d.TimeOfDay.Ticks);
+            if (d.Date == DateTime.MaxValue.Date && t300 >= 300L * 86400)
+                throw new SqlError(242, "The conversion of a datetime2 data type to a datetime data type resulted in an out-of-range value.");
             return d.Date.AddMilliseconds(Ticks300ToMs(t300));
         }
 
@@ -182,6 +184,13 @@ namespace Garvilix.Stubs.SqlServer
         }
 
         public static string FormatDate(DateTime d) => Round300(d).ToString(DateFormat, CultureInfo.InvariantCulture);
+
+        /// <summary>Stored text of a datetime2 value: <see cref="DateFormat"/> plus the digits below the millisecond that are not zero, so equal values give equal text.</summary>
+        public static string FormatDate2(DateTime d)
+        {
+            string rest = (d.Ticks % TimeSpan.TicksPerMillisecond).ToString("D4", CultureInfo.InvariantCulture).TrimEnd('0');
+            return d.ToString(DateFormat, CultureInfo.InvariantCulture) + rest;
+        }
 
         /// <summary>Normalises stored datetime text (used by the triggers on datetime columns).</summary>
         public static object NormDate(object v)
@@ -206,7 +215,7 @@ namespace Garvilix.Stubs.SqlServer
                 case float f: return (double)f;
                 case double d: return d;
                 case Guid g: return g.ToString();
-                case DateTime dt: return FormatDate(dt);
+                case DateTime dt: return FormatDate2(dt);
                 case string s: return s;
                 case byte[] b: return b;
                 default: return Convert.ToString(v, CultureInfo.InvariantCulture);
@@ -229,13 +238,14 @@ namespace Garvilix.Stubs.SqlServer
                     if (v is byte[] gb && gb.Length == 16) return new Guid(gb).ToString();
                     throw new SqlError(206, "Operand type clash: uniqueidentifier is incompatible with " + v.GetType().Name);
                 case SqlKind.DateTime: case SqlKind.Date: case SqlKind.DateTime2:
+                    DateTime d;
                     if (v is string ds)
                     {
-                        if (TryParseDate(ds, out var d)) return t.Kind == SqlKind.Date ? FormatDate(d.Date) : FormatDate(d);
-                        throw new SqlError(241, "Conversion failed when converting date and/or time from character string.");
+                        if (!TryParseDate(ds, out d)) throw new SqlError(241, "Conversion failed when converting date and/or time from character string.");
                     }
-                    if (v is long || v is double) return FormatDate(new DateTime(1900, 1, 1).AddDays(Convert.ToDouble(v)));
-                    return v;
+                    else if (v is long || v is double) d = new DateTime(1900, 1, 1).AddDays(Convert.ToDouble(v));
+                    else return v;
+                    return t.Kind == SqlKind.Date ? FormatDate(d.Date) : t.Kind == SqlKind.DateTime2 ? FormatDate2(d) : FormatDate(d);
                 case SqlKind.Int: case SqlKind.BigInt: case SqlKind.SmallInt: case SqlKind.TinyInt:
                     if (v is string ns)
                     {
