@@ -1,4 +1,4 @@
-using Garvilix.Server.ClientConfiguration;
+using static Garvilix.Server.ClientConfiguration;
 
 namespace Garvilix.Configuration
 {

@@ -24,7 +24,7 @@ namespace Garvilix.Configuration
 
         public void Initialize()
         {
-            using (var dal = InterfaceFactory.CreateDAL(this.ApplicationPath))
+            using (var dal = InterfaceFactory.CreateDAL(this.ApplicationPath, DBType.SQL))
             {
                 dal.Init(ref _traceLog, _Configuration);
 
@@ -226,7 +226,7 @@ namespace Garvilix.Configuration
                 return;
             }
 
-            using (var dal = InterfaceFactory.CreateDAL(this.ApplicationPath))
+            using (var dal = InterfaceFactory.CreateDAL(this.ApplicationPath, DBType.SQL))
             {
                 dal.Init(ref _traceLog, _Configuration);
                 // The rows are copied to a list first so the loop does not enumerate the live

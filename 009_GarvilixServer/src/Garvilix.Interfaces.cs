@@ -101,8 +101,10 @@ namespace Garvilix.Server {
         ErrorInStoredProcDelete = 3,
         
         /// <summary>
-        /// Value 4 is skipped, so numeric checks must not treat the codes as a contiguous range.
+        /// The same number as IHDA.CancelSubscriptionResult.NoDelete, which HSC returns when nothing may be deleted.
         /// </summary>
+        NoDelete = 4,
+        
         UnexspectedError = 5,
         
         ExceptionOccurs = 10,

@@ -71,7 +71,7 @@ Public Class Webservice
     Private _helper As Helper
     Private _sqldata As SQLHelper
 
-    Private Shared _traceLog As Garvilix.Interfaces.ITraceLog
+    Private Shared _traceLog As ITraceLog
 
     Private components As System.ComponentModel.IContainer
 
@@ -163,9 +163,9 @@ Public Class Webservice
                                           ByVal LastSyncDate As String) _
         As Integer
         If DisableClients() Then
-            Return ClientReadyState.ServerExpired
+            Return ReadyToReceiveChangesResult.ClientsDisabled
         ElseIf ServerSettings.ServerIsReadOnly Then
-            Return ClientReadyState.ServerIsReadOnly
+            Return ReadyToReceiveChangesResult.ServerIsReadOnly
         Else
             Try
                 ' Testing prerequisites
@@ -178,14 +178,14 @@ Public Class Webservice
                                       (ServerSettings.DisableClientsOnlyVersionAndBelow + 1) * 100)
                     Return clientResult
                 Else
-                    Return ClientReadyState.TablesCheckFailed
+                    Return ReadyToReceiveChangesResult.DBError
                 End If
 
             Catch exc As Exception
                 exc.Data("UserProfileGuid") = localUserprofileguidString
                 exc.Data("WindowsAccount") = WindowsAccount
                 LogException(exc)
-                Return ClientReadyState.UnexpectedError
+                Return ReadyToReceiveChangesResult.Exception
             Finally
                 DisposeHSC()
             End Try
@@ -816,7 +816,7 @@ Public Class Webservice
         Try
             _traceLog.Information("User " & windowsAccount & " attempts to cancel subscription with aboGUID: " &
                                   aboGuid.ToString)
-            Return GetHscInstance.CancelSubscriptionbyAboGuid(aboGuid)
+            Return GetHscInstance.CancelSubscriptionbyAboGuid(aboGuid, True)
         Catch exc As Exception
             exc.Data("WindowsAccount") = windowsAccount
             LogException(exc)
@@ -831,7 +831,7 @@ Public Class Webservice
         Try
             _traceLog.Information("User " & windowsAccount & " attempts to cancel subscription with appGuid: " &
                                   appGuid.ToString)
-            Return GetHscInstance.CancelSubscriptionbyAppGuid(appGuid)
+            Return GetHscInstance.CancelSubscriptionbyAppGuid(appGuid, True)
         Catch exc As Exception
             exc.Data("WindowsAccount") = windowsAccount
             exc.Data("AppGuid") = appGuid
@@ -846,9 +846,9 @@ Public Class Webservice
     Public Function ODBGetAppsbyWindowsAccount(ByVal windowsAccount As String) As datasetApps
         Try
             Dim hscInstance = GetHscInstance()
-            Dim esc As IESC = hscInstance.CreateAndInitIESC(ServerSettings.AppPath, ESCType.Outlook, Nothing)
             Dim syncContext As IUserSynchronizationContext =
-                    New UserSynchronizationContext With {.WindowsAccount = windowsAccount, .Esc = esc}
+                    New UserSynchronizationContext With {.UserSettings = hscInstance.UserSettingsRead(windowsAccount)._ClientConfiguration(0)}
+            syncContext.Esc = hscInstance.CreateAndInitIESC(ServerSettings.AppPath, ESCType.Outlook, syncContext)
             Dim ds = hscInstance.EscAppsReadAndManage(syncContext, ItemType.App, Nothing)
 
             Return ds
@@ -1240,7 +1240,37 @@ Public Class Webservice
         prcService.Commit()
         DirectCast(prcService, IDisposable).Dispose()
 
-        Return ents
+        Dim response As New datasetPrC.StatusingHistoryDataTable
+        For Each item As Garvilix.DBModelFramework.StatusingHistory In ents
+            Dim newRow As datasetPrC.StatusingHistoryRow = CType(response.NewRow, datasetPrC.StatusingHistoryRow)
+            newRow.StatusUpdateGuid = item.StatusUpdateGuid
+            newRow.AboGuid = item.AboGuid
+            newRow.AssignmentGuid = item.AssignmentGuid
+            newRow.ProjectGuid = item.ProjectGuid
+            newRow.TaskGuid = item.TaskGuid
+            newRow.ResourceGuid = item.ResourceGuid
+            newRow.IsAppointment = item.IsAppointment
+            newRow.TdDate = item.TdDate
+            newRow.WorkValue = item.WorkValue
+            newRow.IsActual = item.IsActual
+            newRow.PercentWorkComplete = item.PercentWorkComplete
+            newRow.AppStart = item.AppStart
+            newRow.AppEnd = item.AppEnd
+            newRow.Status = item.Status
+            newRow.SendDate = item.SendDate
+            newRow.ProjectName = item.ProjectName
+            newRow.TaskName = item.TaskName
+            newRow.ResourceName = item.ResourceName
+            newRow.WorkValueOld = item.WorkValueOld
+            newRow.PercentWorkCompleteOld = item.PercentWorkCompleteOld
+            newRow.StatusChangedDate = item.StatusChangedDate
+            newRow.CustomFields = item.CustomFields
+            newRow.Type = item.Type
+
+            response.Rows.Add(newRow)
+        Next
+
+        Return response
     End Function
 
     <System.Web.Services.WebMethod()>

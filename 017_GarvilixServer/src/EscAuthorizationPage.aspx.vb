@@ -447,7 +447,7 @@ Public Class EscAuthorizationPage
 
             ' Get UPN when username is given as SamAccountName and an AD Connection has to be created.
             If config.ExchangeInterface = ESCType.GarvilixWindowsService.ToString Then
-                Dim allocAD = New SolbeNex.ActiveDirectory.ADLayer(config, config.ExchangeUsername, config.ExchangePassword)
+                Dim allocAD = New SolbeNex.ActiveDirectory.ADLayer(config, config.ActiveDirectoryDomainController, config.UseTlsForActiveDirectoryAccess, config.ExchangeUsername, config.ExchangePassword, True)
                 LogActionDone("(a) AD Connection created: " & config.ExchangeUsername)
                 win = allocAD.GetUpnFromSamAccountName(win, False)
                 LogActionDone("(a) Resolved UPN from AD: " & win)
@@ -461,7 +461,7 @@ Public Class EscAuthorizationPage
             win = parts(0)
             LogActionDone("(b) WinAccount: " & win)
             If Not IsUPN(win) Then
-                Dim allocAD = New SolbeNex.ActiveDirectory.ADLayer(config, config.ExchangeUsername, config.ExchangePassword)
+                Dim allocAD = New SolbeNex.ActiveDirectory.ADLayer(config, config.ActiveDirectoryDomainController, config.UseTlsForActiveDirectoryAccess, config.ExchangeUsername, config.ExchangePassword, True)
                 LogActionDone("(b) AD Connection created: " & config.ExchangeUsername)
                 win = allocAD.GetUpnFromSamAccountName(win, False)
             End If

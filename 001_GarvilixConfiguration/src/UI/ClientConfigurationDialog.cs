@@ -1,4 +1,4 @@
-using Garvilix.Server.ClientConfiguration;
+using static Garvilix.Server.ClientConfiguration;
 using System;
 using System.Collections.Generic;
 using System.Windows.Forms;

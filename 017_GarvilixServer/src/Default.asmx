@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="Default.asmx.vb" Class="Garvilix.Server.Webservice" %>
