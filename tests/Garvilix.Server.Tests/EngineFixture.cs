@@ -3,6 +3,7 @@ using System.Collections.Generic;
 using System.Data.SqlClient;
 using System.Diagnostics;
 using System.IO;
+using System.Linq;
 using System.Net;
 using System.Net.Sockets;
 using System.Reflection;
@@ -153,9 +154,10 @@ namespace Garvilix.Server.Tests
             Execute("INSERT INTO PrC.Tasks (TaskGUID, ProjectGUID, TaskName, TaskStartDate, TaskFinishDate, TaskWork, TaskActualWork, TaskRemainingWork, TaskIsPublished, TaskIsSummary, WebAppDone) " +
                     "VALUES (@p0, @p1, @p2, @p3, @p4, 8, 0, 8, 1, 0, 0)", u.TaskGuid, u.ProjectGuid, u.TaskName, start, finish);
             Execute("INSERT INTO PrC.Assignments (AssignmentGUID, TaskGUID, ResourceGUID, AssignmentStartDate, AssignmentFinishDate, AssignmentWork, AssignmentActualWork, AssignmentRemainingWork, ProjectGUID) " +
-                    "VALUES (@p0, @p1, @p2, @p3, @p4, 8, 0, 8, @p1)", u.AssignmentGuid, u.TaskGuid, u.ResourceGuid, start, finish);
-            // The time-phased work of the assignment: 8 hours today (values in minutes * 1000 as PrC stores them).
-            Execute("INSERT INTO PrC.AssignmentTDs (AssignmentTDGUID, AssignmentGUID, AssignmentTDDate, AssignmentTDWorkValue, IsActual) VALUES (@p0, @p1, @p2, 480000, 0)",
+                    "VALUES (@p0, @p1, @p2, @p3, @p4, 8, 0, 8, @p5)", u.AssignmentGuid, u.TaskGuid, u.ResourceGuid, start, finish, u.ProjectGuid);
+            // The time-phased work of the assignment: 8 hours today (the connector hands the value
+            // on times 1000, which the engine reads as thousandths of a minute).
+            Execute("INSERT INTO PrC.AssignmentTDs (AssignmentTDGUID, AssignmentGUID, AssignmentTDDate, AssignmentTDWorkValue, IsActual) VALUES (@p0, @p1, @p2, 480, 0)",
                 Guid.NewGuid(), u.AssignmentGuid, DateTime.Today);
             return u;
         }
@@ -168,6 +170,71 @@ namespace Garvilix.Server.Tests
             var user = Hsc.IHDA.UserRead(u.UserGuid).Users[0];
             var userCtx = Hsc.CreateAndInitUserContext(user);
             Hsc.DoCycle(ref userCtx, Guid.NewGuid(), false, 0, 1, "Regular");
+        }
+
+        /// <summary>
+        /// The appointments of the user's task in the mailbox, by start.
+        /// </summary>
+        public List<JObject> Events(SyncUser u)
+        {
+            lock (Store.Sync)
+            {
+                return u.Mailbox.Events.Where(e => ((string)e["subject"] ?? "").Contains(u.TaskName)).OrderBy(e => Time(e, "start")).ToList();
+            }
+        }
+
+        public static DateTime Time(JObject appointment, string name)
+        {
+            return DateTime.Parse((string)appointment[name]["dateTime"]);
+        }
+
+        public void SetTime(JObject appointment, string name, DateTime value)
+        {
+            lock (Store.Sync)
+            {
+                appointment[name]["dateTime"] = value.ToString("yyyy-MM-ddTHH:mm:ss.fffffff");
+            }
+        }
+
+        /// <summary>
+        /// The Garvilix app GUID an appointment carries in its billing information.
+        /// </summary>
+        public static string AppGuid(JObject appointment)
+        {
+            var property = appointment["singleValueExtendedProperties"]?.FirstOrDefault(p => ((string)p["id"]).EndsWith("0x8535"));
+            return property == null ? null : (string)property["value"];
+        }
+
+        /// <summary>
+        /// What the Outlook client does when the user links an appointment of his own to the
+        /// user's subscription: the appointment carries a new app GUID and the category, and the
+        /// mapping ties the GUID to the subscription.
+        /// </summary>
+        public Guid LinkNewAppointment(SyncUser u, DateTime start, DateTime end)
+        {
+            var appGuid = Guid.NewGuid();
+            var aboGuid = (Guid)Scalar("SELECT AboGUID FROM dbo.Abos WHERE UserGUID = @p0", u.UserGuid);
+            var appointment = (JObject)Events(u).First().DeepClone();
+            appointment["id"] = MailboxStore.NewId();
+            appointment["isAllDay"] = false;
+            appointment["singleValueExtendedProperties"][0]["value"] = appGuid.ToString();
+            appointment["start"]["dateTime"] = start.ToString("yyyy-MM-ddTHH:mm:ss.fffffff");
+            appointment["end"]["dateTime"] = end.ToString("yyyy-MM-ddTHH:mm:ss.fffffff");
+            lock (Store.Sync)
+            {
+                u.Mailbox.Events.Add(appointment);
+            }
+            Execute("INSERT INTO dbo.Mappings (AppGUID, AboGUID, UserGUID) VALUES (@p0, @p1, @p2)", appGuid, aboGuid, u.UserGuid);
+            return appGuid;
+        }
+
+        /// <summary>
+        /// The work of the pending status update the engine wrote for the day (null if none).
+        /// </summary>
+        public decimal? StatusWork(SyncUser u, DateTime day)
+        {
+            var value = Scalar("SELECT WorkValue FROM PrC.Statusing WHERE AssignmentGuid = @p0 AND TdDate = @p1", u.AssignmentGuid, day);
+            return value == null || value is DBNull ? (decimal?)null : Convert.ToDecimal(value);
         }
 
         public void Dispose()

@@ -254,11 +254,12 @@ namespace Garvilix.Esc.Exchange
 
         /// <summary>
         /// Creates the item and sets APP_ENTRY_ID to its id. The billing information is
-        /// APP_BILLING_INFORMATION, else APP_GUID.
+        /// APP_BILLING_INFORMATION, else APP_GUID, and the row keeps what the item got.
         /// </summary>
         public void CreateItem(datasetApps.AppsRow rowApp, bool writeAction, ItemType itemType)
         {
             var billing = rowApp.IsAPP_BILLING_INFORMATIONNull() ? rowApp.APP_GUID.ToString() : rowApp.APP_BILLING_INFORMATION;
+            rowApp.APP_BILLING_INFORMATION = billing;
             if (itemType == ItemType.Task)
             {
                 var task = ToTask(rowApp);
