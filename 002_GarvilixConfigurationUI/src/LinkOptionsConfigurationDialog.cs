@@ -1,7 +1,7 @@
 using System;
 using System.Windows.Forms;
 
-using Garvilix.Server.ClientConfiguration;
+using static Garvilix.Server.ClientConfiguration;
 
 namespace Garvilix.Configuration.UI
 {
@@ -202,6 +202,7 @@ namespace Garvilix.Configuration.UI
 			DaysAutoUnlink.Size = new System.Drawing.Size(48, 20);
 			DaysAutoUnlink.TabIndex = 87;
 			DaysAutoUnlink.TextAlign = System.Windows.Forms.HorizontalAlignment.Right;
+			DaysAutoUnlink.ValueChanged += new System.EventHandler(DaysAutoUnlink_ValueChanged);
 			// 
 			// chkAutoUnlinkMyTasks
 			// 
@@ -233,6 +234,7 @@ namespace Garvilix.Configuration.UI
 			DaysAutolink.Size = new System.Drawing.Size(48, 20);
 			DaysAutolink.TabIndex = 84;
 			DaysAutolink.TextAlign = System.Windows.Forms.HorizontalAlignment.Right;
+			DaysAutolink.ValueChanged += new System.EventHandler(DaysAutolink_ValueChanged);
 			// 
 			// chkAutoLinkMyTasks
 			// 

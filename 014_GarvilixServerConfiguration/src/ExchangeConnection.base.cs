@@ -4,7 +4,7 @@ using System;
 using System.Drawing;
 using System.Net;
 using System.Windows.Forms;
-using Garvilix.Security;
+using InfiniTec.Security;
 
 #endregion
 

@@ -2,7 +2,6 @@ using System;
 using System.Threading;
 using System.Text;
 using System.Windows.Forms;
-using Garvilix.TraceLog;
 using System.IO;
 
 

@@ -4,7 +4,7 @@ using System.Drawing;
 using System.Text;
 using System.Windows.Forms;
 using System.Web.Services.Protocols;
-using Garvilix.Security;
+using InfiniTec.Security;
 using System.Net.Security;
 using System.Security.Cryptography.X509Certificates;
 

@@ -4,8 +4,6 @@ using System;
 using System.Windows.Forms;
 using Garvilix.Configuration;
 using Garvilix.Configuration.UI;
-using Garvilix.HSC;
-using Garvilix.Security.TaskImpersonation;
 
 #endregion
 
@@ -99,19 +97,19 @@ namespace Garvilix.Server.Configuration
             // matching no case leaves the selection unchanged, so no page becomes visible.
             switch (configuration.ProjectServerComponent)
             {
-                case (long)PSCType.ProjectClient:
+                case (long)PSCType.PrC:
                     ProjectServerVersionComboBox.SelectedIndex = 4;
                     break;
-                case (long)PSCType.Project2013:
+                case (long)PSCType.PSI15:
                     ProjectServerVersionComboBox.SelectedIndex = 1;
                     break;
-                case (long)PSCType.Project2010:
+                case (long)PSCType.PSI14:
                     ProjectServerVersionComboBox.SelectedIndex = 0;
                     break;
-                case (long)PSCType.Project2016:
+                case (long)PSCType.oData:
                     ProjectServerVersionComboBox.SelectedIndex = 2;
                     break;
-                case (long)PSCType.ProjectOnline:
+                case (long)PSCType.oDataOnline:
                     ProjectServerVersionComboBox.SelectedIndex = 3;
                     break;
             }
@@ -135,27 +133,27 @@ namespace Garvilix.Server.Configuration
             if (_project2010.Visible)
             {
                 _project2010.SaveConfiguration();
-                _configuration.ProjectServerComponent = (long) PSCType.Project2010;
+                _configuration.ProjectServerComponent = (long) PSCType.PSI14;
             }
             else if (_project2013.Visible)
             {
                 _project2013.SaveConfiguration();
-                _configuration.ProjectServerComponent = (long) PSCType.Project2013;
+                _configuration.ProjectServerComponent = (long) PSCType.PSI15;
             }
             else if (_projectoData.Visible)
             {
                 _projectoData.SaveConfiguration();
-                _configuration.ProjectServerComponent = (long) PSCType.Project2016;
+                _configuration.ProjectServerComponent = (long) PSCType.oData;
             }
             else if (_projectoDataOnline.Visible)
             {
                 _projectoDataOnline.SaveConfiguration();
-                _configuration.ProjectServerComponent = (long) PSCType.ProjectOnline;
+                _configuration.ProjectServerComponent = (long) PSCType.oDataOnline;
             }
             else if (_projectAddIn.Visible)
             {
                 _projectAddIn.SaveConfiguration();
-                _configuration.ProjectServerComponent = (long) PSCType.ProjectClient;
+                _configuration.ProjectServerComponent = (long) PSCType.PrC;
             }
         }
 
@@ -173,19 +171,19 @@ namespace Garvilix.Server.Configuration
             switch (ProjectServerVersionComboBox.SelectedIndex)
             {
                 case 0:
-                    PSVersion = PSCType.Project2010;
+                    PSVersion = PSCType.PSI14;
                     break;
                 case 1:
-                    PSVersion = PSCType.Project2013;
+                    PSVersion = PSCType.PSI15;
                     break;
                 case 2:
-                    PSVersion = PSCType.Project2016;
+                    PSVersion = PSCType.oData;
                     break;
                 case 3:
-                    PSVersion = PSCType.ProjectOnline;
+                    PSVersion = PSCType.oDataOnline;
                     break;
                 case 4:
-                    PSVersion = PSCType.ProjectClient;
+                    PSVersion = PSCType.PrC;
                     break;
             }
             // One page shows for an index from 0 to 4, and any other index hides them all.

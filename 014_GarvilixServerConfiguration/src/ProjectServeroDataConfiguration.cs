@@ -3,7 +3,7 @@ using System.ComponentModel;
 using System.Drawing;
 using System.Text;
 using System.Windows.Forms;
-using Garvilix.ClientConfiguration.UI;
+using Garvilix.Configuration.UI;
 using Garvilix.Configuration;
 using Garvilix.Server;
 

@@ -9,7 +9,6 @@ using System.Timers;
 using System.Windows.Forms;
 using Garvilix.Configuration;
 using Garvilix.Configuration.UI;
-using Garvilix.Interfaces;
 
 #pragma warning disable IDE0060
 
@@ -59,16 +58,14 @@ namespace Garvilix.Server.Configuration
         {
             InitializeComponent();
 
-            // Subscribed before CreateControl so that a handle created there still starts the
-            // first refresh.
+            // The handle is made when the page is first shown, after LoadConfiguration, so the
+            // first refresh finds the user management it needs.
             HandleCreated += UserConfiguration_HandleCreated;
 
             ErrorPanel.Dock = DockStyle.Fill;
             ErrorPanel.Visible = false;
 
             DefaultContentPanel.Dock = DockStyle.Fill;
-
-            CreateControl();
 
             // The ref parameter is copied into this field. Later ref passes hand over the field,
             // not the caller's variable.
@@ -328,13 +325,13 @@ namespace Garvilix.Server.Configuration
             if (lvUsers.SelectedIndices.Count == 0)
             {
                 pnlSettings.Enabled = false;
-                _ConfigurationManager.ChangeConfigurationElements(Enumerable.Empty<ClientConfiguration.ClientConfigurationRow>(), obtainDefaultUserInformation: true);
+                _ConfigurationManager.ChangeConfigurationElements(Enumerable.Empty<ClientConfiguration.ClientConfigurationRow>(), saveChanges: true);
             }
             else
             {
                 pnlSettings.Enabled = true;
                 _ConfigurationManager.ChangeConfigurationElements(lvUsers.SelectedItems.Cast<ListViewItem>().Select(item => (ClientConfiguration.ClientConfigurationRow)item.Tag),
-                                                                  obtainDefaultUserInformation: true);
+                                                                  saveChanges: true);
             }
         }
 
@@ -393,7 +390,7 @@ namespace Garvilix.Server.Configuration
         {
             List<ListViewItem> itemsToRemove = new List<ListViewItem>();
 
-            _ConfigurationManager.ClearConfigurationElements(obtainDefaultUserInformation: false);
+            _ConfigurationManager.ClearConfigurationElements(saveChanges: false);
 
             foreach (ListViewItem item in lvUsers.SelectedItems)
             {
