@@ -1,12 +1,9 @@
 using System;
 using System.Collections.Generic;
-using System.Data.SqlClient;
-using System.Diagnostics;
 using System.IO;
-using System.Net;
-using System.Net.Sockets;
 using System.Reflection;
 using System.Runtime.ExceptionServices;
+using Garvilix.Tests;
 
 namespace Garvilix.Server.ESC.Tests
 {
@@ -16,35 +13,16 @@ namespace Garvilix.Server.ESC.Tests
     /// application folder the plug-ins load from, and builds one HSC over it as Caller.Tests, so no
     /// licence is loaded. The cycle steps behind the licence check are called directly.
     /// </summary>
-    public class OdbFixture : IDisposable
+    public class OdbFixture : SqlServerStandIn
     {
-        public readonly string ConnectionString;
         public readonly List<string> Log = new List<string>();
         public readonly HSC Hsc;
         public ITraceLog TraceLog;
-        private readonly Process _sqlServer;
-        private readonly string _dbFile;
 
         public OdbFixture()
         {
-            var root = AppDomain.CurrentDomain.BaseDirectory;
-            while (!File.Exists(Path.Combine(root, "Garvilix.sln"))) { root = Path.GetDirectoryName(root.TrimEnd('/', '\\')); }
-
-            var probe = new TcpListener(IPAddress.Loopback, 0);
-            probe.Start();
-            var port = ((IPEndPoint)probe.LocalEndpoint).Port;
-            probe.Stop();
-
-            _dbFile = Path.GetTempFileName();
-            var start = new ProcessStartInfo("dotnet", string.Format("\"{0}\" --port {1} --db \"{2}\" --schema \"{3}\"",
-                Path.Combine(root, "stubs", "SqlServer", "bin", "Debug", "SqlServer.dll"), port, _dbFile, Path.Combine(root, "007_GarvilixServerHDA", "sql")))
-            {
-                UseShellExecute = false,
-                RedirectStandardError = true
-            };
-            _sqlServer = Process.Start(start);
-            while (!_sqlServer.StandardError.ReadLine().Contains("listening")) { }
-            ConnectionString = string.Format("Data Source=127.0.0.1,{0};Initial Catalog=GarvilixServer;User ID=garvilix;Password=garvilix", port);
+            var root = RepositoryRoot();
+            Start();
 
             var config = new ConfigData();
             config.ReadXml(Path.Combine(root, "008_GarvilixServer", "Service", "config.xml"));
@@ -147,48 +125,10 @@ namespace Garvilix.Server.ESC.Tests
             }
         }
 
-        public int Execute(string sql, params object[] values)
-        {
-            using (var connection = new SqlConnection(ConnectionString))
-            using (var command = new SqlCommand(sql, connection))
-            {
-                connection.Open();
-                for (int i = 0; i < values.Length; i++)
-                {
-                    command.Parameters.AddWithValue("@p" + i, values[i] ?? DBNull.Value);
-                }
-                return command.ExecuteNonQuery();
-            }
-        }
-
-        public object Scalar(string sql, params object[] values)
-        {
-            using (var connection = new SqlConnection(ConnectionString))
-            using (var command = new SqlCommand(sql, connection))
-            {
-                connection.Open();
-                for (int i = 0; i < values.Length; i++)
-                {
-                    command.Parameters.AddWithValue("@p" + i, values[i] ?? DBNull.Value);
-                }
-                return command.ExecuteScalar();
-            }
-        }
-
-        public void Dispose()
+        public override void Dispose()
         {
             Hsc.Dispose();
-            if (!_sqlServer.HasExited)
-            {
-                _sqlServer.Kill();
-                _sqlServer.WaitForExit();
-            }
-            _sqlServer.Dispose();
-            // The stand-in keeps its files beside the database file (journal, PrC schema).
-            foreach (var file in Directory.GetFiles(Path.GetDirectoryName(_dbFile), Path.GetFileName(_dbFile) + "*"))
-            {
-                File.Delete(file);
-            }
+            base.Dispose();
         }
     }
 

@@ -1,11 +1,6 @@
 using System;
-using System.Data.SqlClient;
-using System.Diagnostics;
-using System.IO;
-using System.Net;
-using System.Net.Sockets;
-using System.Threading;
 using Garvilix.Server;
+using Garvilix.Tests;
 
 namespace Garvilix.Server.PSC.Tests
 {
@@ -13,36 +8,11 @@ namespace Garvilix.Server.PSC.Tests
     /// Starts the SQL Server stand-in (stubs/SqlServer, run with dotnet) on a free loopback port with
     /// a fresh database made from the project's schema script, and builds plans and settings for it.
     /// </summary>
-    public class SqlServerStandInFixture : IDisposable
+    public class SqlServerStandInFixture : SqlServerStandIn
     {
-        public readonly string ConnectionString;
-        private readonly Process _server;
-        private readonly string _dbFile;
-
         public SqlServerStandInFixture()
         {
-            var root = AppDomain.CurrentDomain.BaseDirectory;
-            while (!File.Exists(Path.Combine(root, "Garvilix.sln"))) { root = Path.GetDirectoryName(root.TrimEnd('/', '\\')); }
-
-            var probe = new TcpListener(IPAddress.Loopback, 0);
-            probe.Start();
-            var port = ((IPEndPoint)probe.LocalEndpoint).Port;
-            probe.Stop();
-
-            _dbFile = Path.GetTempFileName();
-            File.Delete(_dbFile);
-            var start = new ProcessStartInfo("dotnet", string.Format("\"{0}\" --port {1} --db \"{2}\" --schema \"{3}\"",
-                Path.Combine(root, "stubs", "SqlServer", "bin", "Debug", "SqlServer.dll"), port, _dbFile,
-                Path.Combine(root, "007_GarvilixServerHDA", "sql")))
-            {
-                UseShellExecute = false,
-                RedirectStandardError = true
-            };
-            _server = Process.Start(start);
-            string line;
-            while ((line = _server.StandardError.ReadLine()) != null && !line.Contains("listening")) { }
-            new Thread(() => { while (_server.StandardError.ReadLine() != null) { } }) { IsBackground = true }.Start();
-            ConnectionString = string.Format("Data Source=127.0.0.1,{0};Initial Catalog=GarvilixServer;User ID=garvilix;Password=garvilix;Encrypt=false", port);
+            Start();
         }
 
         public ConfigData.ConfigRow Settings(bool writeBack = true)
@@ -83,20 +53,6 @@ namespace Garvilix.Server.PSC.Tests
             return traceLog;
         }
 
-        /// <summary>
-        /// Runs one parameterized statement on the stand-in; values are @p0, @p1, …
-        /// </summary>
-        public object Execute(string sql, params object[] values)
-        {
-            using (var connection = new SqlConnection(ConnectionString))
-            using (var command = new SqlCommand(sql, connection))
-            {
-                for (int i = 0; i < values.Length; i++) { command.Parameters.AddWithValue("@p" + i, values[i] ?? DBNull.Value); }
-                connection.Open();
-                return command.ExecuteScalar();
-            }
-        }
-
         public void AddUser(Guid userGuid, string name, string windowsAccount)
         {
             Execute("INSERT INTO dbo.Users (UserGUID, Username, ADGUID, WindowsAccount, RESUID) VALUES (@p0, @p1, '', @p2, -1)", userGuid, name, windowsAccount);
@@ -122,13 +78,6 @@ namespace Garvilix.Server.PSC.Tests
             var row = settings._ClientConfiguration.NewClientConfigurationRow();
             row.CreateTaskAsOutlookType = outlookType;
             return row;
-        }
-
-        public void Dispose()
-        {
-            try { _server.Kill(); } catch (InvalidOperationException) { }
-            _server.Dispose();
-            foreach (var file in new[] { _dbFile, _dbFile + "-wal", _dbFile + "-shm" }) { if (File.Exists(file)) File.Delete(file); }
         }
     }
 

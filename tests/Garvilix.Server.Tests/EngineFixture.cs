@@ -1,13 +1,10 @@
 using System;
 using System.Collections.Generic;
-using System.Data.SqlClient;
-using System.Diagnostics;
 using System.IO;
 using System.Linq;
-using System.Net;
-using System.Net.Sockets;
 using System.Reflection;
 using Garvilix.Stubs.Graph;
+using Garvilix.Tests;
 using Newtonsoft.Json.Linq;
 
 namespace Garvilix.Server.Tests
@@ -18,35 +15,20 @@ namespace Garvilix.Server.Tests
     /// pointed at them) into the test folder, which is the engine's application folder, and builds
     /// one HSC over them. The engine is created as Caller.Tests, so no licence is loaded.
     /// </summary>
-    public class EngineFixture : IDisposable
+    public class EngineFixture : SqlServerStandIn
     {
         public const string Tenant = "tests.example";
 
-        public readonly string ConnectionString;
         public readonly MailboxStore Store;
         public readonly List<string> Log = new List<string>();
         public readonly HSC Hsc;
         public ITraceLog TraceLog;
-        private readonly Process _sqlServer;
         private readonly GraphServer _graph;
-        private readonly string _dbFile;
 
         public EngineFixture()
         {
-            var root = AppDomain.CurrentDomain.BaseDirectory;
-            while (!File.Exists(Path.Combine(root, "Garvilix.sln"))) { root = Path.GetDirectoryName(root.TrimEnd('/', '\\')); }
-
-            var port = FreePort();
-            _dbFile = Path.GetTempFileName();
-            var start = new ProcessStartInfo("dotnet", string.Format("\"{0}\" --port {1} --db \"{2}\" --schema \"{3}\"",
-                Path.Combine(root, "stubs", "SqlServer", "bin", "Debug", "SqlServer.dll"), port, _dbFile, Path.Combine(root, "007_GarvilixServerHDA", "sql")))
-            {
-                UseShellExecute = false,
-                RedirectStandardError = true
-            };
-            _sqlServer = Process.Start(start);
-            while (!_sqlServer.StandardError.ReadLine().Contains("listening")) { }
-            ConnectionString = string.Format("Data Source=127.0.0.1,{0};Initial Catalog=GarvilixServer;User ID=garvilix;Password=garvilix", port);
+            var root = RepositoryRoot();
+            Start();
 
             Store = MailboxStore.Parse(@"{ ""clients"": [ { ""tenant"": ""tests.example"", ""clientId"": ""sync"", ""clientSecret"": ""s1"",
                 ""roles"": [ ""User.Read.All"", ""MailboxSettings.ReadWrite"", ""Calendars.ReadWrite"", ""Tasks.ReadWrite.All"" ] } ] }");
@@ -78,43 +60,6 @@ namespace Garvilix.Server.Tests
             foreach (var field in new[] { "_testusers", "_AutoLinkFilterDeactivatedForUsers" })
             {
                 typeof(HSC).GetField(field, BindingFlags.NonPublic | BindingFlags.Instance).SetValue(Hsc, new List<string>());
-            }
-        }
-
-        private static int FreePort()
-        {
-            var probe = new TcpListener(IPAddress.Loopback, 0);
-            probe.Start();
-            var port = ((IPEndPoint)probe.LocalEndpoint).Port;
-            probe.Stop();
-            return port;
-        }
-
-        public int Execute(string sql, params object[] values)
-        {
-            using (var connection = new SqlConnection(ConnectionString))
-            using (var command = new SqlCommand(sql, connection))
-            {
-                connection.Open();
-                for (int i = 0; i < values.Length; i++)
-                {
-                    command.Parameters.AddWithValue("@p" + i, values[i] ?? DBNull.Value);
-                }
-                return command.ExecuteNonQuery();
-            }
-        }
-
-        public object Scalar(string sql, params object[] values)
-        {
-            using (var connection = new SqlConnection(ConnectionString))
-            using (var command = new SqlCommand(sql, connection))
-            {
-                connection.Open();
-                for (int i = 0; i < values.Length; i++)
-                {
-                    command.Parameters.AddWithValue("@p" + i, values[i] ?? DBNull.Value);
-                }
-                return command.ExecuteScalar();
             }
         }
 
@@ -237,16 +182,11 @@ namespace Garvilix.Server.Tests
             return value == null || value is DBNull ? (decimal?)null : Convert.ToDecimal(value);
         }
 
-        public void Dispose()
+        public override void Dispose()
         {
             Hsc.Dispose();
             _graph.Dispose();
-            if (!_sqlServer.HasExited)
-            {
-                _sqlServer.Kill();
-            }
-            _sqlServer.Dispose();
-            File.Delete(_dbFile);
+            base.Dispose();
         }
     }
 
