@@ -471,7 +471,10 @@ namespace Garvilix.Server.PSC
             foreach (datasetUsers.UsersRow user in users.Users)
             { user.WindowsAccount = user.WindowsAccount.ToLower(); }
 
-            foreach (var resource in _dbState.Resources)
+            // Load brings the stored resources into the context; Local also holds the ones this
+            // publish added, which a query of the set would not return before SaveChanges.
+            _dbState.Resources.Load();
+            foreach (var resource in _dbState.Resources.Local)
             {
                 var resourceWindowsAccount = GetLogonNameForResource(resource);
                 // Single quotes are doubled so that an account containing a quote cannot end the

@@ -215,9 +215,12 @@ namespace Garvilix.Server.PSC.Tests
         }
 
         [Fact]
-        public void PublishProject_StoresThePlan()
+        public void PublishProject_StoresThePlanAndLinksItsResourcesToUsers()
         {
-            var plan = Publish("petra");
+            var plan = new Plan("petra");
+            var userGuid = Guid.NewGuid();
+            _db.AddUser(userGuid, plan.ResourceName, plan.Account);
+            new PublishProjectEvent(plan.State(), _db.Settings()).PublishProject();
 
             using (var service = _db.Service())
             {
@@ -225,6 +228,7 @@ namespace Garvilix.Server.PSC.Tests
                 Assert.Equal(plan.TaskGuid, service.GetAssignment(plan.AssignmentGuid).TaskGUID);
                 Assert.Equal(3, service.GetAssignmentTDsForAssignmentGuid(plan.AssignmentGuid).Count());
                 Assert.Equal(plan.Email, service.GetResource(plan.ResourceGuid, plan.ProjectGuid).ResourceEmailAddress);
+                Assert.Equal(userGuid, service.GetResource(plan.ResourceGuid, plan.ProjectGuid).UserGUID);
             }
         }
 
