@@ -1241,9 +1241,10 @@ Public Class PSI
                 ' case-sensitively.
                 If Not rowProjRes.IsWRES_ACCOUNTNull AndAlso
                     Not [String].IsNullOrEmpty(rowProjRes.WRES_ACCOUNT) AndAlso
-                    Not result.Contains(rowProjRes.WRES_ACCOUNT) Then
+                    Not result.Contains(ClaimsRemovePrefix(rowProjRes.WRES_ACCOUNT)) Then
 
-                    result.Add(rowProjRes.WRES_ACCOUNT)
+                    ' Users are kept without the claims prefix (see UsersRead), so FastLane names them so too.
+                    result.Add(ClaimsRemovePrefix(rowProjRes.WRES_ACCOUNT))
                 End If
 
             Next
@@ -2574,9 +2575,10 @@ Public Class PSI
         End If
 
         basicHttpBinding.Name = "basicHttpConf"
-        ' There is no send timeout, and replies up to 500,000,000 bytes are accepted, so large
-        ' statusing datasets can be received.
-        basicHttpBinding.SendTimeout = TimeSpan.MaxValue
+        ' The send timeout is the longest an HTTP request takes (Int32.MaxValue ms, about 24 days;
+        ' Mono cannot pass TimeSpan.MaxValue on), and replies up to 500,000,000 bytes are accepted,
+        ' so large statusing datasets can be received.
+        basicHttpBinding.SendTimeout = TimeSpan.FromMilliseconds(Integer.MaxValue)
         basicHttpBinding.MaxReceivedMessageSize = 500000000L
         basicHttpBinding.ReaderQuotas.MaxNameTableCharCount = 500000000
         basicHttpBinding.MessageEncoding = WSMessageEncoding.Text
@@ -2590,6 +2592,9 @@ Public Class PSI
         statClient.ClientCredentials.Windows.AllowedImpersonationLevel = System.Security.Principal.TokenImpersonationLevel.Impersonation
         statClient.ClientCredentials.Windows.AllowNtlm = True
         statClient.ClientCredentials.Windows.ClientCredential = GetCredentials(_ServerSettings.PwaUsername, _ServerSettings.PwaPassword)
+        ' Mono's HTTP channel takes the NTLM credentials from UserName; .NET ignores them there.
+        statClient.ClientCredentials.UserName.UserName = _ServerSettings.PwaUsername
+        statClient.ClientCredentials.UserName.Password = _ServerSettings.PwaPassword
 
         Return statClient
     End Function
@@ -2615,6 +2620,12 @@ Public Class PSI
         WebOperationContext.Current.OutgoingRequest.Headers.Add("PjAuth", impersonationContext)
 
         DisableFormsAuth(isWinAccount)
+
+        ' Mono's WCF sends no header set on WebOperationContext.OutgoingRequest; the HTTP request
+        ' property carries the same headers on .NET and Mono.
+        Dim httpRequest As New HttpRequestMessageProperty()
+        httpRequest.Headers.Add(WebOperationContext.Current.OutgoingRequest.Headers)
+        OperationContext.Current.OutgoingMessageProperties(HttpRequestMessageProperty.Name) = httpRequest
 
         Return context
     End Function
