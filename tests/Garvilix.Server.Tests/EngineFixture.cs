@@ -1,10 +1,17 @@
 using System;
 using System.Collections.Generic;
+using System.Configuration;
+using System.Diagnostics;
 using System.IO;
 using System.Linq;
+using System.Net.Configuration;
+using System.Net.Sockets;
 using System.Reflection;
+using System.Threading;
 using Garvilix.Stubs.Graph;
+using Garvilix.Stubs.Smtp;
 using Garvilix.Tests;
+using MimeKit;
 using Newtonsoft.Json.Linq;
 
 namespace Garvilix.Server.Tests
@@ -13,7 +20,9 @@ namespace Garvilix.Server.Tests
     /// Starts the SQL Server stand-in (stubs/SqlServer, run with dotnet) with the schema of 007 and
     /// the Graph stand-in in this process, writes config.xml (the shipped sample of the service,
     /// pointed at them) into the test folder, which is the engine's application folder, and builds
-    /// one HSC over them. The engine is created as Caller.Tests, so no licence is loaded.
+    /// one HSC over them. The engine is created as Caller.Tests, so no licence is loaded; its log
+    /// is the sync service's (Caller.Application: the file log). The SMTP stand-in runs as this
+    /// test domain's entry assembly on the port App.config gives SmtpClient, as the mail tests do.
     /// </summary>
     public class EngineFixture : SqlServerStandIn
     {
@@ -23,7 +32,12 @@ namespace Garvilix.Server.Tests
         public readonly List<string> Log = new List<string>();
         public readonly HSC Hsc;
         public ITraceLog TraceLog;
+        public readonly string MailFolder = Path.Combine(Path.GetTempPath(), "garvilix-engine-mails-" + Guid.NewGuid().ToString("N"));
         private readonly GraphServer _graph;
+        private Process _projectServer;
+        private string _projectServerStore;
+        private int _projectServerPort;
+        private HSC _psiHsc;
 
         public EngineFixture()
         {
@@ -45,12 +59,13 @@ namespace Garvilix.Server.Tests
             row.ConnectionStringProjectServerDB = ConnectionString;
             row.ExchangeUsername = "sync@" + Tenant;
             row.ExchangePassword = "s1";
-            row.DiagnosticLoggingEnabled = false;
+            row.DiagnosticLoggingEnabled = true;
             row.LogLevel = (int)LogEntryType.Information;
             row.UserManagementEnabled = false;
             config.WriteXml(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Helper.CONFIG_FILE_NAME));
 
-            TraceLog = new TraceLog(Caller.Tests);
+            StartSmtp();
+            TraceLog = new TraceLog(Caller.Application);
             ((TraceLog)TraceLog).GetLogWriters().Add(new ListWriter(Log));
             var helper = new Helper(ref TraceLog);
             Hsc = new HSC(Caller.Tests, ref helper, ref TraceLog);
@@ -60,6 +75,131 @@ namespace Garvilix.Server.Tests
             foreach (var field in new[] { "_testusers", "_AutoLinkFilterDeactivatedForUsers" })
             {
                 typeof(HSC).GetField(field, BindingFlags.NonPublic | BindingFlags.Instance).SetValue(Hsc, new List<string>());
+            }
+        }
+
+        private void StartSmtp()
+        {
+            var port = ((SmtpSection)ConfigurationManager.GetSection("system.net/mailSettings/smtp")).Network.Port;
+            new Thread(() => AppDomain.CurrentDomain.ExecuteAssembly(typeof(SmtpServer).Assembly.Location,
+                new[] { "--port", port.ToString(), "--dir", MailFolder })) { IsBackground = true }.Start();
+            for (int i = 0; ; i++)
+            {
+                try
+                {
+                    using (new TcpClient("127.0.0.1", port))
+                    {
+                        return;
+                    }
+                }
+                catch (SocketException) when (i < 100)
+                {
+                    Thread.Sleep(100);
+                }
+            }
+        }
+
+        /// <summary>
+        /// The mails that reached the SMTP stand-in for the address (waits up to five seconds for
+        /// the first).
+        /// </summary>
+        public List<MimeMessage> MailsTo(string address)
+        {
+            for (int i = 0; ; i++)
+            {
+                var mails = Directory.Exists(MailFolder)
+                    ? Directory.GetFiles(MailFolder, "*.eml").Select(x => MimeMessage.Load(x)).Where(m => m.To.Mailboxes.Any(x => x.Address == address)).ToList()
+                    : new List<MimeMessage>();
+                if (mails.Count > 0 || i == 50)
+                {
+                    return mails;
+                }
+
+                Thread.Sleep(100);
+            }
+        }
+
+        /// <summary>
+        /// Runs a job on a second engine whose planning source is Project Server through PSI
+        /// (component 12), on the Project Server stand-in (stubs/ProjectServer, run with dotnet,
+        /// with a copy of its store). config.xml holds its settings only while it is built. The
+        /// engine keeps one planning-source plug-in per process (InterfaceFactory), so PSI's stands
+        /// in for PrC's while the job runs.
+        /// </summary>
+        public void WithPsi(Action<HSC> job)
+        {
+            var cache = typeof(InterfaceFactory).GetField("pscAssembly", BindingFlags.NonPublic | BindingFlags.Static);
+            var prc = cache.GetValue(null);
+            cache.SetValue(null, Assembly.LoadFrom(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Garvilix.PSCPSI.dll")));
+            try
+            {
+                job(_psiHsc ?? (_psiHsc = CreatePsiHsc()));
+            }
+            finally
+            {
+                cache.SetValue(null, prc);
+            }
+        }
+
+        private HSC CreatePsiHsc()
+        {
+            if (_projectServer == null)
+            {
+                var standIn = Path.Combine(RepositoryRoot(), "stubs", "ProjectServer");
+                _projectServerStore = Path.GetTempFileName();
+                File.Copy(Path.Combine(standIn, "store.json"), _projectServerStore, true);
+                _projectServerPort = FreePort();
+                _projectServer = Process.Start(new ProcessStartInfo("dotnet", string.Format("\"{0}\" --port {1} --store \"{2}\"",
+                    Path.Combine(standIn, "bin", "Debug", "ProjectServerStandIn.dll"), _projectServerPort, _projectServerStore)) { UseShellExecute = false, RedirectStandardOutput = true });
+                _projectServer.StandardOutput.ReadLine();
+            }
+
+            var file = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Helper.CONFIG_FILE_NAME);
+            var original = File.ReadAllText(file);
+            var config = new ConfigData();
+            config.ReadXml(file);
+            var row = config.Config[0];
+            row.ProjectServerComponent = 12;
+            row.PwaUrl = row.SspUrl = string.Format("http://127.0.0.1:{0}/pwa", _projectServerPort);
+            row.PwaSiteGuid = "0c4f5d40-0000-4000-8000-0000000000ff";
+            row.PwaUsername = "garvilix\\jberg";
+            row.PwaPassword = "secret";
+            row.ClaimsBasedAuthenticationEnabled = true;
+            config.WriteXml(file);
+            HSC hsc;
+            try
+            {
+                var helper = new Helper(ref TraceLog);
+                hsc = new HSC(Caller.Tests, ref helper, ref TraceLog);
+            }
+            finally
+            {
+                File.WriteAllText(file, original);
+            }
+            foreach (var field in new[] { "_testusers", "_AutoLinkFilterDeactivatedForUsers" })
+            {
+                typeof(HSC).GetField(field, BindingFlags.NonPublic | BindingFlags.Instance).SetValue(hsc, new List<string>());
+            }
+            return hsc;
+        }
+
+        /// <summary>
+        /// Calls a private step of the engine (as DoAllCycles calls it behind the licence check).
+        /// </summary>
+        public object Call(string method, params object[] args)
+        {
+            return Call(Hsc, method, args);
+        }
+
+        public static object Call(HSC hsc, string method, params object[] args)
+        {
+            try
+            {
+                return typeof(HSC).GetMethod(method, BindingFlags.NonPublic | BindingFlags.Instance).Invoke(hsc, args);
+            }
+            catch (TargetInvocationException ex)
+            {
+                throw ex.InnerException;
             }
         }
 
@@ -185,7 +325,27 @@ namespace Garvilix.Server.Tests
         public override void Dispose()
         {
             Hsc.Dispose();
+            if (_psiHsc != null)
+            {
+                WithPsi(hsc => hsc.Dispose());
+            }
+            if (_projectServer != null)
+            {
+                _projectServer.Kill();
+                _projectServer.WaitForExit(5000);
+                File.Delete(_projectServerStore);
+            }
             _graph.Dispose();
+            // The LOG folder beside the test folder holds this run's log files only.
+            var logFile = FileLog.GetFilenameFromLogwriter(TraceLog.GetLogWriters());
+            if (logFile != null)
+            {
+                Directory.Delete(Path.GetDirectoryName(logFile), true);
+            }
+            if (Directory.Exists(MailFolder))
+            {
+                Directory.Delete(MailFolder, true);
+            }
             base.Dispose();
         }
     }
