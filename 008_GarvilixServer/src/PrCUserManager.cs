@@ -76,7 +76,10 @@ namespace Garvilix.Server
                     {
                         this._traceLog.Verbose("Auto create Garvilix user with Windows Account: " + resource.ResourceWindowsAccount + ", Resource Name: " + resource.ResourceName + ", Email Address: " + resource.ResourceEmailAddress);
                         // resEuid is always passed as -1 by this caller.
-                        this.CreateUserWithSettings(resource.ResourceWindowsAccount, resource.ResourceName, -1, resource.ResourceEmailAddress);
+                        Guid userGuid = this.CreateUserWithSettings(resource.ResourceWindowsAccount, resource.ResourceName, -1, resource.ResourceEmailAddress);
+                        // Both lists learn of the new user, so the same resource in another project finds it.
+                        this._datasetUsers.Merge(this._ihda.UserRead(userGuid));
+                        this._datasetUserSettings._ClientConfiguration.ImportRow(this._ihda.UserSettingsRead(userGuid));
                     }
                 }
             }

@@ -107,6 +107,27 @@ namespace Garvilix.Server.Tests
             Assert.Equal(1, Count("SELECT COUNT(*) FROM dbo.UserClientSettings WHERE WindowsAccount = @p0", account));
         }
 
+        [Fact]
+        public void PrCUserManagementMakesOneUserOfAResourceInTwoProjects()
+        {
+            var name = "user" + Guid.NewGuid().ToString("N").Substring(0, 8);
+            var resource = Guid.NewGuid();
+            foreach (var project in new[] { Guid.NewGuid(), Guid.NewGuid() })
+            {
+                _engine.Execute("INSERT INTO PrC.Projects (ProjectGUID, ProjectName, ProjectLastPublished) VALUES (@p0, @p1, @p2)", project, "Project " + project, DateTime.Now);
+                _engine.Execute("INSERT INTO PrC.Resources (ResourceGUID, ProjectGUID, ResourceName, ResourceEmailAddress, ResourceWindowsAccount) VALUES (@p0, @p1, @p2, @p3, @p4)",
+                    resource, project, name, name + "@" + EngineFixture.Tenant, "TESTS\\" + name);
+            }
+            // A cycle ends with the planning source disposed, so the next one reads the resources afresh.
+            _engine.Hsc.IPSC.Dispose();
+
+            // As DoAllCycles runs it for PrC with user management on.
+            new PrCUserManager(ref _engine.TraceLog, _engine.Hsc.IPSC, _engine.Hsc.IHDA, _engine.Hsc.IHDA.UsersRead(), _engine.Hsc.IHDA.UserSettingsRead()).PrCUsersManage();
+
+            Assert.Equal(1, Count("SELECT COUNT(*) FROM dbo.Users WHERE WindowsAccount = @p0", "TESTS\\" + name));
+            Assert.Equal(1, Count("SELECT COUNT(*) FROM dbo.UserClientSettings WHERE WindowsAccount = @p0", "TESTS\\" + name));
+        }
+
         #endregion
 
         #region Logs
