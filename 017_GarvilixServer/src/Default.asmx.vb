@@ -847,7 +847,7 @@ Public Class Webservice
         Try
             Dim hscInstance = GetHscInstance()
             Dim syncContext As IUserSynchronizationContext =
-                    New UserSynchronizationContext With {.UserSettings = hscInstance.UserSettingsRead(windowsAccount)._ClientConfiguration(0)}
+                    New UserSynchronizationContext With {.User = hscInstance.UserRead(windowsAccount), .UserSettings = hscInstance.UserSettingsRead(windowsAccount)._ClientConfiguration(0)}
             syncContext.Esc = hscInstance.CreateAndInitIESC(ServerSettings.AppPath, ESCType.Outlook, syncContext)
             Dim ds = hscInstance.EscAppsReadAndManage(syncContext, ItemType.App, Nothing)
 

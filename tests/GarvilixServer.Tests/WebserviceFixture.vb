@@ -70,6 +70,7 @@ Public Class WebserviceFixture
         config.PrCESCTaskStartFinishModificationEnabled = False
         config.DisableClients = False
         config.ServerIsReadOnly = False
+        config.LogSensitiveData = False
         config.DisableClientsOnlyVersionAndBelow = 0
         configData.Config.AddConfigRow(config)
         _configFile = Path.Combine(Helper.GetAppPath(), Helper.CONFIG_FILE_NAME)

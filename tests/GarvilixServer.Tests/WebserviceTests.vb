@@ -178,6 +178,33 @@ Public Class WebserviceTests
     End Sub
 
     <Fact>
+    Public Sub ItemWithoutMappingDoesNotHideTheMappedItems()
+        Dim ws As New Webservice
+        ws.SubscribeTasks2("CORP\unmapped", "unmapped@corp.example", Guid.NewGuid, {Guid.NewGuid})
+        Dim changes As New datasetApps
+        For Each subject In {"Kick-off", "Review", "Unmapped"}
+            Dim app = changes.Apps.NewAppsRow
+            app.APP_GUID = Guid.NewGuid
+            app.APP_SUBJECT = subject
+            app.APP_START = New Date(2024, 3, 4, 9, 0, 0)
+            app.APP_END = New Date(2024, 3, 4, 10, 0, 0)
+            app.ALL_WindowsAccount = "CORP\unmapped"
+            app.ALL_UserGuid = ws.GetUserGUID("CORP\unmapped")
+            changes.Apps.AddAppsRow(app)
+        Next
+        Assert.True(ws.SendChangesToServer(Guid.NewGuid.ToString, changes))
+        For Each app In changes.Apps.Where(Function(a) a.APP_SUBJECT <> "Unmapped")
+            Dim map As New datasetMappings
+            map.Mappings.Rows.Add(app.APP_GUID, Guid.NewGuid, app.ALL_UserGuid)
+            ws.MappingAdd(map)
+        Next
+
+        Dim read = ws.ODBGetAppsbyWindowsAccount("CORP\unmapped")
+
+        Assert.Equal({"Kick-off", "Review"}, read.Apps.Select(Function(a) a.APP_SUBJECT).OrderBy(Function(s) s))
+    End Sub
+
+    <Fact>
     Public Sub ActionDoneIsNotSentToTheSameProfileAgain()
         Dim ws As New Webservice
         ws.SubscribeTasks2("CORP\actions", "actions@corp.example", Guid.NewGuid, {Guid.NewGuid})
