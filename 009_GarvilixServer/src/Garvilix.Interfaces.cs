@@ -1003,7 +1003,7 @@ namespace Garvilix.Server {
 
         Backward = ActWork,
 
-        TimephasedNormalWork = ActWork,
+        TimePhasedRegularWork = ActWork,
 
         RemainingWork = RemWork,
 
@@ -1015,7 +1015,7 @@ namespace Garvilix.Server {
 
         Total = SchWork,
 
-        TimePhasedRegularWork = SchWork,
+        TimephasedNormalWork = SchWork,
     }
     
     public enum WriteBackMode {

@@ -58,6 +58,15 @@ namespace Garvilix.Server.PSC
       // This single round trip loads Web and CustomFields together. GetCustomFieldByName later
       // searches CustomFields in memory, so it relies on this load.
       _projectContext.ExecuteQuery();
+
+      // Resources are loaded before projects so that later account lookups can query
+      // EnterpriseResources on the loaded context.
+      LoadEnterpriseResources();
+      LoadProjects();
+
+      // The cache is created only after a successful connection. ReportingGetAssignmentsTD depends
+      // on it being non-null.
+      _assignmentTdForResourceCache = new Dictionary<Guid, List<AssignmentTimephasedData>>();
     }
 
     #endregion
@@ -93,15 +102,6 @@ namespace Garvilix.Server.PSC
       {
         throw new ApplicationException("Cannot connect to Project Server");
       }
-
-      // Resources are loaded before projects so that later account lookups can query
-      // EnterpriseResources on the loaded context.
-      LoadEnterpriseResources();
-      LoadProjects();
-
-      // The cache is created only after a successful connection. ReportingGetAssignmentsTD depends
-      // on it being non-null.
-      _assignmentTdForResourceCache = new Dictionary<Guid, List<AssignmentTimephasedData>>();
     }
 
     public Project GetProjectDraftInformation(Guid projectUID)
@@ -421,6 +421,10 @@ namespace Garvilix.Server.PSC
       }
 
       string strWindowsAccount = GetWindowsAccountNameInCorrectFormat(windowsAccount);
+
+      // An instance initialised without connecting, as the engine makes them, makes its context
+      // (with the enterprise resources) here, at its first lookup.
+      ServerAvailable();
 
       // The search runs over the enterprise resources already loaded on the context. Login names
       // are compared case-insensitively in the current culture after formatting.
@@ -1569,7 +1573,7 @@ namespace Garvilix.Server.PSC
       _oDataConfig = new oDataConfig(conf);
       _serverSettings = conf;
       // Per-instance setup. When connectToServer is false, only the exception handler exists
-      // afterwards, and the timephased-data cache stays null.
+      // afterwards; the context and the timephased-data cache are made at the first lookup.
       Init(connectToServer);
     }
 

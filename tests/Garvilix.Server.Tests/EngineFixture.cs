@@ -4,6 +4,7 @@ using System.Configuration;
 using System.Diagnostics;
 using System.IO;
 using System.Linq;
+using System.Net;
 using System.Net.Configuration;
 using System.Net.Sockets;
 using System.Reflection;
@@ -37,7 +38,7 @@ namespace Garvilix.Server.Tests
         private Process _projectServer;
         private string _projectServerStore;
         private int _projectServerPort;
-        private HSC _psiHsc;
+        private readonly Dictionary<long, HSC> _planningSourceHscs = new Dictionary<long, HSC>();
 
         public EngineFixture()
         {
@@ -122,18 +123,32 @@ namespace Garvilix.Server.Tests
         /// <summary>
         /// Runs a job on a second engine whose planning source is Project Server through PSI
         /// (component 12), on the Project Server stand-in (stubs/ProjectServer, run with dotnet,
-        /// with a copy of its store). config.xml holds its settings only while it is built. The
-        /// engine keeps one planning-source plug-in per process (InterfaceFactory), so PSI's stands
-        /// in for PrC's while the job runs.
+        /// with a copy of its store).
         /// </summary>
         public void WithPsi(Action<HSC> job)
         {
+            WithPlanningSource(12, job);
+        }
+
+        /// <summary>
+        /// Runs a job on an engine of its own (one for each component) whose planning source is the
+        /// Project Server stand-in: PSI (12) or oData (17 on premises, 4 Project Online). config.xml
+        /// holds its settings only while it is built. The engine keeps one planning-source plug-in
+        /// per process (InterfaceFactory), so the component's stands in for PrC's while the job runs.
+        /// </summary>
+        public void WithPlanningSource(long component, Action<HSC> job)
+        {
             var cache = typeof(InterfaceFactory).GetField("pscAssembly", BindingFlags.NonPublic | BindingFlags.Static);
             var prc = cache.GetValue(null);
-            cache.SetValue(null, Assembly.LoadFrom(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Garvilix.PSCPSI.dll")));
+            cache.SetValue(null, Assembly.LoadFrom(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, component == 12 ? "Garvilix.PSCPSI.dll" : "Garvilix.PSCoData.dll")));
             try
             {
-                job(_psiHsc ?? (_psiHsc = CreatePsiHsc()));
+                HSC hsc;
+                if (!_planningSourceHscs.TryGetValue(component, out hsc))
+                {
+                    _planningSourceHscs[component] = hsc = CreatePlanningSourceHsc(component);
+                }
+                job(hsc);
             }
             finally
             {
@@ -141,7 +156,7 @@ namespace Garvilix.Server.Tests
             }
         }
 
-        private HSC CreatePsiHsc()
+        private HSC CreatePlanningSourceHsc(long component)
         {
             if (_projectServer == null)
             {
@@ -159,11 +174,13 @@ namespace Garvilix.Server.Tests
             var config = new ConfigData();
             config.ReadXml(file);
             var row = config.Config[0];
-            row.ProjectServerComponent = 12;
+            row.ProjectServerComponent = component;
             row.PwaUrl = row.SspUrl = string.Format("http://127.0.0.1:{0}/pwa", _projectServerPort);
             row.PwaSiteGuid = "0c4f5d40-0000-4000-8000-0000000000ff";
-            row.PwaUsername = "garvilix\\jberg";
-            row.PwaPassword = "secret";
+            // PSI signs in as Jana, oData on premises with the process's credentials and Project
+            // Online with the stand-in's account (README).
+            row.PwaUsername = component == 12 ? "garvilix\\jberg" : component == 4 ? "admin@garvilix.example" : "";
+            row.PwaPassword = component == 12 ? "secret" : component == 4 ? "Online#Pass1" : "";
             row.ClaimsBasedAuthenticationEnabled = true;
             config.WriteXml(file);
             HSC hsc;
@@ -181,6 +198,17 @@ namespace Garvilix.Server.Tests
                 typeof(HSC).GetField(field, BindingFlags.NonPublic | BindingFlags.Instance).SetValue(hsc, new List<string>());
             }
             return hsc;
+        }
+
+        /// <summary>
+        /// The Project Server stand-in's store as it is now, with what the planning sources wrote.
+        /// </summary>
+        public JObject ProjectServerStore()
+        {
+            using (var client = new WebClient())
+            {
+                return JObject.Parse(client.DownloadString(string.Format("http://127.0.0.1:{0}/pwa/_standin/store", _projectServerPort)));
+            }
         }
 
         /// <summary>
@@ -325,9 +353,9 @@ namespace Garvilix.Server.Tests
         public override void Dispose()
         {
             Hsc.Dispose();
-            if (_psiHsc != null)
+            foreach (var hsc in _planningSourceHscs.Values)
             {
-                WithPsi(hsc => hsc.Dispose());
+                hsc.Dispose();
             }
             if (_projectServer != null)
             {
