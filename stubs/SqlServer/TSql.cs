@@ -635,7 +635,7 @@ namespace Garvilix.Stubs.SqlServer
 
     /// <summary>
     /// Translates one T-SQL statement or expression to SQLite: [x] and dbo. names, N'..', TOP/OFFSET-FETCH to LIMIT,
-    /// CAST/CONVERT to T-SQL types, the T-SQL functions the project uses, SELECT INTO #t, UPDATE ... FROM, INSERT/DELETE without INTO/FROM.
+    /// CAST/CONVERT to T-SQL types, the T-SQL functions the project uses, sys.columns and OBJECT_ID, SELECT INTO #t, UPDATE ... FROM, INSERT/DELETE without INTO/FROM.
     /// </summary>
     public sealed class Translator
     {
@@ -844,7 +844,10 @@ namespace Garvilix.Stubs.SqlServer
                     }
                     if (parts.Count >= 3 && (parts[1].Text.Length == 0 || parts[1].Text.Equals("dbo", StringComparison.OrdinalIgnoreCase))) parts.RemoveRange(0, 2);
                     else if (parts.Count >= 2 && parts[0].Text.Equals("dbo", StringComparison.OrdinalIgnoreCase)) parts.RemoveAt(0);
-                    Space(sb).Append(string.Join(".", parts.Select(x => x.Text == "*" ? "*" : Quote(x.Text))));
+                    // sys.columns of the dbo tables from SQLite's own table info; object_id is the table's rowid in sqlite_master
+                    if (parts.Count == 2 && parts[0].Text.Equals("sys", StringComparison.OrdinalIgnoreCase) && parts[1].Text.Equals("columns", StringComparison.OrdinalIgnoreCase))
+                        Space(sb).Append("(SELECT c.name COLLATE NOCASE AS name, t.rowid AS object_id FROM sqlite_master t, pragma_table_info(t.name, 'main') c WHERE t.type = 'table')");
+                    else Space(sb).Append(string.Join(".", parts.Select(x => x.Text == "*" ? "*" : Quote(x.Text))));
                     i = j - 1;
                     continue;
                 }
@@ -919,6 +922,15 @@ namespace Garvilix.Stubs.SqlServer
                         }
                         Space(sb).Append(Cast(Expr(inner), TypeOf(typeToks)));
                         i = close;
+                        continue;
+                    }
+                    if (up == "OBJECT_ID" && i + 2 < b && toks[i + 2].Kind == TokKind.Str)
+                    {
+                        // the rowid of a dbo table in sqlite_master, as sys.columns gives it; NULL for other schemas, which sys.columns leaves out
+                        var name = Lexer.Lex(toks[i + 2].Text).Where(x => x.IsName).Select(x => x.Text).ToList();
+                        bool dbo = name.Count < 2 || name[^2].Equals("dbo", StringComparison.OrdinalIgnoreCase);
+                        Space(sb).Append(dbo ? "(SELECT rowid FROM sqlite_master WHERE type = 'table' AND name = '" + name[^1].Replace("'", "''") + "' COLLATE NOCASE)" : "NULL");
+                        i = Match(toks, i + 1, b);
                         continue;
                     }
                     if (Functions.TryGetValue(up, out var fn))

@@ -56,11 +56,28 @@ namespace Garvilix.Server.Tests
             }
             _engine.Execute("UPDATE dbo.Ini SET FastLaneLastCheck = @p0 WHERE IniID = 1", new DateTime(2026, 12, 1));
 
-            _engine.WithPsi(hsc => EngineFixture.Call(hsc, "SynchronizeFastLaneUsers", Guid.NewGuid(), false));
+            int logStart;
+            lock (_engine.Log)
+            {
+                logStart = _engine.Log.Count;
+            }
+
+            // PrC has no publish queue: its step throws, which the cycle logs in place of the user
+            // it was to sync. Over PSI, as DoAllCycles runs them with FastLane enabled: the health
+            // check finds the FastLane extensions and keeps FastLane on, then the queue's users
+            // are synced.
+            Assert.Throws<NotImplementedException>(() => _engine.Call("SynchronizeFastLaneUsers", Guid.NewGuid(), false));
+            _engine.WithPsi(hsc =>
+            {
+                hsc.ServerSettings.FastLaneEnabled = true;
+                EngineFixture.Call(hsc, "HealthCheck", Guid.NewGuid());
+                Assert.True(hsc.ServerSettings.FastLaneEnabled);
+                EngineFixture.Call(hsc, "SynchronizeFastLaneUsers", Guid.NewGuid(), false);
+            });
 
             lock (_engine.Log)
             {
-                Assert.Contains(_engine.Log, l => l.Contains("Sync for user " + account + " completed successfully"));
+                Assert.Contains(_engine.Log.Skip(logStart), l => l.Contains("Sync for user " + account + " completed successfully"));
             }
             Assert.True(DateTime.Now - _engine.Hsc.IHDA.GetIniFastLaneLastCheck() < TimeSpan.FromMinutes(1));
         }
