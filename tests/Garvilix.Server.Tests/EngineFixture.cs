@@ -8,6 +8,7 @@ using System.Net;
 using System.Net.Configuration;
 using System.Net.Sockets;
 using System.Reflection;
+using System.Text.RegularExpressions;
 using System.Threading;
 using Garvilix.Stubs.Graph;
 using Garvilix.Stubs.Smtp;
@@ -39,6 +40,10 @@ namespace Garvilix.Server.Tests
         private string _projectServerStore;
         private int _projectServerPort;
         private readonly Dictionary<long, HSC> _planningSourceHscs = new Dictionary<long, HSC>();
+        // The stand-in's store was written for the week of Monday 14 December 2026. Its copy is
+        // moved by whole weeks so that this Monday is today or the next Monday: planned days
+        // before today are booked as actual work.
+        private readonly TimeSpan _storeShift = DateTime.Today.AddDays((8 - (int)DateTime.Today.DayOfWeek) % 7) - new DateTime(2026, 12, 14);
 
         public EngineFixture()
         {
@@ -162,7 +167,8 @@ namespace Garvilix.Server.Tests
             {
                 var standIn = Path.Combine(RepositoryRoot(), "stubs", "ProjectServer");
                 _projectServerStore = Path.GetTempFileName();
-                File.Copy(Path.Combine(standIn, "store.json"), _projectServerStore, true);
+                File.WriteAllText(_projectServerStore, Regex.Replace(File.ReadAllText(Path.Combine(standIn, "store.json")), @"\d{4}-\d\d-\d\dT\d\d:\d\d:\d\d",
+                    m => Shifted(DateTime.Parse(m.Value)).ToString("s")));
                 _projectServerPort = FreePort();
                 _projectServer = Process.Start(new ProcessStartInfo("dotnet", string.Format("\"{0}\" --port {1} --store \"{2}\"",
                     Path.Combine(standIn, "bin", "Debug", "ProjectServerStandIn.dll"), _projectServerPort, _projectServerStore)) { UseShellExecute = false, RedirectStandardOutput = true });
@@ -198,6 +204,14 @@ namespace Garvilix.Server.Tests
                 typeof(HSC).GetField(field, BindingFlags.NonPublic | BindingFlags.Instance).SetValue(hsc, new List<string>());
             }
             return hsc;
+        }
+
+        /// <summary>
+        /// A date of stubs/ProjectServer/store.json as the stand-in's copy holds it.
+        /// </summary>
+        public DateTime Shifted(DateTime storeDate)
+        {
+            return storeDate + _storeShift;
         }
 
         /// <summary>

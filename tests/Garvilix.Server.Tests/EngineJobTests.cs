@@ -54,7 +54,7 @@ namespace Garvilix.Server.Tests
                     _engine.Store.AddMailbox(new JObject(new JProperty("displayName", "Jana Berg"), new JProperty("mail", email), new JProperty("timeZone", "UTC")));
                 }
             }
-            _engine.Execute("UPDATE dbo.Ini SET FastLaneLastCheck = @p0 WHERE IniID = 1", new DateTime(2026, 12, 1));
+            _engine.Execute("UPDATE dbo.Ini SET FastLaneLastCheck = @p0 WHERE IniID = 1", _engine.Shifted(new DateTime(2026, 12, 1)));
 
             int logStart;
             lock (_engine.Log)

@@ -81,7 +81,7 @@ namespace Garvilix.Server.Tests
         /// ahead, so her remaining work is. The stand-in records each status it is sent.
         /// </summary>
         [Theory]
-        [InlineData(17, "ActualWork 2026-12-07", 7.0, "garvilix\\jberg", "garvilix\\tkeller")]
+        [InlineData(17, "ActualWork {0:yyyy-MM-dd}", 7.0, "garvilix\\jberg", "garvilix\\tkeller")]
         [InlineData(4, "RemainingWork", 5.0, "lena.vogt@garvilix.example")]
         public void ODataCycleBringsTheUsersAssignmentsIntoTheirMailboxesAndAChangeBack(long component, string change, double hours, params string[] accounts)
         {
@@ -110,7 +110,7 @@ namespace Garvilix.Server.Tests
                 Cycle(hsc, last);
 
                 Assert.Contains(_engine.ProjectServerStore()["StatusUpdates"].Skip(recorded),
-                    u => (string)u["AssignmentId"] == (string)changed["Id"] && (double?)u["Changes"][change] == hours);
+                    u => (string)u["AssignmentId"] == (string)changed["Id"] && (double?)u["Changes"][string.Format(change, _engine.Shifted(new DateTime(2026, 12, 7)))] == hours);
             });
         }
 
@@ -129,7 +129,7 @@ namespace Garvilix.Server.Tests
                 Cycle(hsc, jana);
                 Cycle(hsc, jana);
 
-                var plannedDays = Enumerable.Range(14, 5).Select(d => new DateTime(2026, 12, d));
+                var plannedDays = Enumerable.Range(14, 5).Select(d => _engine.Shifted(new DateTime(2026, 12, d)));
                 Assert.Equal(plannedDays, Events(mailbox, "Content migration").Select(e => EngineFixture.Time(e, "start").Date));
                 Assert.Equal(40.0, (double)StandInAssignments(jana).Single(a => (string)a["TaskName"] == "Content migration")["RemainingWork"]);
 
