@@ -77,6 +77,14 @@ namespace Garvilix.Server.Configuration
         {
             _Configuration = configuration ?? throw new ArgumentNullException(nameof(configuration));
 
+            // A reload (after a validation message) keeps the user management, the timer and the
+            // settings dialogs of the first load; the handle is made already, so HandleCreated
+            // would not initialise a new user management.
+            if (_UserManagement != null)
+            {
+                return;
+            }
+
             _UserManagement = new UserManagement(ref _traceLog, configuration);
 
             // AutoReset is false and the selection handler restarts the timer, so selection
