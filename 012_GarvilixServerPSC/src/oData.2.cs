@@ -28,6 +28,7 @@ namespace Garvilix.Server.PSC
     /// </summary>
     public datasetUsers UsersRead()
     {
+      ServerAvailable();
       var dsUsers = new datasetUsers();
       foreach (var resource in _projectContext.EnterpriseResources)
       {

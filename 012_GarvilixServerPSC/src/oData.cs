@@ -29,8 +29,11 @@ namespace Garvilix.Server.PSC
 
     public void Dispose()
     {
+      // The context goes with the cache and the account map: the next availability check
+      // connects again and so loads the resources and projects as they are then.
       _assignmentTdForResourceCache = null;
       _windowsAccountToResourceMapping = null;
+      _projectContext = null;
     }
 
     #endregion
@@ -63,6 +66,8 @@ namespace Garvilix.Server.PSC
       // EnterpriseResources on the loaded context.
       LoadEnterpriseResources();
       LoadProjects();
+
+      _windowsAccountToResourceMapping = new Dictionary<string, EnterpriseResource>();
 
       // The cache is created only after a successful connection. ReportingGetAssignmentsTD depends
       // on it being non-null.
@@ -412,6 +417,10 @@ namespace Garvilix.Server.PSC
     /// </summary>
     private EnterpriseResource GetResourceByWindowsAccounts(string windowsAccount)
     {
+      // An instance initialised without connecting, as the engine makes them, or disposed at the
+      // end of a cycle makes its context (with the enterprise resources) here, at its first lookup.
+      ServerAvailable();
+
       EnterpriseResource resource;
       _windowsAccountToResourceMapping.TryGetValue(windowsAccount, out resource);
 
@@ -421,10 +430,6 @@ namespace Garvilix.Server.PSC
       }
 
       string strWindowsAccount = GetWindowsAccountNameInCorrectFormat(windowsAccount);
-
-      // An instance initialised without connecting, as the engine makes them, makes its context
-      // (with the enterprise resources) here, at its first lookup.
-      ServerAvailable();
 
       // The search runs over the enterprise resources already loaded on the context. Login names
       // are compared case-insensitively in the current culture after formatting.

@@ -170,9 +170,7 @@ namespace Garvilix.Server.Tests
                 File.WriteAllText(_projectServerStore, Regex.Replace(File.ReadAllText(Path.Combine(standIn, "store.json")), @"\d{4}-\d\d-\d\dT\d\d:\d\d:\d\d",
                     m => Shifted(DateTime.Parse(m.Value)).ToString("s")));
                 _projectServerPort = FreePort();
-                _projectServer = Process.Start(new ProcessStartInfo("dotnet", string.Format("\"{0}\" --port {1} --store \"{2}\"",
-                    Path.Combine(standIn, "bin", "Debug", "ProjectServerStandIn.dll"), _projectServerPort, _projectServerStore)) { UseShellExecute = false, RedirectStandardOutput = true });
-                _projectServer.StandardOutput.ReadLine();
+                StartProjectServer();
             }
 
             var file = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Helper.CONFIG_FILE_NAME);
@@ -204,6 +202,27 @@ namespace Garvilix.Server.Tests
                 typeof(HSC).GetField(field, BindingFlags.NonPublic | BindingFlags.Instance).SetValue(hsc, new List<string>());
             }
             return hsc;
+        }
+
+        private void StartProjectServer()
+        {
+            _projectServer = Process.Start(new ProcessStartInfo("dotnet", string.Format("\"{0}\" --port {1} --store \"{2}\"",
+                Path.Combine(RepositoryRoot(), "stubs", "ProjectServer", "bin", "Debug", "ProjectServerStandIn.dll"), _projectServerPort, _projectServerStore)) { UseShellExecute = false, RedirectStandardOutput = true });
+            _projectServer.StandardOutput.ReadLine();
+        }
+
+        /// <summary>
+        /// Changes Project Server under a running engine: the stand-in starts again, on its port,
+        /// with its store as it is now, changed by the job.
+        /// </summary>
+        public void ChangeProjectServer(Action<JObject> change)
+        {
+            var store = ProjectServerStore();
+            change(store);
+            _projectServer.Kill();
+            _projectServer.WaitForExit();
+            File.WriteAllText(_projectServerStore, store.ToString());
+            StartProjectServer();
         }
 
         /// <summary>

@@ -114,6 +114,28 @@ namespace Garvilix.Server.Tests
             });
         }
 
+        /// <summary>
+        /// One engine, as the service runs it: a resource added to Project Server after a cycle
+        /// becomes a user in the next one.
+        /// </summary>
+        [Fact]
+        public void ODataResourceAddedWhileTheEngineRunsBecomesAUserInTheNextCycle()
+        {
+            var account = "garvilix\\n" + Guid.NewGuid().ToString("N").Substring(0, 8);
+            _engine.WithPlanningSource(17, hsc =>
+            {
+                EngineFixture.Call(hsc, "UsersManage");
+                // DoAllCycles ends each cycle so.
+                hsc.IPSC.Dispose();
+                _engine.ChangeProjectServer(store => ((JArray)store["Resources"]).Add(new JObject(
+                    new JProperty("Id", Guid.NewGuid()), new JProperty("Name", "Nina Roth"), new JProperty("Account", "i:0#.w|" + account))));
+
+                EngineFixture.Call(hsc, "UsersManage");
+
+                Assert.Single(hsc.IHDA.UserRead(account).Users);
+            });
+        }
+
         [Theory]
         [InlineData(12)]
         [InlineData(17)]

@@ -205,6 +205,39 @@ Public Class WebserviceTests
     End Sub
 
     <Fact>
+    Public Sub ItemOfAnotherUserIsStrippedAndQueuedOnce()
+        Dim ws As New Webservice
+        ws.SubscribeTasks2("CORP\stripped", "stripped@corp.example", Guid.NewGuid, {Guid.NewGuid})
+        Dim changes As New datasetApps
+        For Each subject In {"Own review", "Review of another user"}
+            Dim app = changes.Apps.NewAppsRow
+            app.APP_GUID = Guid.NewGuid
+            app.APP_SUBJECT = subject
+            app.APP_START = New Date(2024, 3, 4, 9, 0, 0)
+            app.APP_END = New Date(2024, 3, 4, 10, 0, 0)
+            app.APP_BILLING_INFORMATION = app.APP_GUID.ToString
+            app.APP_CATEGORIES = "Garvilix"
+            app.ALL_WindowsAccount = "CORP\stripped"
+            app.ALL_UserGuid = ws.GetUserGUID("CORP\stripped")
+            changes.Apps.AddAppsRow(app)
+        Next
+        Assert.True(ws.SendChangesToServer(Guid.NewGuid.ToString, changes))
+        ' The first item's mapping names the user, the second's another user.
+        For i = 0 To 1
+            Dim map As New datasetMappings
+            map.Mappings.Rows.Add(changes.Apps(i).APP_GUID, Guid.NewGuid, If(i = 0, changes.Apps(i).ALL_UserGuid, Guid.NewGuid))
+            ws.MappingAdd(map)
+        Next
+
+        ws.ODBGetAppsbyWindowsAccount("CORP\stripped")
+        Dim read = ws.ODBGetAppsbyWindowsAccount("CORP\stripped")
+
+        Assert.Equal("Own review", read.Apps.Single.APP_SUBJECT)
+        Dim open = ws.SendActionsToClient("CORP\stripped", Guid.NewGuid.ToString, "").OpenActions
+        Assert.Single(open.Where(Function(a) a.AppGuid = changes.Apps(1).APP_GUID AndAlso a.ActionType = ActionTypes.Update))
+    End Sub
+
+    <Fact>
     Public Sub ActionDoneIsNotSentToTheSameProfileAgain()
         Dim ws As New Webservice
         ws.SubscribeTasks2("CORP\actions", "actions@corp.example", Guid.NewGuid, {Guid.NewGuid})

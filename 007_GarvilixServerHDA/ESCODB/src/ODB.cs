@@ -94,9 +94,10 @@ namespace Garvilix.Server.ESC
         }
 
         /// <summary>
-        /// The ODB items of the context's Windows account. The table holds only Garvilix items,
-        /// all linked by their APP_GUID, so the items without billing information are none. The
-        /// categories are the client's business; withCategory changes nothing.
+        /// The ODB items of the context's Windows account, all linked by their APP_GUID, so the
+        /// items without billing information are none. An item whose billing information the
+        /// engine cleared (an item of another user, stripped) is no Garvilix item any more and is
+        /// left out. The categories are the client's business; withCategory changes nothing.
         /// </summary>
         public datasetApps ReadItems(ItemType itemType, bool withBillingInformation, bool withCategory)
         {
@@ -111,7 +112,13 @@ namespace Garvilix.Server.ESC
                 throw new InvalidOperationException("The ODB items can not be read without the Windows account of the user.");
             }
 
-            return _hda.GetODBAppsbyWindowsAccount(windowsAccount);
+            var apps = _hda.GetODBAppsbyWindowsAccount(windowsAccount);
+            var stripped = apps?.Apps.Where(a => !a.IsAPP_BILLING_INFORMATIONNull() && a.APP_BILLING_INFORMATION.Length == 0).ToArray();
+            foreach (var app in stripped ?? new datasetApps.AppsRow[0])
+            {
+                apps.Apps.RemoveAppsRow(app);
+            }
+            return apps;
         }
 
         #endregion
