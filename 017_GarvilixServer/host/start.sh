@@ -18,7 +18,7 @@ for f in "$APP"/*; do ln -sf "$f" "$WEB/bin/"; done
 sed -e "s#@RUN@#$RUN#g" -e "s#@WEB@#$WEB#g" -e "s#@PORT@#$PORT#g" -e "s#@FCGI@#$FCGI#g" \
     "$HOST/nginx.conf" > "$RUN/nginx.conf"
 
-# The log4net files (.\Log\<method>_<time>.txt) go to $WEB/Log, ASP.NET's working folder being the
+# The log4net files (.\Log\<method>_<time>_<guid>.txt) go to $WEB/Log, ASP.NET's working folder being the
 # web app's; MONO_IOMAP=all because the code joins paths with '\'.
 cd "$WEB"
 MONO_IOMAP=all nohup fastcgi-mono-server4 /applications=/:"$WEB" /socket=tcp:127.0.0.1:$FCGI \
