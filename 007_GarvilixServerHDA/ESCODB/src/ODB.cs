@@ -113,10 +113,14 @@ namespace Garvilix.Server.ESC
             }
 
             var apps = _hda.GetODBAppsbyWindowsAccount(windowsAccount);
-            var stripped = apps?.Apps.Where(a => !a.IsAPP_BILLING_INFORMATIONNull() && a.APP_BILLING_INFORMATION.Length == 0).ToArray();
-            foreach (var app in stripped ?? new datasetApps.AppsRow[0])
+            if (apps == null)
             {
-                apps.Apps.RemoveAppsRow(app);
+                return null;
+            }
+
+            foreach (var stripped in apps.Apps.Where(a => !a.IsAPP_BILLING_INFORMATIONNull() && a.APP_BILLING_INFORMATION.Length == 0).ToArray())
+            {
+                apps.Apps.RemoveAppsRow(stripped);
             }
             return apps;
         }
