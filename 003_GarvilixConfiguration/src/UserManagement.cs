@@ -168,7 +168,15 @@ namespace Garvilix.Configuration
             // before would be overwritten by the copied default values.
             newRow.UserGUID = userId;
             newRow.WindowsAccount = windowsAccount;
-            _UserSettings._ClientConfiguration.AddClientConfigurationRow(newRow);
+            var existingSettingsRow = _UserSettings._ClientConfiguration.FindByUserGUID(userId);
+            if (existingSettingsRow == null)
+            {
+                _UserSettings._ClientConfiguration.AddClientConfigurationRow(newRow);
+            }
+            else
+            {
+                newRow = existingSettingsRow;
+            }
 
             datasetUsers.UsersRow newUsersRow = _Users.Users.NewUsersRow();
             newUsersRow.WindowsAccount = windowsAccount;
@@ -186,8 +194,8 @@ namespace Garvilix.Configuration
             newUsersRow.Username = displayName ?? "?";
 
             // The users row is only added when no row with this GUID exists, so calling this again
-            // for a known id adds only another settings row and leaves the existing user entry as
-            // it was.
+            // for a known id adds no further rows and leaves the existing settings and user entries
+            // as they were.
             var found = _Users.Users.FindByUserGUID(newUsersRow.UserGUID);
             if (found == null)
             {
