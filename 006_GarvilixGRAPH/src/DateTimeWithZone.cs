@@ -14,7 +14,7 @@ namespace Garvilix.GRAPH
         /// </summary>
         public DateTimeWithZone(DateTime dateTime)
         {
-            this._utcDateTime = dateTime;
+            this._utcDateTime = DateTime.SpecifyKind(dateTime, DateTimeKind.Utc);
             this._timeZone = TimeZoneInfo.Utc;
         }
 
@@ -31,7 +31,7 @@ namespace Garvilix.GRAPH
 
         public DateTimeWithZone(DateTime dateTime, string timeZoneString)
         {
-            var timeZone = TimeZoneInfo.Utc;
+            var timeZone = TimeZoneInfo.FindSystemTimeZoneById(timeZoneString);
             var dtUnspec = DateTime.SpecifyKind(dateTime, DateTimeKind.Unspecified);
             this._utcDateTime = TimeZoneInfo.ConvertTimeToUtc(dtUnspec, timeZone);
 
