@@ -382,28 +382,34 @@ namespace Garvilix.GRAPH
 
             string url = "https://graph.microsoft.com/v1.0" + userUrl + "events" + parameterString + filter;
             dynamic response = JObject.Parse(ctx.RestClient.RestCall(url, "GET"));
-            var count = 0;
-            // Only the first page is read: $top=100 and no next link is followed, so a user with
-            // more than 100 matching events gets a count mismatch below (for example 150 reported
-            // and 100 loaded throws).
-            while (count < response.value.Count)
+            int expectedCount = (int)response["@odata.count"];
+            // Pages of up to 100 events are read by following the next link until the service
+            // returns none.
+            while (response != null)
             {
-                // Each event keeps the whole response page as its JsonObject, not just its own
-                // entry.
-                var ev = new Event(response.value[count].ToString())
+                var count = 0;
+                while (count < response.value.Count)
                 {
-                    JsonObject = response
-                };
+                    // Each event keeps the whole response page as its JsonObject, not just its own
+                    // entry.
+                    var ev = new Event(response.value[count].ToString())
+                    {
+                        JsonObject = response
+                    };
 
-                events.Add(ev);
-                count++;
+                    events.Add(ev);
+                    count++;
+                }
+
+                string nextLink = (string)response["@odata.nextLink"];
+                response = nextLink == null ? null : JObject.Parse(ctx.RestClient.RestCall(nextLink, "GET"));
             }
 
             // This check is to prevent sync issues based on the number of found items
-            if ((int)response["@odata.count"] != events.Count)
+            if (expectedCount != events.Count)
             {
                 throw new EventItemCountMismatchException("The synchronization for this user is being stopped.\nReason: Garvilix tried to get all calendar events for " + user.DisplayName 
-                        + " " + String.Format("The query with the url: '{0}' returned {1} items, but should have returned {2} items. ", url, events.Count, (int)response["@odata.count"])
+                        + " " + String.Format("The query with the url: '{0}' returned {1} items, but should have returned {2} items. ", url, events.Count, expectedCount)
                         + "\nThis mismatch of the item count can be caused by Microsoft Exchange or if you add/delete calendar events while Garvilix loads the events. "
                         + "To prevent problems in the synchronization Garvilix stops synchronizing this user in this cycle. In the next cycle this user will be synchronized normally again.")
                         {
@@ -441,7 +447,7 @@ namespace Garvilix.GRAPH
         {
             string userUrl = GetUserUrl(user);
 
-            string url = "https://graph.microsoft.com/v1.0" + userUrl + "/events";
+            string url = "https://graph.microsoft.com/v1.0" + userUrl + "events";
             // The service returns the created event, so the result carries the new Id and server
             // fields; this instance is not changed.
             var response = new Event(ctx.RestClient.RestCall(url, "POST", null, this.GetJsonRequest().ToString()));
@@ -452,7 +458,7 @@ namespace Garvilix.GRAPH
         {
             string userUrl = GetUserUrl(user);
 
-            string url = "https://graph.microsoft.com/v1.0" + userUrl + "/events/" + this.Id;
+            string url = "https://graph.microsoft.com/v1.0" + userUrl + "events/" + this.Id;
             // PATCH sends the full request body built from this instance, so every field it
             // contains is overwritten.
             ctx.RestClient.RestCall(url, "PATCH", null, this.GetJsonRequest().ToString());
