@@ -59,7 +59,7 @@ namespace Garvilix.GRAPH
         {
             var userUrl = GetUserUrl(this.user);
 
-            string url = "https://graph.microsoft.com/v1.0" + userUrl + "/sendMail";
+            string url = "https://graph.microsoft.com/v1.0" + userUrl + "sendMail";
 
             var requestBody = this.GetJsonRequest().ToString();
 
