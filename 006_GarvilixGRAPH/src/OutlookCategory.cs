@@ -99,13 +99,13 @@ namespace Garvilix.GRAPH
         /// <returns></returns>
         public JObject GetJsonRequest()
         {
-            // The id is not part of the body. When Color is null, Color.ToString() gives an empty
-            // string, not null.
+            // The id is not part of the body. When Color is null, no color is sent.
             JObject json = new JObject
             {
-                new JProperty("displayName", DisplayName),
-                new JProperty("color", Color.ToString())
+                new JProperty("displayName", DisplayName)
             };
+            if (Color.HasValue)
+                json.Add(new JProperty("color", Color.Value.ToString()));
             return json;
         }
     }
