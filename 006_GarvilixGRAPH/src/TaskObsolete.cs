@@ -304,18 +304,23 @@ namespace Garvilix.GRAPH
 
             var uri = string.Format("{0}/users/{1}/tasks{2}", "https://graph.microsoft.com/beta", user.Id, queryPayload);
 
-            dynamic responseJson = JObject.Parse(ctx.RestClient.RestCall(uri, "GET"));
-
-            for (int i = 0; i < responseJson.value.Count; i++)
+            while (uri != null)
             {
-                // Each item is parsed from its own element of the value array, while JsonObject is
-                // given the whole response, not just that element.
-                Event item = new Event(responseJson.value[i].ToString())
-                {
-                     JsonObject=responseJson
-                };
+                dynamic responseJson = JObject.Parse(ctx.RestClient.RestCall(uri, "GET"));
 
-                list.Add(item);
+                for (int i = 0; i < responseJson.value.Count; i++)
+                {
+                    // Each item is parsed from its own element of the value array, while JsonObject is
+                    // given the whole response page, not just that element.
+                    Event item = new Event(responseJson.value[i].ToString())
+                    {
+                         JsonObject=responseJson
+                    };
+
+                    list.Add(item);
+                }
+
+                uri = (string)responseJson["@odata.nextLink"];
             }
 
             return list;
