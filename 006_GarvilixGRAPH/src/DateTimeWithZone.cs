@@ -44,6 +44,9 @@ namespace Garvilix.GRAPH
 
         public JObject ToJObject()
         {
+            // An unset value has no zone and gives null, so a task without a due or reminder
+            // date sends none.
+            if (_timeZone == null) return null;
             // Graph expects a wall-clock time without offset plus a separate zone id; seven
             // fraction digits match the service's format.
             return new JObject(
