@@ -73,15 +73,21 @@ namespace Garvilix.GRAPH
         {
             List<User> users = new List<User>();
 
-            // The query is appended verbatim and must start with "?"; only the first page of
-            // results is read, further pages are not followed.
-            dynamic response = Newtonsoft.Json.Linq.JObject.Parse(
-                    ctx.RestClient.RestCall("https://graph.microsoft.com/v1.0/users" + query)
-                );
-
-            for (int i = 0; i < response.value.Count; i++)
+            // The query is appended verbatim and must start with "?"; further pages of
+            // results are followed through the next-page link.
+            string url = "https://graph.microsoft.com/v1.0/users" + query;
+            while (!string.IsNullOrEmpty(url))
             {
-                users.Add(new User(response.value[i].ToString()));
+                dynamic response = Newtonsoft.Json.Linq.JObject.Parse(
+                        ctx.RestClient.RestCall(url)
+                    );
+
+                for (int i = 0; i < response.value.Count; i++)
+                {
+                    users.Add(new User(response.value[i].ToString()));
+                }
+
+                url = (string)response["@odata.nextLink"];
             }
 
             return users;
@@ -185,6 +191,7 @@ namespace Garvilix.GRAPH
                 }
                 catch (Exception)
                 {
+                    if (GetMe(ctx)?.Id != user.Id) throw;
                     response = Newtonsoft.Json.Linq.JObject.Parse(
                         ctx.RestClient.RestCall($"https://graph.microsoft.com/v1.0/me/mailboxSettings/timeZone")
                     );
