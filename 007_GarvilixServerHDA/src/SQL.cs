@@ -2984,7 +2984,7 @@ namespace Garvilix.Server.HDA
 
         public int HscAppsWoAboGuidCount()
         {
-            return Conversions.ToInteger(_sqldata.ExecuteScalar("SELECT COUNT(*) FROM Apps where ALL_ABOGUID IS NOT NULL", CommandType.Text));
+            return Conversions.ToInteger(_sqldata.ExecuteScalar("SELECT COUNT(*) FROM Apps where ALL_ABOGUID IS NULL", CommandType.Text));
         }
 
 
