@@ -573,9 +573,9 @@ namespace Garvilix.Server.HDA
 					((ICloneable)param).Clone());
 				i++;
 			}
-			// Add throws on a duplicate key, so two threads caching the same procedure at once can
-			// make one call fail even though the table is synchronized.
-			_paramCache.Add(GetHashKey(cdo), paramArray);
+			// The indexer replaces an existing key, so two threads caching the same procedure at
+			// once both succeed.
+			_paramCache[GetHashKey(cdo)] = paramArray;
 		}
 
 	}
