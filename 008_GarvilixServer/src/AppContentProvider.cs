@@ -193,7 +193,7 @@ namespace Garvilix.Server
 
         private string CreateSubjectForCaldaDex(Datensatz.AbosRow abo)
         {
-            XElement x = XElement.Parse(abo.CustomFields);
+            XElement x = string.IsNullOrEmpty(abo.CustomFields) ? new XElement("CustomFields") : XElement.Parse(abo.CustomFields);
 
             string customer = GetCustomFieldFromXMLStructureByName(x, "Customer");
             string contactPerson = GetCustomFieldFromXMLStructureByName(x, "Contact_Person");
@@ -381,7 +381,7 @@ namespace Garvilix.Server
                     break;
 
                 case "Caldarex":
-                    XElement x = XElement.Parse(abo.CustomFields);
+                    XElement x = string.IsNullOrEmpty(abo.CustomFields) ? new XElement("CustomFields") : XElement.Parse(abo.CustomFields);
 
                     sb.AppendLine("Projektname: " + abo.ProjectName);
                     sb.AppendLine("Resources: " + abo.ResourceName);
