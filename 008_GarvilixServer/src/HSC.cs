@@ -1450,13 +1450,12 @@ namespace Garvilix.Server
                     return autoLinkFilter.ToString();
                 }
 
-                // In invert mode, NOT is placed before the first LIKE only. Later names are joined
-                // with OR and no parentheses, so with several names NOT binds to the first pattern
-                // alone.
+                // In invert mode, NOT is placed before the whole group of LIKE clauses. The names
+                // are joined with OR inside parentheses, so NOT applies to every pattern.
                 if (serverSettings.AutoLinkAllAssignmentsWithFilterInvert)
-                    autoLinkFilter.AppendFormat(" AND NOT ");
+                    autoLinkFilter.AppendFormat(" AND NOT (");
                 else
-                    autoLinkFilter.AppendFormat(" AND ");
+                    autoLinkFilter.AppendFormat(" AND (");
 
                 List<string> autoLinkFilterNames = GetListFromSemicolonSeparatedString(serverSettings.AutoLinkFilterProjNameLike);
 
@@ -1469,6 +1468,7 @@ namespace Garvilix.Server
                     else
                         autoLinkFilter.AppendFormat(" OR {0} like '%{1}%' ", projNameColumn, autoLinkFilterNames[i]);
                 }
+                autoLinkFilter.Append(")");
             }
 
             return autoLinkFilter.ToString();
@@ -3568,7 +3568,7 @@ namespace Garvilix.Server
         {
             foreach (string specialUser in _testusers)
             {
-                if (username.IndexOf(specialUser, StringComparison.InvariantCultureIgnoreCase) != -1)
+                if (!string.IsNullOrEmpty(specialUser) && username.IndexOf(specialUser, StringComparison.InvariantCultureIgnoreCase) != -1)
                 {
                     return true;
                 }
@@ -3579,7 +3579,7 @@ namespace Garvilix.Server
         {
             foreach (string user in _AutoLinkFilterDeactivatedForUsers)
             {
-                if (username.IndexOf(user, StringComparison.InvariantCultureIgnoreCase) != -1)
+                if (!string.IsNullOrEmpty(user) && username.IndexOf(user, StringComparison.InvariantCultureIgnoreCase) != -1)
                 {
                     return true;
                 }
@@ -3643,7 +3643,7 @@ namespace Garvilix.Server
                 // This repairs old HSC apps: it fills in a missing abo GUID and treats a missing
                 // all-day flag as all-day, writing that to the groupware. A groupware failure for
                 // one app is only a warning.
-                if (m_IHDA.HscAppsWoAboGuidCount() == 0)
+                if (m_IHDA.HscAppsWoAboGuidCount() > 0)
                 {
                     var dtsApps = m_IHDA.HscAppsReadAll();
                     if (dtsApps.Apps.Rows.Count > 0)
