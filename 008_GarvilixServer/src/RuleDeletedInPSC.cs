@@ -38,8 +38,13 @@ namespace Garvilix.Server
             try
             {
                 datasetApps hscApps = m_HSC.HscAppRead(m_rowChange.AppGuid);
-                // Reads row 0 before the count check, so an empty result throws here and is
-                // rethrown with an empty task info.
+                if (hscApps.Apps.Rows.Count == 0)
+                {
+                    _traceLog.Verbose("App has already been deleted");
+                    base.Action();
+                    return;
+                }
+                // Reads row 0 once the result is known to be non-empty.
                 datasetApps.AppsRow hscApp = hscApps.Apps[0];
                 taskInfo = TraceLog.GetAppString(hscApp,m_serverSettings.LogSensitiveData);
 
