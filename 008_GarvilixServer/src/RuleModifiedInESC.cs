@@ -41,15 +41,16 @@ namespace Garvilix.Server
                 //1. Speicher den ersten Stand
                 datasetAbos.AbosRow hscAbo = null;
                 datasetApps hscApps = m_HSC.HscAppRead(m_rowChange.AppGuid);
-                // Row 0 is read before the count check below, so an empty result throws before the
-                // deleted-app branch can run.
-                datasetApps.AppsRow hscApp = hscApps.Apps[0];
-                taskInfo = TraceLog.GetAppString(hscApp, m_serverSettings.LogSensitiveData);
+                // Row 0 is read after the count check below, so an empty result reaches the
+                // deleted-app branch.
+                datasetApps.AppsRow hscApp;
 
                 datasetApps hscOldApps;
                 datasetApps.AppsRow hscOldApp;
                 if (hscApps.Apps.Rows.Count > 0)
                 {
+                    hscApp = hscApps.Apps[0];
+                    taskInfo = TraceLog.GetAppString(hscApp, m_serverSettings.LogSensitiveData);
                     // The snapshot taken before the diffgram is applied serves both as the old
                     // state for the work calculation and rollback, and as the base for the
                     // non-write-back clone.
