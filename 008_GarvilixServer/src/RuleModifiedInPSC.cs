@@ -37,15 +37,16 @@ namespace Garvilix.Server
             try
             {
                 datasetApps hscApps = m_HSC.HscAppRead(m_rowChange.AppGuid);
-                // Row 0 is read before the count check, so the empty-result branch below cannot be
-                // reached without an exception first.
-                datasetApps.AppsRow hscApp = hscApps.Apps[0];
-                taskInfo = TraceLog.GetAppString(hscApp, m_serverSettings.LogSensitiveData);
+                // Row 0 is read only after the count check, so the empty-result branch below is
+                // reached without an exception.
+                datasetApps.AppsRow hscApp;
 
                 datasetApps hscOldApps;
                 datasetApps.AppsRow hscOldApp;
                 if (hscApps.Apps.Rows.Count > 0)
                 {
+                    hscApp = hscApps.Apps[0];
+                    taskInfo = TraceLog.GetAppString(hscApp, m_serverSettings.LogSensitiveData);
                     hscOldApps = CopyHscApps(hscApps);
                     hscOldApp = hscOldApps.Apps[0];
                 }
