@@ -132,10 +132,12 @@ namespace Garvilix.Server.Model
 			this.Esc.Dispose();
             this.Psc.Dispose();
 			
-			// Clearing User and UserSettings also sets WindowsAccount and EMail to null through
-			// the setters.
-			this.User = null;
-			this.UserSettings = null;
+			// Clearing the fields of User, UserSettings, WindowsAccount and EMail directly leaves
+			// the rows themselves untouched.
+			this.user = null;
+			this.userSettings = null;
+			this.windowsAccount = null;
+			this.eMail = null;
 
 			this.HscAbos?.Clear();
 			this.HscAbos?.Dispose();
