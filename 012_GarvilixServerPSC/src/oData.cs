@@ -158,8 +158,8 @@ namespace Garvilix.Server.PSC
       try
       {
         string thePage;
-        // The body is decoded as ASCII, so any non-ASCII characters in names come out altered.
-        using (var sr = new StreamReader(resp.GetResponseStream(), ASCIIEncoding.ASCII))
+        // The body is decoded as UTF-8, so non-ASCII characters in names are kept.
+        using (var sr = new StreamReader(resp.GetResponseStream(), Encoding.UTF8))
         {
           thePage = sr.ReadToEnd();
         }
@@ -1277,6 +1277,7 @@ namespace Garvilix.Server.PSC
                                decimal.Round(RemWork / 60000, 2));
           comment.AppendLine("sent by Garvilix Server");
           assn.SubmitStatusUpdates(comment.ToString());
+          _projectContext.ExecuteQuery();
         }
 
         _traceLog.Verbose(string.Format("Status update sent to PWA:{0}                      {1}", Environment.NewLine, log.ToString()));
