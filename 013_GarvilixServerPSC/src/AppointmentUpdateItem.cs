@@ -44,7 +44,7 @@ namespace Garvilix.Server.PSC
                 // Published values are scaled by 1000 so they share units with pending updates and
                 // the new value; e.g. a published value of 8 becomes 8000. A pending value is used
                 // as is.
-                OldTdWork = (int)PublishedAssignmentTdForDate.AssignmentTDWorkValue.Value * 1000;
+                OldTdWork = (int)(PublishedAssignmentTdForDate.AssignmentTDWorkValue.Value * 1000);
             }
         }
 
