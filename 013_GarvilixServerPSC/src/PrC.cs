@@ -104,17 +104,17 @@ namespace Garvilix.Server.PSC
         }
 
         /// <summary>
-        /// Builds a single work row spanning the whole assignment for task sync. The sum, min and
-        /// max below throw when there are no timephased rows, or when a row has a null value or
-        /// date.
+        /// Builds a single work row spanning the whole assignment for task sync. With no timephased
+        /// rows the span falls back to the abo's start and end dates. The sum, min and max below
+        /// throw when a row has a null value or date.
         /// </summary>
         private datasetWebWork AssignmentReadTDForTaskSync(datasetAbos.AbosRow abo, WorkType tdWorkType, IEnumerable<AssignmentTDs> assnTd)
         {
             var datasetWebWork = new datasetWebWork();
 
             decimal totalTdWork = assnTd.Sum(x => x.AssignmentTDWorkValue.Value);
-            DateTime currentTaskStart = assnTd.Min(x => x.AssignmentTDDate.Value);
-            DateTime currentTaskFinish = assnTd.Max(x => x.AssignmentTDDate.Value);
+            DateTime currentTaskStart = assnTd.Select(x => x.AssignmentTDDate.Value).DefaultIfEmpty(abo.StartDate).Min();
+            DateTime currentTaskFinish = assnTd.Select(x => x.AssignmentTDDate.Value).DefaultIfEmpty(abo.EndDate).Max();
 
             datasetWebWork.MSP_WEB_WORKRow newWorkRow = datasetWebWork.MSP_WEB_WORK.NewMSP_WEB_WORKRow();
             newWorkRow.WRES_ID = -1;
@@ -1116,23 +1116,23 @@ namespace Garvilix.Server.PSC
 
             string winAcc = _prcHelper.RemoveWindowsAuthenticationPrefix(_prcHelper.RemoveProjectOnlinePrefix(windowsAccount)).ToLower();
 
-            Resources resource = resources.Where(x => x.ResourceWindowsAccount.ToLower() == winAcc).FirstOrDefault();
+            Resources resource = resources.Where(x => x.ResourceWindowsAccount?.ToLower() == winAcc).FirstOrDefault();
 
             if (resource == null)
             {
                 // Search for email address as well
-                resource = resources.Where(x => x.ResourceEmailAddress.ToLower() == winAcc).FirstOrDefault();
+                resource = resources.Where(x => x.ResourceEmailAddress?.ToLower() == winAcc).FirstOrDefault();
 
                 if (resource == null)
                 {
                     winAcc = _prcHelper.AddWindowsAuthenticationPrefix(windowsAccount).ToLower();
 
-                    resource = resources.Where(x => x.ResourceWindowsAccount.ToLower() == winAcc).FirstOrDefault();
+                    resource = resources.Where(x => x.ResourceWindowsAccount?.ToLower() == winAcc).FirstOrDefault();
 
                     if (resource == null)
                     {
                         winAcc = _prcHelper.AddProjectOnlinePrefix(windowsAccount).ToLower();
-                        resource = resources.Where(x => x.ResourceWindowsAccount.ToLower() == winAcc).FirstOrDefault();
+                        resource = resources.Where(x => x.ResourceWindowsAccount?.ToLower() == winAcc).FirstOrDefault();
 
                         if (resource == null)
                         {
