@@ -53,7 +53,7 @@ namespace Garvilix.Server.PSC
             // With autoCommit on, each call commits and clears the transaction, and the next call
             // opens a new one. If func throws, this step is skipped and the transaction stays
             // open.
-            if (autoCommit)
+            if (autoCommit && ambientTransaction != null)
             {
                 ambientTransaction.Commit();
                 ambientTransaction.Dispose();
