@@ -95,9 +95,9 @@ namespace Garvilix.Server.PSC
 
 
             var resources = _prcRepository.GetResources();
-            // Matching is by lower-cased e-mail address; a resource with a null address throws
-            // here.
-            var resourcesOfUser = resources.Where(resource => resource.ResourceEmailAddress.ToLower() == emailOfUser);
+            // Matching is by lower-cased e-mail address; an empty user address or a resource with
+            // no address never matches.
+            var resourcesOfUser = resources.Where(resource => emailOfUser.Length > 0 && resource.ResourceEmailAddress?.ToLower() == emailOfUser);
             // Zero matches only logs a warning; the empty set is still passed on below.
             if (resourcesOfUser.Count() <= 0)
             {
