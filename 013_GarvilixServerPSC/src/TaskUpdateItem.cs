@@ -67,10 +67,10 @@ namespace Garvilix.Server.PSC
 
         private void SetOldTaskWorkValues()
         {
-            // Each value is truncated to a whole number before scaling, so 7.6 becomes 7000.
-            OldScheduledWork = (int)Assignment.AssignmentWork * 1000;
-            OldActualWork = (int)Assignment.AssignmentActualWork * 1000;
-            OldRemainingWork = (int)Assignment.AssignmentRemainingWork * 1000;
+            // Each value is scaled by 1000 and then rounded, so 7.6 becomes 7600.
+            OldScheduledWork = (int)Math.Round((decimal)Assignment.AssignmentWork * 1000);
+            OldActualWork = (int)Math.Round((decimal)Assignment.AssignmentActualWork * 1000);
+            OldRemainingWork = (int)Math.Round((decimal)Assignment.AssignmentRemainingWork * 1000);
             OldPercentWorkComplete = 0;
             if (OldScheduledWork > 0)
             {
