@@ -75,9 +75,10 @@ namespace Garvilix.Server.Configuration
 				this._Configuration.PwaUsername = string.Empty;
 				this._Configuration.PwaPassword = string.Empty;
 			}
-			else if (!string.IsNullOrEmpty(this.UserCredentials.Password))
+			else
 			{
-				this._Configuration.PwaPassword = this.UserCredentials.Password;
+				if (!string.IsNullOrEmpty(this.UserCredentials.Password))
+					this._Configuration.PwaPassword = this.UserCredentials.Password;
 				this._Configuration.PwaUsername = this.UserCredentials.Username;
 			}
 			// The SSP address and site GUID are reset on every save.
