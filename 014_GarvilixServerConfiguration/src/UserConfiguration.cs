@@ -433,8 +433,8 @@ namespace Garvilix.Server.Configuration
 
         private void RefreshUserListAsync()
         {
-            // Refresh and save share this flag. A request made while either one is running is
-            // dropped, not queued. The flag is cleared only in the finally blocks of
+            // Refresh and save share this flag. A refresh requested while either one is running is
+            // dropped, not queued; a save waits. The flag is cleared only in the finally blocks of
             // RefreshUserListAsyncInternal and SaveChangesAsync.
             if (Interlocked.Exchange(ref _UpdatingOrSaving, 1) == 1)
             {
@@ -449,11 +449,12 @@ namespace Garvilix.Server.Configuration
 
         private void SaveChanges()
         {
-            // Uses the same flag as refresh, so a save requested during a refresh returns without
-            // saving.
-            if (Interlocked.Exchange(ref _UpdatingOrSaving, 1) == 1)
+            // Uses the same flag as refresh, so a save requested during a refresh waits for it to
+            // finish. Messages are pumped meanwhile because the refresh invokes onto the UI thread.
+            while (Interlocked.CompareExchange(ref _UpdatingOrSaving, 1, 0) == 1)
             {
-                return;
+                Application.DoEvents();
+                Thread.Yield();
             }
 
             SaveChangesAsync();
