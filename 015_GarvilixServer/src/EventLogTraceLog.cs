@@ -111,10 +111,15 @@ namespace Garvilix.Server
             System.Diagnostics.EventLog eventLog = new EventLog();
 
             System.Diagnostics.EventLogEntryType eventType = new System.Diagnostics.EventLogEntryType();
-            // The mapping is by name, so the LogEntryType name must also exist in
-            // EventLogEntryType. Enum.Parse throws otherwise, and it does so outside the try
-            // below.
-            eventType = (EventLogEntryType)(Convert.ToInt32(Enum.Parse(eventType.GetType(), traceLevel.ToString())));
+            // The mapping is by name. A LogEntryType name without an EventLogEntryType member
+            // maps to Error for Critical and to Information otherwise.
+            EventLogEntryType parsedType;
+            if (Enum.TryParse(traceLevel.ToString(), out parsedType))
+                eventType = parsedType;
+            else if (traceLevel == LogEntryType.Critical)
+                eventType = EventLogEntryType.Error;
+            else
+                eventType = EventLogEntryType.Information;
 
             // The source depends on the outermost stack frame's declaring type: an ISAPIRuntime
             // caller writes as Web Service.
