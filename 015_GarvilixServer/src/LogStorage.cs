@@ -28,10 +28,11 @@ namespace Garvilix.Server
                 return true;
             }
 
-            tenantId = _tenantId;
             try {
-                tenantStorageContainer = this.blobServiceClient.GetBlobContainerClient(tenantId);
-                tenantStorageContainer.CreateIfNotExists();
+                BlobContainerClient container = this.blobServiceClient.GetBlobContainerClient(_tenantId);
+                container.CreateIfNotExists();
+                tenantStorageContainer = container;
+                tenantId = _tenantId;
                 return true;
 
             } catch {
