@@ -102,6 +102,7 @@ namespace Garvilix.Server
                     {
                         RemoveDiagnosticLogs();
                     }
+                    _enableDiagnosticLogging = config.DiagnosticLoggingEnabled;
                 }
             }
 
