@@ -153,9 +153,14 @@ namespace Garvilix.Server
             // starts at character 3 of the string.
             int indexOfOU = dn.IndexOf("/ou=") + 4;
             var dnStringAfterOU = dn.Substring(indexOfOU, dn.Length - indexOfOU);
-            // If no "/" follows, IndexOf returns -1 and Substring throws
-            // ArgumentOutOfRangeException; only the lookup below is guarded.
-            var domain = dnStringAfterOU.Substring(0, dnStringAfterOU.IndexOf("/"));
+            // If no "/" follows, the segment has no end and the method returns null;
+            // only the lookup below is guarded.
+            var indexOfSlash = dnStringAfterOU.IndexOf("/");
+            if (indexOfSlash < 0)
+            {
+                return null;
+            }
+            var domain = dnStringAfterOU.Substring(0, indexOfSlash);
             try
             {
                 // First() throws when nothing matches, and the catch turns that into null.
