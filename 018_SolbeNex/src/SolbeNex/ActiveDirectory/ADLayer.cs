@@ -419,35 +419,42 @@ namespace SolbeNex.ActiveDirectory
             // Kept so names without a mapping go back to the server configured before this call.
             string defaultDomainController = Server;
 
-            foreach (string dn in names)
+            try
             {
-                ActiveDirectoryServerMapping mapping = mappingManager.TryGetActiveDirectoryServerMappingForDistinguishedName(dn);
-                // This changes the instance's Server, and the call leaves the value set for the
-                // last name processed.
-                Server = mapping == null ? defaultDomainController : mapping.DomainController;
-
-                // Connection was created on first use, so the mapped server chosen above does not
-                // change which server this query goes to.
-                PrincipalResolver r = new PrincipalResolver(Connection)
+                foreach (string dn in names)
                 {
-                    SearchRoot = "",
-                    Filter = Expression.Equals<string>(Common.LegacyExchangeDn, dn).ToString(new LdapFormatter()),
-                    FilterType = FilterType.Custom,
-                    ResolveTypes = ResolveTypes.User,
-                    ResolveScope = ResolveScope.GlobalCatalog,
-                    SearchMode = SearchMode.ExactMatch
-                };
-                r.Find();
+                    ActiveDirectoryServerMapping mapping = mappingManager.TryGetActiveDirectoryServerMappingForDistinguishedName(dn);
+                    // This changes the instance's Server while the name is processed; the
+                    // configured value is restored when the call ends.
+                    Server = mapping == null ? defaultDomainController : mapping.DomainController;
 
-                if (r.SearchResult.Count == 0)
-                {
-                    // One unresolved name aborts the whole batch; nothing is returned for the
-                    // names before it.
-                    throw new InvalidOperationException("The legacy Exchange distinguished name " + dn + " could not be resolved to an active directory principal");
+                    // Connection was created on first use, so the mapped server chosen above does not
+                    // change which server this query goes to.
+                    PrincipalResolver r = new PrincipalResolver(Connection)
+                    {
+                        SearchRoot = "",
+                        Filter = Expression.Equals<string>(Common.LegacyExchangeDn, dn).ToString(new LdapFormatter()),
+                        FilterType = FilterType.Custom,
+                        ResolveTypes = ResolveTypes.User,
+                        ResolveScope = ResolveScope.GlobalCatalog,
+                        SearchMode = SearchMode.ExactMatch
+                    };
+                    r.Find();
+
+                    if (r.SearchResult.Count == 0)
+                    {
+                        // One unresolved name aborts the whole batch; nothing is returned for the
+                        // names before it.
+                        throw new InvalidOperationException("The legacy Exchange distinguished name " + dn + " could not be resolved to an active directory principal");
+                    }
+
+                    // Only the first match is used if several principals share the legacy name.
+                    principals.Add(((ActiveDirectoryEntry)r.SearchResult[0]).ObjectGuid);
                 }
-
-                // Only the first match is used if several principals share the legacy name.
-                principals.Add(((ActiveDirectoryEntry)r.SearchResult[0]).ObjectGuid);
+            }
+            finally
+            {
+                Server = defaultDomainController;
             }
 
             // The GUIDs are sent in braced "B" form, for example "{0f1e...}", and the output keeps
@@ -620,11 +627,11 @@ namespace SolbeNex.ActiveDirectory
                     // never continues to another child.
                     using (DirectoryEntry domainEntry = childEntry)
                     {
-                        using (DirectorySearcher domainSearcher = GetDirectorySearcher(
+                        using (DirectorySearcher domainSearcher = new DirectorySearcher(
                                      domainEntry,
                                      queryFormat,
-                                     SearchScope.Subtree,
-                                     "nETBIOSName", "proxyAddresses", "objectGuid", "displayName", "distinguishedName", "sAMAccountName", "userPrincipalName"))
+                                     new[] { "nETBIOSName", "proxyAddresses", "objectGuid", "displayName", "distinguishedName", "sAMAccountName", "userPrincipalName" },
+                                     SearchScope.Subtree))
                         {
                             // Chasing referrals lets the search follow results that live in other
                             // domains.
@@ -679,11 +686,11 @@ namespace SolbeNex.ActiveDirectory
                     using (DirectoryEntry domainEntry = childEntry)
                     {
                         using (DirectorySearcher domainSearcher =
-                               GetDirectorySearcher(
+                               new DirectorySearcher(
                                    domainEntry,
                                    queryFormat,
-                                   SearchScope.Subtree,
-                                   "nETBIOSName", "proxyAddresses", "objectGuid", "displayName", "distinguishedName", "sAMAccountName", "userPrincipalName"))
+                                   new[] { "nETBIOSName", "proxyAddresses", "objectGuid", "displayName", "distinguishedName", "sAMAccountName", "userPrincipalName" },
+                                   SearchScope.Subtree))
                         {
                             domainSearcher.ReferralChasing = ReferralChasingOption.All;
                             var result = domainSearcher.FindOne();
@@ -733,11 +740,11 @@ namespace SolbeNex.ActiveDirectory
                 {
                     using (DirectoryEntry domainEntry = childEntry)
                     {
-                        using (DirectorySearcher domainSearcher = GetDirectorySearcher(
+                        using (DirectorySearcher domainSearcher = new DirectorySearcher(
                                    domainEntry,
                                    queryFormat,
-                                   SearchScope.Subtree,
-                                   "nETBIOSName", "proxyAddresses", "objectGuid", "displayName", "distinguishedName", "sAMAccountName", "userPrincipalName"))
+                                   new[] { "nETBIOSName", "proxyAddresses", "objectGuid", "displayName", "distinguishedName", "sAMAccountName", "userPrincipalName" },
+                                   SearchScope.Subtree))
                         {
                             domainSearcher.ReferralChasing = ReferralChasingOption.All;
                             var result = domainSearcher.FindOne();
