@@ -174,12 +174,12 @@ namespace Garvilix.Server.Configuration
                 _Configuration.PwaPassword = string.Empty;
             }
             else {
-                // An empty password field keeps the stored username and password together. A
-                // changed username is saved only along with a new password.
+                // An empty password field keeps the stored password; the username is saved
+                // either way.
                 if (!string.IsNullOrEmpty(UserCredentials.Password)) {
                     _Configuration.PwaPassword = UserCredentials.Password;
-                    _Configuration.PwaUsername = UserCredentials.Username;
                 }
+                _Configuration.PwaUsername = UserCredentials.Username;
             }
             // Both values are reset on every save. The identifier is stored as the all-zero Guid
             // string.

@@ -216,12 +216,12 @@ namespace Garvilix.Server.Configuration
             }
             else {
                 // With specific credentials and an empty password field, this is reached only when
-                // a password is already stored. The stored username and password are then kept as
-                // a pair rather than pairing a new username with the old password.
+                // a password is already stored. The stored password is then kept and the username
+                // is saved.
                 if (!string.IsNullOrEmpty(this.UserCredentials.Password)) {
                     this._Configuration.PwaPassword = this.UserCredentials.Password;
-                    this._Configuration.PwaUsername = this.UserCredentials.Username;
                 }
+                this._Configuration.PwaUsername = this.UserCredentials.Username;
             }
             // The SSP url and site identifier are reset on every save, whatever the url.
             // Guid.Empty is stored as "00000000-0000-0000-0000-000000000000".

@@ -68,13 +68,13 @@ namespace Garvilix.Server.Configuration
 			}
 			// save new values to config
 			this._Configuration.PwaUrl = this.tbPwaUrl.Text.TrimEnd(new char[] { '/' });
-			// Username and password are replaced together and only when a new password was typed;
-			// a changed username with a blank password is not saved.
+			// The password is replaced only when a new one was typed; the username is saved
+			// either way.
 			if (!string.IsNullOrEmpty(this.UserCredentials.Password))
 			{
 				this._Configuration.PwaPassword = this.UserCredentials.Password;
-				this._Configuration.PwaUsername = this.UserCredentials.Username;
 			}
+			this._Configuration.PwaUsername = this.UserCredentials.Username;
 			// Saving clears the stored SSP address and resets the site GUID to all zeros on every
 			// save.
 			this._Configuration.SspUrl = string.Empty;

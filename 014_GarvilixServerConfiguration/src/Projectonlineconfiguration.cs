@@ -47,8 +47,10 @@ namespace Garvilix.Server.Configuration {
                 _Configuration.PwaUsername = string.Empty;
                 _Configuration.PwaPassword = string.Empty;
             }
-            else if (!string.IsNullOrEmpty(this.UserCredentials.Password)) {
-                _Configuration.PwaPassword = this.UserCredentials.Password;
+            else {
+                if (!string.IsNullOrEmpty(this.UserCredentials.Password)) {
+                    _Configuration.PwaPassword = this.UserCredentials.Password;
+                }
                 _Configuration.PwaUsername = this.UserCredentials.Username;
             }
 
