@@ -219,8 +219,7 @@ namespace Garvilix.GRAPH
         }
 
         /// <summary>
-        /// Returns at most 100 tasks from the default list, because $top=100 limits the request and
-        /// no further pages are fetched.
+        /// Returns the tasks of the default list, read in pages of 100 by following the next link.
         /// </summary>
         public static List<TodoTask> List(Oauth ctx, User user)
         {
@@ -237,15 +236,20 @@ namespace Garvilix.GRAPH
             {
                 { "Prefer", "outlook.body-content-type='html'" }
             };
-            dynamic data = JObject.Parse(ctx.RestClient.RestCall(endpoint, "GET", null, null, headers));
-
-            for (int i = 0; i < data.value.Count; i++)
+            while (endpoint != null)
             {
-                var item = new TodoTask(data.value[i].ToString());
-                // Each task gets the whole list response, not just its own item.
-                item.JsonObject = data;
+                dynamic data = JObject.Parse(ctx.RestClient.RestCall(endpoint, "GET", null, null, headers));
 
-                result.Add(item);
+                for (int i = 0; i < data.value.Count; i++)
+                {
+                    var item = new TodoTask(data.value[i].ToString());
+                    // Each task gets the whole list response page, not just its own item.
+                    item.JsonObject = data;
+
+                    result.Add(item);
+                }
+
+                endpoint = (string)data["@odata.nextLink"];
             }
 
             return result;
@@ -254,7 +258,7 @@ namespace Garvilix.GRAPH
         internal static string GetUserDefaultListId(Oauth ctx, User user)
         {
             var userUrl = GetUserUrl(user);
-            var endpoint = "https://graph.microsoft.com/v1.0" + userUrl + "/todo/lists/Tasks";
+            var endpoint = "https://graph.microsoft.com/v1.0" + userUrl + "todo/lists/Tasks";
             dynamic userDefaultTaskList = JObject.Parse(ctx.RestClient.RestCall(endpoint));
 
             return (String)userDefaultTaskList["id"];
