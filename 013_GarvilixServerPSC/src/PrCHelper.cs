@@ -18,6 +18,8 @@ namespace Garvilix.Server.PSC
 
         public string DetermineWindowsLogonNameForResource(Resources resource)
         {
+            // A resource without an account, such as a room, has no logon name.
+            if (resource.ResourceWindowsAccount == null) return null;
             var trimmedAccountName = "";
             trimmedAccountName = RemoveProjectOnlinePrefix(RemoveWindowsAuthenticationPrefix(resource.ResourceWindowsAccount));
             return trimmedAccountName;
