@@ -141,7 +141,8 @@ namespace Garvilix.Server.ESC.Tests
 
         /// <summary>
         /// The migration marks HSC apps without the all-day flag as all-day and writes that to the
-        /// user's ODB item, without an action for the client.
+        /// user's ODB item, without an action for the client; apps that already have their abo
+        /// GUID do not keep it from the others.
         /// </summary>
         [Fact]
         public void MigrationWritesAllDayFlagToOdbApp()
@@ -153,6 +154,8 @@ namespace Garvilix.Server.ESC.Tests
             _odb.Execute("INSERT INTO dbo.Abos (AboGUID, UserGUID, PROJ_ID, TASK_UID, SubscribedOn) VALUES (@p0, @p1, 7, 7, @p2)", aboGuid, user.UserGuid, DateTime.Now);
             _odb.Execute("INSERT INTO dbo.Apps (APP_ID, APP_GUID, APP_SUBJECT, APP_START, APP_END, ALL_UserGuid, MSP_PROJ_ID, MSP_TASK_UID) VALUES (1, @p0, @p1, @p2, @p3, @p4, 7, 7)",
                 app.APP_GUID, app.APP_SUBJECT, app.APP_START, app.APP_END, user.UserGuid);
+            _odb.Execute("INSERT INTO dbo.Apps (APP_ID, APP_GUID, APP_SUBJECT, APP_START, APP_END, ALL_UserGuid, MSP_PROJ_ID, MSP_TASK_UID, ALL_ABOGUID, APP_ALL_DAY_EVENT) VALUES (2, @p0, @p1, @p2, @p3, @p4, 7, 7, @p5, 0)",
+                Guid.NewGuid(), app.APP_SUBJECT, app.APP_START, app.APP_END, user.UserGuid, aboGuid);
 
             _odb.Migrate();
 

@@ -125,19 +125,26 @@ namespace Garvilix.Server.PSC.Tests
             Assert.False(psc.IsMyWebAssignment("garvilix\\jberg", tomsAbo));
         }
 
-        [Fact]
-        public void AssignmentUpdate_WritesActualAndRemainingWorkToProjectServer()
+        /// <summary>
+        /// With SendUpdateForAllUsers the change goes as a status update with a comment.
+        /// </summary>
+        [Theory]
+        [InlineData(false, 8)]
+        [InlineData(true, 6)]
+        public void AssignmentUpdate_WritesActualAndRemainingWorkToProjectServer(bool sendUpdateForAllUsers, int hours)
         {
-            var psc = _server.Connect(_server.Settings(true));
+            var settings = _server.Settings(true);
+            settings.SendUpdateForAllUsers = sendUpdateForAllUsers;
+            var psc = _server.Connect(settings);
             var user = User(Jana, "garvilix\\jberg");
             var abo = psc.AssignmentsRead(user, UserSettings(), null).Abos.Single(a => a.AssnGUID == ContentMigration);
-            abo.ASSN_ACT_WORK = 8 * 60000m;
+            abo.ASSN_ACT_WORK = hours * 60000m;
 
             psc.AssignmentUpdate(user, UserSettings(), abo);
 
             var stored = _server.StoreAssignment(ContentMigration);
-            Assert.Equal(8.0, (double)stored["ActualWork"]);
-            Assert.Equal(32.0, (double)stored["RemainingWork"]);
+            Assert.Equal(hours, (double)stored["ActualWork"]);
+            Assert.Equal(40.0 - hours, (double)stored["RemainingWork"]);
         }
 
         [Fact]

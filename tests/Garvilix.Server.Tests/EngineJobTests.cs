@@ -1,6 +1,7 @@
 using System;
 using System.IO;
 using System.Linq;
+using System.Reflection;
 using Garvilix.Stubs.Graph;
 using MimeKit;
 using Newtonsoft.Json.Linq;
@@ -65,14 +66,24 @@ namespace Garvilix.Server.Tests
             // PrC has no publish queue: its step throws, which the cycle logs in place of the user
             // it was to sync. Over PSI, as DoAllCycles runs them with FastLane enabled: the health
             // check finds the FastLane extensions and keeps FastLane on, then the queue's users
-            // are synced.
+            // are synced. Test users are not synced, and a list of them that ends in a semicolon
+            // names no one else.
             Assert.Throws<NotImplementedException>(() => _engine.Call("SynchronizeFastLaneUsers", Guid.NewGuid(), false));
             _engine.WithPsi(hsc =>
             {
                 hsc.ServerSettings.FastLaneEnabled = true;
-                EngineFixture.Call(hsc, "HealthCheck", Guid.NewGuid());
-                Assert.True(hsc.ServerSettings.FastLaneEnabled);
-                EngineFixture.Call(hsc, "SynchronizeFastLaneUsers", Guid.NewGuid(), false);
+                hsc.ServerSettings.DoNotSyncTestUser = true;
+                typeof(HSC).GetField("_testusers", BindingFlags.NonPublic | BindingFlags.Instance).SetValue(hsc, hsc.GetListFromSemicolonSeparatedString("garvilix\\tester;"));
+                try
+                {
+                    EngineFixture.Call(hsc, "HealthCheck", Guid.NewGuid());
+                    Assert.True(hsc.ServerSettings.FastLaneEnabled);
+                    EngineFixture.Call(hsc, "SynchronizeFastLaneUsers", Guid.NewGuid(), false);
+                }
+                finally
+                {
+                    hsc.ServerSettings.DoNotSyncTestUser = false;
+                }
             });
 
             lock (_engine.Log)
@@ -170,14 +181,16 @@ namespace Garvilix.Server.Tests
             try
             {
                 var settings = new ConfigData().Config.NewConfigRow();
-                settings.LogLevel = (int)LogEntryType.Information;
+                settings.LogLevel = (int)LogEntryType.Verbose;
                 settings.DiagnosticLoggingEnabled = true;
                 ITraceLog log = new TraceLog(Caller.WindowsService);
                 log.UpdateConfig(settings);
 
                 log.Warning("mailbox of TESTS\\eventlog not reached");
+                log.Verbose("cycle of TESTS\\eventlog started");
 
                 Assert.Contains(Directory.GetFiles(folder, "*", SearchOption.AllDirectories), f => File.ReadAllText(f).Contains("mailbox of TESTS\\eventlog not reached"));
+                Assert.Contains(Directory.GetFiles(folder, "*", SearchOption.AllDirectories), f => File.ReadAllText(f).Contains("cycle of TESTS\\eventlog started"));
             }
             finally
             {

@@ -25,6 +25,10 @@ namespace Garvilix.Server.Tests
         public void AssignmentFromProjectServerBecomesAppointmentInMailbox()
         {
             var user = _engine.NewUser();
+            // A resource without an account or an e-mail address, such as a room, in another plan.
+            var project = Guid.NewGuid();
+            _engine.Execute("INSERT INTO PrC.Projects (ProjectGUID, ProjectName, ProjectLastPublished) VALUES (@p0, 'Rooms', @p1)", project, DateTime.Now);
+            _engine.Execute("INSERT INTO PrC.Resources (ResourceGUID, ProjectGUID, ResourceName) VALUES (@p0, @p1, 'Room 4')", Guid.NewGuid(), project);
 
             _engine.SyncUser(user);
 
