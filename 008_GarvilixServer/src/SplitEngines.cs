@@ -10,7 +10,7 @@ namespace Garvilix.Server
     internal class SplitEngines
     {
         /// <summary>
-        /// Liefert die Anzahl der Arbeit in Millisekunden.
+        /// Returns the work of the parts in minutes × 1000, the unit of the other work values.
         /// </summary>
         internal static decimal GetSplitPartWork(datasetSplitParts existingSplitParts, WorkType workType, DateTime calcDate)
         {
@@ -52,8 +52,8 @@ namespace Garvilix.Server
             foreach (DataRowView rw in dtview)
             {
                 var spRow = (datasetSplitParts.AbosSPsRow)rw.Row;
-                decimal Miliseconds = Conversions.ToDecimal(spRow.EndDate.Subtract(spRow.StartDate).TotalMinutes) * 1000;
-                result += Miliseconds;
+                decimal partWork = Conversions.ToDecimal(spRow.EndDate.Subtract(spRow.StartDate).TotalMinutes) * 1000;
+                result += partWork;
             }
 
             return result;
