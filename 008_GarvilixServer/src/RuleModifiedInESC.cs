@@ -272,8 +272,8 @@ namespace Garvilix.Server
 
                 if (get_IsAbsenceTask(hscApp))
                 {
-                    // The old absence is written with its own all-day flag, and the new one always
-                    // with false.
+                    // The last argument is the delete flag: an old all-day absence is taken off,
+                    // and the new one is booked.
                     if (hscOldApp.APP_ALL_DAY_EVENT)
                     {
                         var oldCtx = userCtx;
