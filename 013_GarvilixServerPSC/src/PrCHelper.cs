@@ -20,9 +20,7 @@ namespace Garvilix.Server.PSC
         {
             // A resource without an account, such as a room, has no logon name.
             if (resource.ResourceWindowsAccount == null) return null;
-            var trimmedAccountName = "";
-            trimmedAccountName = RemoveProjectOnlinePrefix(RemoveWindowsAuthenticationPrefix(resource.ResourceWindowsAccount));
-            return trimmedAccountName;
+            return RemoveProjectOnlinePrefix(RemoveWindowsAuthenticationPrefix(resource.ResourceWindowsAccount));
         }
 
         public string RemoveProjectOnlinePrefix(string accountName)

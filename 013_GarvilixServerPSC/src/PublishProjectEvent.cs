@@ -534,9 +534,7 @@ namespace Garvilix.Server.PSC
 
         private string GetLogonNameForResource(DBModelFramework.Resources resource)
         {
-            string logonName = "";
-            logonName = _prcHelper.DetermineWindowsLogonNameForResource(resource);
-            return logonName;
+            return _prcHelper.DetermineWindowsLogonNameForResource(resource);
         }
 
         private int GetPublishWindowIgnoreTasksWithFinishOlderThanMonthsSettingValue()

@@ -548,8 +548,8 @@ namespace Garvilix.Server.Configuration
         /// </summary>
         private static bool IsClaimsBasedUsernameWithFormsAuthentication(string username)
         {
-            int temp = username.IndexOf(@"|", StringComparison.Ordinal);
-            return temp > 0 && (username[temp - 1] != 'w' && username[temp - 1] != 'W');
+            int pipeIndex = username.IndexOf(@"|", StringComparison.Ordinal);
+            return pipeIndex > 0 && (username[pipeIndex - 1] != 'w' && username[pipeIndex - 1] != 'W');
         }
 
         private void AddNewUser(datasetUsers.UsersRow user)

@@ -110,7 +110,7 @@ namespace Garvilix.Server
         {
             System.Diagnostics.EventLog eventLog = new EventLog();
 
-            System.Diagnostics.EventLogEntryType eventType = new System.Diagnostics.EventLogEntryType();
+            System.Diagnostics.EventLogEntryType eventType;
             // The mapping is by name. A LogEntryType name without an EventLogEntryType member
             // maps to Error for Critical and to Information otherwise.
             EventLogEntryType parsedType;
