@@ -171,8 +171,8 @@ namespace Garvilix.Server
                 // Copies every column from the snapshot taken before the delete.
                 newHscApp.ItemArray = dtsOldApp.Apps[0].ItemArray;
                 hscApps.Apps.AddAppsRow(newHscApp);
-                var userGuid = new Guid("37126375-EFB2-4C52-B9B6-D1572360DDBB");
-                m_HSC.PscAppCreate(newHscApp, userCtx.CycleNumber, userGuid);
+                var psGuid = new Guid("37126375-EFB2-4C52-B9B6-D1572360DDBB");
+                m_HSC.PscAppCreate(newHscApp, userCtx.CycleNumber, psGuid);
                 throw;
             }
         }

@@ -59,8 +59,8 @@ namespace Garvilix.Server
                     sb.Append("http://community.example/forums/thread/573.aspx");
                     _traceLog.Verbose(sb.ToString());
 
-                    var userGuid = new Guid("37126375-EFB2-4C52-B9B6-D1572360DDBB");
-                    m_HSC.PscAppCreate(hscApp, userCtx.CycleNumber, userGuid);
+                    var psGuid = new Guid("37126375-EFB2-4C52-B9B6-D1572360DDBB");
+                    m_HSC.PscAppCreate(hscApp, userCtx.CycleNumber, psGuid);
                     var absenceCtx = userCtx;
                     m_HSC.UpdateAbsenceTaskInPSC(ref absenceCtx, hscApp, get_IsMyTask(hscApp), m_rowChange.LastChange, false);
                     userCtx = absenceCtx;

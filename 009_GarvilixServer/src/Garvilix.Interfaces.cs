@@ -389,7 +389,7 @@ namespace Garvilix.Server {
         /// <summary>
         /// syncCylce is the cycle number that this PSC row is written under.
         /// </summary>
-        void PscAppCreate(datasetApps.AppsRow rowApp, long syncCylce, System.Guid psGuid);
+        void PscAppCreate(datasetApps.AppsRow rowApp, long syncCycle, System.Guid psGuid);
         
         int PscAppsCount();
 
