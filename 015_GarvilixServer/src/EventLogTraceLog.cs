@@ -110,16 +110,11 @@ namespace Garvilix.Server
         {
             System.Diagnostics.EventLog eventLog = new EventLog();
 
-            System.Diagnostics.EventLogEntryType eventType;
             // The mapping is by name. A LogEntryType name without an EventLogEntryType member
             // maps to Error for Critical and to Information otherwise.
-            EventLogEntryType parsedType;
-            if (Enum.TryParse(traceLevel.ToString(), out parsedType))
-                eventType = parsedType;
-            else if (traceLevel == LogEntryType.Critical)
-                eventType = EventLogEntryType.Error;
-            else
-                eventType = EventLogEntryType.Information;
+            EventLogEntryType eventType;
+            if (!Enum.TryParse(traceLevel.ToString(), out eventType))
+                eventType = traceLevel == LogEntryType.Critical ? EventLogEntryType.Error : EventLogEntryType.Information;
 
             // The source depends on the outermost stack frame's declaring type: an ISAPIRuntime
             // caller writes as Web Service.
