@@ -1455,6 +1455,7 @@ namespace Garvilix.Server.PSC
                                    decimal.Round(remWork / 60000, 2));
               comment.AppendLine("sent by Garvilix Server");
               assnToUpdate.SubmitStatusUpdates(comment.ToString());
+              _projectContext.ExecuteQuery();
             }
 
             _traceLog.Verbose(string.Format("Status update sent to PWA:{0}                      {1}", Environment.NewLine, log.ToString()));

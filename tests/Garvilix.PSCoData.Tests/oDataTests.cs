@@ -147,20 +147,24 @@ namespace Garvilix.Server.PSC.Tests
             Assert.Equal(40.0 - hours, (double)stored["RemainingWork"]);
         }
 
-        [Fact]
-        public void AssignmentUpdateWithTD_WritesTheDaysActualWorkAndTheRemainingWork()
+        [Theory]
+        [InlineData(false, 3)]
+        [InlineData(true, 2)]
+        public void AssignmentUpdateWithTD_WritesTheDaysActualWorkAndTheRemainingWork(bool sendUpdateForAllUsers, int hours)
         {
-            var psc = _server.Connect(_server.Settings(true));
+            var settings = _server.Settings(true);
+            settings.SendUpdateForAllUsers = sendUpdateForAllUsers;
+            var psc = _server.Connect(settings);
             var user = User(Jana, "garvilix\\jberg");
             var abo = psc.AssignmentsRead(user, UserSettings(), null).Abos.Single(a => a.AssnGUID == DesignReview);
             var day = new DateTime(2026, 12, 9);
 
-            psc.AssignmentUpdateWithTD(user, UserSettings(), abo, 11 * 60000m, 9 * 60000m, day, 3 * 60000m, day, false, true);
+            psc.AssignmentUpdateWithTD(user, UserSettings(), abo, (8 + hours) * 60000m, (12 - hours) * 60000m, day, hours * 60000m, day, false, true);
 
             var stored = _server.StoreAssignment(DesignReview);
-            Assert.Equal(3.0, (double)stored["Days"].Single(d => (DateTime)d["Date"] == day)["ActualWork"]);
-            Assert.Equal(11.0, (double)stored["ActualWork"]);
-            Assert.Equal(9.0, (double)stored["RemainingWork"]);
+            Assert.Equal(hours, (double)stored["Days"].Single(d => (DateTime)d["Date"] == day)["ActualWork"]);
+            Assert.Equal(8.0 + hours, (double)stored["ActualWork"]);
+            Assert.Equal(12.0 - hours, (double)stored["RemainingWork"]);
         }
     }
 }
