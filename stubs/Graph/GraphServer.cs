@@ -41,6 +41,11 @@ namespace Garvilix.Stubs.Graph
         private readonly HttpListener _listener = new HttpListener();
         private Thread _thread;
 
+        /// <summary>
+        /// Path and query of the request being answered (set under the store's lock).
+        /// </summary>
+        private string _requestUrl;
+
         public GraphServer(MailboxStore store, int port)
         {
             _store = store;
@@ -106,6 +111,7 @@ namespace Garvilix.Stubs.Graph
 
                 lock (_store.Sync)
                 {
+                    _requestUrl = rawUrl;
                     if (segments.Length == 4 && segments[1] == "oauth2" && segments[2] == "v2.0" && segments[3] == "token" && request.HttpMethod == "POST")
                     {
                         answer = Token(segments[0], ParseQuery(body));
@@ -755,11 +761,12 @@ namespace Garvilix.Stubs.Graph
         #region Query options and helpers
 
         /// <summary>
-        /// Answers a collection with $filter, $count and $top applied.
+        /// Answers a collection with $filter, $count, $skip and $top applied, and the link to the
+        /// rest (the same request with the next $skip) where $top leaves some out.
         /// </summary>
-        private static JObject ListAnswer(IEnumerable<JObject> items, Dictionary<string, string> query, Func<JObject, JObject> render)
+        private JObject ListAnswer(IEnumerable<JObject> items, Dictionary<string, string> query, Func<JObject, JObject> render)
         {
-            string filterText, topText, countText;
+            string filterText, topText, countText, skipText;
             query.TryGetValue("$filter", out filterText);
             ODataFilter filter;
             try
@@ -772,11 +779,15 @@ namespace Garvilix.Stubs.Graph
             }
 
             var matching = items.Where(filter.Matches).ToList();
-            IEnumerable<JObject> page = matching;
-            int top;
+            int skip, top;
+            query.TryGetValue("$skip", out skipText);
+            int.TryParse(skipText, out skip);
+            var page = matching.Skip(skip);
+            var next = matching.Count;
             if (query.TryGetValue("$top", out topText) && int.TryParse(topText, out top))
             {
-                page = matching.Take(top);
+                page = page.Take(top);
+                next = skip + top;
             }
 
             var answer = new JObject();
@@ -786,6 +797,12 @@ namespace Garvilix.Stubs.Graph
             }
 
             answer.Add(new JProperty("value", new JArray(page.Select(render))));
+            if (next < matching.Count)
+            {
+                var rest = Regex.Replace(_requestUrl, "&\\$skip=[^&]*|\\$skip=[^&]*&", "", RegexOptions.IgnoreCase);
+                answer.Add(new JProperty("@odata.nextLink", BaseUrl + rest + "&$skip=" + next));
+            }
+
             return answer;
         }
 
