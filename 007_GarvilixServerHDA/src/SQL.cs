@@ -1912,9 +1912,9 @@ namespace Garvilix.Server.HDA
                                         }
                                     case "APP_CATEGORIES":
                                         {
-                                            // With BodyLayoutFor "Vallenex", category differences
-                                            // are not reported.
-                                            if (_serverSettings.BodyLayoutFor == "Vallenex")
+                                            // With BodyLayoutFor "Vallenex", or from an item
+                                            // without categories, no difference is reported.
+                                            if (_serverSettings.BodyLayoutFor == "Vallenex" || valPsc is DBNull)
                                             {
                                                 break;
                                             }
@@ -1973,7 +1973,7 @@ namespace Garvilix.Server.HDA
                                             bool newToOldOutlookConnectorWithMyTask = userSettings.CreateTaskAsOutlookType == 1; // work is only for tasks desired
                                                                                                                                  // hours exist only in Co2007+ clients
 
-                                            if (!newToOldOutlookConnectorWithMyTask)
+                                            if (!newToOldOutlookConnectorWithMyTask || valPsc is DBNull)
                                             {
                                                 break;
                                             }

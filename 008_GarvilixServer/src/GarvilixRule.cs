@@ -206,6 +206,11 @@ namespace Garvilix.Server
                         case "APP_ACTUAL_WORK":
                         case "APP_TOTAL_WORK":
                         case "APP_PERCENT_COMPLETE":
+                            if (field.IsNewValueNull())
+                            {
+                                break;
+                            }
+
                             // Parsed with the current thread culture, so "1,5" means 1.5 only
                             // under a comma-decimal culture.
                             rowApp[field.Name] = Convert.ToDecimal(field.NewValue, System.Threading.Thread.CurrentThread.CurrentCulture.NumberFormat);

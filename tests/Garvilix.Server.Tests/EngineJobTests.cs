@@ -222,6 +222,26 @@ namespace Garvilix.Server.Tests
         }
 
         [Fact]
+        public void TaskCompletedInToDoIsWrittenBackAsDone()
+        {
+            var user = _engine.NewUser();
+            _engine.Execute("UPDATE dbo.UserClientSettings SET CreateTaskAsOutlookType = 1 WHERE UserGUID = @p0", user.UserGuid);
+            _engine.SyncUser(user);
+            // A cycle without an edit anywhere.
+            _engine.SyncUser(user);
+            lock (_engine.Store.Sync)
+            {
+                user.Mailbox.Lists.SelectMany(l => l.Tasks).Single(t => ((string)t["title"] ?? "").Contains(user.TaskName))["status"] = "completed";
+            }
+
+            _engine.SyncUser(user);
+
+            // All 8 hours (PrC counts them × 1000) are actual work, none remain.
+            Assert.Equal(8000m, Convert.ToDecimal(_engine.Scalar("SELECT WorkValue FROM PrC.Statusing WHERE AssignmentGuid = @p0 AND IsActual = 1", user.AssignmentGuid)));
+            Assert.Equal(0m, Convert.ToDecimal(_engine.Scalar("SELECT WorkValue FROM PrC.Statusing WHERE AssignmentGuid = @p0 AND IsActual = 0", user.AssignmentGuid)));
+        }
+
+        [Fact]
         public void RefusedCalendarPermissionSendsThePermissionRequestToTheUser()
         {
             var user = _engine.NewUser();
