@@ -2251,7 +2251,7 @@ Public Class PSI
 
         Finally
             ' The converter is disposed after every call, so each call builds a new RichTextBox.
-            m_rtfConverter.Dispose()
+            If m_rtfConverter IsNot Nothing Then m_rtfConverter.Dispose()
             m_rtfConverter = Nothing
         End Try
 
