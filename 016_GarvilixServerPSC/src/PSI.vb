@@ -2234,6 +2234,7 @@ Public Class PSI
             Dim rtf As String = System.Text.ASCIIEncoding.ASCII.GetString(input)
 
             If m_rtfConverter Is Nothing Then
+                System.Windows.Forms.WindowsFormsSynchronizationContext.AutoInstall = False
                 m_rtfConverter = New System.Windows.Forms.RichTextBox()
             End If
 

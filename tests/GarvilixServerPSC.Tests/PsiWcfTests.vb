@@ -63,4 +63,19 @@ Public Class PsiWcfTests
         Assert.Equal({"Update", "Submit"}, updates.Select(Function(u) u.Element("Action").Value))
         Assert.StartsWith("Total Actual Work: 10h, Remaining Work: 10h;", updates(1).Element("Comment").Value)
     End Sub
+
+    <Fact>
+    Public Sub AssignmentsRead_WithTaskNotes_EndsOnAThreadWithoutMessageLoop()
+        ' The service syncs on a timer thread, which pumps no messages. Each read of Jana's
+        ' assignments reads her status through WCF and turns the task notes into text on that
+        ' thread; a cycle reads again and again, and every read must end.
+        Dim cycle = Threading.Tasks.Task.Run(
+            Sub()
+                For i = 1 To 30
+                    Assert.Equal(3, _psc.AssignmentsRead(Jana, JanaSettings, String.Empty).Abos.Count)
+                Next
+            End Sub)
+
+        Assert.True(cycle.Wait(TimeSpan.FromSeconds(60)), "Reading the assignments did not end within 60 s.")
+    End Sub
 End Class
