@@ -470,14 +470,15 @@ GO
 INSERT INTO dbo.SyncCycle (CurrentSyncCycle) VALUES (0)
 GO
 
--- The fixed user whose settings are the template for new users; the settings left NULL are
--- filled with defaults when read (SQL.UserSettingsValidate).
+-- The fixed user whose settings are the template for new users. Its row sets SyncMode 0, as the
+-- configuration tool's default profile does; the settings left NULL are filled with defaults
+-- when read (SQL.UserSettingsValidate).
 INSERT INTO dbo.Users (UserGUID, Username, ADGUID, WindowsAccount, RESUID)
     VALUES ('69DD6757-30DC-4955-8BA4-2D649B814BEA', N'Everyone', N'', N'NT Authority\Everyone', NULL)
 GO
 
-INSERT INTO dbo.UserClientSettings (UserGUID, WindowsAccount)
-    VALUES ('69DD6757-30DC-4955-8BA4-2D649B814BEA', N'NT Authority\Everyone')
+INSERT INTO dbo.UserClientSettings (UserGUID, WindowsAccount, SyncMode)
+    VALUES ('69DD6757-30DC-4955-8BA4-2D649B814BEA', N'NT Authority\Everyone', 0)
 GO
 
 -------------------------------------------------------------------------------------------------

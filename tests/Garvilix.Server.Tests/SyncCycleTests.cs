@@ -1,5 +1,6 @@
 using System;
 using System.Linq;
+using Newtonsoft.Json.Linq;
 using Xunit;
 
 namespace Garvilix.Server.Tests
@@ -56,6 +57,30 @@ namespace Garvilix.Server.Tests
 
             appointment = user.Mailbox.Events.Single(e => ((string)e["subject"] ?? "").Contains(user.TaskName));
             Assert.Equal(DateTime.Parse(end), DateTime.Parse((string)appointment["end"]["dateTime"]));
+        }
+
+        [Fact]
+        public void UserMadeFromTheShippedTemplateGetsTheCategoryChangedInTheMailboxBack()
+        {
+            // The engine makes the user of the PrC resource from the schema's template row, as
+            // DoAllCycles does with user management on.
+            var user = _engine.NewUser();
+            _engine.Execute("DELETE FROM dbo.UserClientSettings WHERE UserGUID = @p0; DELETE FROM dbo.Users WHERE UserGUID = @p0", user.UserGuid);
+            _engine.Hsc.IPSC.Dispose();
+            new PrCUserManager(ref _engine.TraceLog, _engine.Hsc.IPSC, _engine.Hsc.IHDA, _engine.Hsc.IHDA.UsersRead(), _engine.Hsc.IHDA.UserSettingsRead()).PrCUsersManage();
+            user.UserGuid = _engine.Hsc.UserGuidReadByWinAccount(user.WindowsAccount);
+            _engine.SyncUser(user);
+            var appointment = _engine.Events(user).First();
+            string categories;
+            lock (_engine.Store.Sync)
+            {
+                categories = appointment["categories"].ToString();
+                appointment["categories"] = new JArray("Private");
+            }
+
+            _engine.SyncUser(user);
+
+            Assert.Equal(categories, _engine.Events(user).First()["categories"].ToString());
         }
 
         [Fact]
