@@ -2000,7 +2000,8 @@ namespace Garvilix.Server.HDA
                                         {
 
                                             bool newToOldOutlookConnectorWithMyTask = userSettings.CreateTaskAsOutlookType == 1; // work is only for tasks desired
-                                            if (newToOldOutlookConnectorWithMyTask)
+                                            // An item without a percent is no change.
+                                            if (newToOldOutlookConnectorWithMyTask && !(valPsc is DBNull))
 
                                                 AddDiffGramRow(diffGram,
                                                      column.ColumnName,

@@ -222,16 +222,25 @@ namespace Garvilix.Server.Tests
         }
 
         [Fact]
-        public void TaskCompletedInToDoIsWrittenBackAsDone()
+        public void TaskInProgressInToDoStaysSoAndCompletedIsWrittenBackAsDone()
         {
             var user = _engine.NewUser();
             _engine.Execute("UPDATE dbo.UserClientSettings SET CreateTaskAsOutlookType = 1 WHERE UserGUID = @p0", user.UserGuid);
+            Func<JObject> task = () => user.Mailbox.Lists.SelectMany(l => l.Tasks).Single(t => ((string)t["title"] ?? "").Contains(user.TaskName));
             _engine.SyncUser(user);
             // A cycle without an edit anywhere.
             _engine.SyncUser(user);
             lock (_engine.Store.Sync)
             {
-                user.Mailbox.Lists.SelectMany(l => l.Tasks).Single(t => ((string)t["title"] ?? "").Contains(user.TaskName))["status"] = "completed";
+                task()["status"] = "inProgress";
+            }
+
+            _engine.SyncUser(user);
+
+            lock (_engine.Store.Sync)
+            {
+                Assert.Equal("inProgress", (string)task()["status"]);
+                task()["status"] = "completed";
             }
 
             _engine.SyncUser(user);
