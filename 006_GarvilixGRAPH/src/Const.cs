@@ -25,10 +25,10 @@ namespace Garvilix.GRAPH
         public class ExtendedProperties
         {
             public const String BillingInfo = "String {00062008-0000-0000-c000-000000000046} Id 0x8535";
-            public const String PercentComplete = "String {00062003-0000-0000-C000-000000000046} Id 0x8535";
-            public const String ActualWork = "String {00062003-0000-0000-C000-000000000046} Id 0x8535";
-            public const String TotalWork = "String {00062003-0000-0000-C000-000000000046} Id 0x8535";
-            public const String Location = "String {00062002-0000-0000-C000-000000000046} Id 0x8535";
+            public const String PercentComplete = "Double {00062003-0000-0000-C000-000000000046} Id 0x8102";
+            public const String ActualWork = "Integer {00062003-0000-0000-C000-000000000046} Id 0x8110";
+            public const String TotalWork = "Integer {00062003-0000-0000-C000-000000000046} Id 0x8111";
+            public const String Location = "String {00062002-0000-0000-C000-000000000046} Id 0x8208";
             /// <summary>
             /// A marker counts only when the property exists with a value that is neither null nor
             /// empty; the Without filter matches either case.
