@@ -461,9 +461,13 @@ Public Class PSI
 
 
     Public Sub Dispose() Implements IPSC.Dispose
-        ' Only the RTF converter is held here; web service proxies are disposed per call.
+        ' The RTF converter and the cached statusing client are held here; other web service proxies are disposed per call.
         If m_rtfConverter IsNot Nothing Then
             m_rtfConverter.Dispose()
+        End If
+        If _statusingClient IsNot Nothing Then
+            _statusingClient.Abort()
+            _statusingClient = Nothing
         End If
     End Sub
 
@@ -1907,7 +1911,7 @@ Public Class PSI
         'if there is an error reading the completed half of the period, it will continue reading the other half of the period
         'repetition counter is used to stop infinite loops
         Do
-            _traceLog.Error(String.Format("StatusRead Error ({0}) occured between {1} and {2}.", startDate.Date, endDate.Date, repetitionCounter))
+            _traceLog.Error(String.Format("StatusRead Error ({0}) occured between {1} and {2}.", repetitionCounter, startDate.Date, endDate.Date))
 
             ' Half of the day count is a Double, so odd ranges split at noon: a 7-day range has
             ' its midpoint 3.5 days after the start.
@@ -2592,7 +2596,7 @@ Public Class PSI
         'Configure the statusing client in order set the credentials for NTLM
         statClient.ClientCredentials.Windows.AllowedImpersonationLevel = System.Security.Principal.TokenImpersonationLevel.Impersonation
         statClient.ClientCredentials.Windows.AllowNtlm = True
-        statClient.ClientCredentials.Windows.ClientCredential = GetCredentials(_ServerSettings.PwaUsername, _ServerSettings.PwaPassword)
+        statClient.ClientCredentials.Windows.ClientCredential = setCredentials()
         ' Mono's HTTP channel takes the NTLM credentials from UserName; .NET ignores them there.
         statClient.ClientCredentials.UserName.UserName = _ServerSettings.PwaUsername
         statClient.ClientCredentials.UserName.Password = _ServerSettings.PwaPassword
@@ -2690,7 +2694,8 @@ Public Class PSI
                 resError = row.RowError
                 If Not String.IsNullOrEmpty(resError) Then
                     msg.AppendLine(" Task UID: " & row.TASK_UID.ToString & "Task Name: " & row.TASK_NAME & " Project Name: " & row.PROJ_NAME & vbCrLf & " Error: " & resError)
-                    Dim tup = New Tuple(Of Guid, Guid, Decimal, String, String, DateTime)(row.ASSN_UID, row.PROJ_UID, row.ASSN_REM_WORK, row.TASK_NAME, row.PROJ_NAME, row.ASSN_FINISH_DATE)
+                    Dim remWork As Decimal = If(row.IsASSN_REM_WORKNull(), 0D, row.ASSN_REM_WORK)
+                    Dim tup = New Tuple(Of Guid, Guid, Decimal, String, String, DateTime)(row.ASSN_UID, row.PROJ_UID, remWork, row.TASK_NAME, row.PROJ_NAME, row.ASSN_FINISH_DATE)
                     assnList.Add(tup)
                 End If
             Next
