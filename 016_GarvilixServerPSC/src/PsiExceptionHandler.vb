@@ -44,11 +44,11 @@ Public Class PsiExceptionHandler
         ElseIf TypeOf ex Is ServiceModel.FaultException Then
             Dim faultEx As ServiceModel.FaultException = ex
             AddFaultExceptionData(faultEx, newEx)
-        ElseIf TypeOf ex Is InvalidOperationException Then
-            AddInvalidOperationExceptionData(ex, newEx)
         ElseIf TypeOf ex Is Net.WebException Then
             Dim webEx = ex
             AddWebExceptionData(webEx, newEx)
+        ElseIf TypeOf ex Is InvalidOperationException Then
+            AddInvalidOperationExceptionData(ex, newEx)
         End If
     End Sub
 

@@ -49,4 +49,11 @@ Public Class PsiExceptionHandlerTests
         Assert.Equal("Access denied", Handler(PSCType.PSI15).Wrap(page).Data("SharePointException"))
         Assert.Equal("Wrong PwaUrl configured", Handler(PSCType.PSI15).Wrap(plain).Data("WebpageException"))
     End Sub
+
+    <Fact>
+    Public Sub Wrap_RecordsTheStatusOfANetworkFailure()
+        Dim refused As New Net.WebException("Unable to connect to the remote server", Net.WebExceptionStatus.ConnectFailure)
+
+        Assert.Equal(Net.WebExceptionStatus.ConnectFailure, CType(Handler(PSCType.PSI15).Wrap(refused).Data("Status"), Net.WebExceptionStatus))
+    End Sub
 End Class
