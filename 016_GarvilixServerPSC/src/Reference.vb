@@ -287,7 +287,7 @@ Friend Class StatusingDerived
             ' Carries the serialized context from SetImpersonationContext. Every request made
             ' after that call gets the same value until the context is set again.
             request.Headers.Add("PjAuth", Me.contextString)
-            request.Headers.Add("ForwardedFrom", "/_vti_bin/psi/resource.asmx")
+            request.Headers.Add("ForwardedFrom", "/_vti_bin/psi/statusing.asmx")
             ' Sends credentials with the first request rather than waiting for an
             ' authentication challenge.
             request.PreAuthenticate = true
