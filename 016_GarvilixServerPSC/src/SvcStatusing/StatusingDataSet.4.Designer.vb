@@ -401,7 +401,7 @@ Partial Public Class StatusingDataSet
         Public Property TASK_PUBLISHED_UID() As System.Guid
             Get
                 Dim value As Object = Me(Me.tableTasks.TASK_PUBLISHED_UIDColumn)
-                If (value Is Nothing) Then
+                If (value Is Global.System.DBNull.Value) Then
                     Return New Global.System.Guid()
                 Else
                     Return CType(value,Global.System.Guid)
