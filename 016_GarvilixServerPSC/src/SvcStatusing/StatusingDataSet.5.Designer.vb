@@ -253,7 +253,7 @@ Partial Public Class StatusingDataSet
         Public Property TASK_UID() As Global.System.Guid
             Get
                 Dim value As Object = Me(Me.tableTasks.TASK_UIDColumn)
-                If (value Is Nothing) Then
+                If (value Is Nothing) OrElse Global.System.Convert.IsDBNull(value) Then
                     Return New Global.System.Guid()
                 Else
                     Return CType(value,Global.System.Guid)
@@ -269,7 +269,7 @@ Partial Public Class StatusingDataSet
         Public Property PROJ_UID() As Global.System.Guid
             Get
                 Dim value As Object = Me(Me.tableTasks.PROJ_UIDColumn)
-                If (value Is Nothing) Then
+                If (value Is Nothing) OrElse Global.System.Convert.IsDBNull(value) Then
                     Return New Global.System.Guid()
                 Else
                     Return CType(value,Global.System.Guid)
