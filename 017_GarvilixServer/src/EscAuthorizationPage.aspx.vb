@@ -136,7 +136,10 @@ Public Class EscAuthorizationPage
 
         Try
             ' Read settings
-            Dim config As ConfigData.ConfigRow = GetHscInstance().ServerSettings
+            Dim config As ConfigData.ConfigRow
+            Using hscSettings As HSC = GetHscInstance()
+                config = hscSettings.ServerSettings
+            End Using
 
             ' Read User Id from Parameters
             Try
@@ -157,22 +160,26 @@ Public Class EscAuthorizationPage
 
             ' Create a PrincipalContext
             Dim pc As PrincipalContext = New PrincipalContext(ContextType.Domain)
+            Try
 
-            ' For norneno, the domain is loaded from the ADS Server Mapping
-            If config.BodyLayoutFor = "norneno" Then
-                If config.ActiveDirectoryServerMappingEnabled Then
-                    ' Try to get AD Domain and Mapping from Server Mapping
-                    GetContextForNorneno(loadPageForDomain, config, pc)
-                End If
-            End If
-
-            ' Validate User Credentials
-            ' Only validate for norneno if a principal context exists.
-            If pc IsNot Nothing Then
+                ' For norneno, the domain is loaded from the ADS Server Mapping
                 If config.BodyLayoutFor = "norneno" Then
-                    ValidateUserCredentials(loadPageForDomain, pc)
+                    If config.ActiveDirectoryServerMappingEnabled Then
+                        ' Try to get AD Domain and Mapping from Server Mapping
+                        GetContextForNorneno(loadPageForDomain, config, pc)
+                    End If
                 End If
-            End If
+
+                ' Validate User Credentials
+                ' Only validate for norneno if a principal context exists.
+                If pc IsNot Nothing Then
+                    If config.BodyLayoutFor = "norneno" Then
+                        ValidateUserCredentials(loadPageForDomain, pc)
+                    End If
+                End If
+            Finally
+                If pc IsNot Nothing Then pc.Dispose()
+            End Try
 
             ' Read Credentials for Impersonation and Permission Grant
             credential = GetCredential()
@@ -377,6 +384,7 @@ Public Class EscAuthorizationPage
 
             ' Get AD Context 
             Try
+                If context IsNot Nothing Then context.Dispose()
                 context = New PrincipalContext(ContextType.Domain, domain, _userCtx.WindowsAccount, PasswordTextBox.Text)
                 LogMessage("PrincipalContext with Authentication successfully created.")
             Catch ex As Exception
@@ -412,7 +420,10 @@ Public Class EscAuthorizationPage
 
         Dim win As String = _userCtx.WindowsAccount
 
-        Dim config As ConfigData.ConfigRow = GetHscInstance().ServerSettings
+        Dim config As ConfigData.ConfigRow
+        Using hscSettings As HSC = GetHscInstance()
+            config = hscSettings.ServerSettings
+        End Using
         Dim domain As String = ""
         Dim c As NetworkCredential
 
@@ -546,8 +557,9 @@ Public Class EscAuthorizationPage
 
         Dim passwordValid As Boolean
         Try
-            Dim pc = New PrincipalContext(ContextType.Domain, activeDirectoryDomainController, _userCtx.WindowsAccount, PasswordTextBox.Text)
-            passwordValid = pc.ValidateCredentials(winAccount, PasswordTextBox.Text)
+            Using pc = New PrincipalContext(ContextType.Domain, activeDirectoryDomainController, _userCtx.WindowsAccount, PasswordTextBox.Text)
+                passwordValid = pc.ValidateCredentials(winAccount, PasswordTextBox.Text)
+            End Using
             LogMessage("Validation of this UPN with given password successful: " & passwordValid.ToString)
         Catch ex As Exception
             ' do nothing

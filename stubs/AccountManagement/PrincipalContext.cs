@@ -21,7 +21,7 @@ namespace System.DirectoryServices.AccountManagement
     /// <summary>
     /// The domain (or domain controller) that principals are validated against.
     /// </summary>
-    public class PrincipalContext
+    public class PrincipalContext : IDisposable
     {
         /// <summary>
         /// Initializes a new instance for the domain of this machine.
@@ -82,6 +82,11 @@ namespace System.DirectoryServices.AccountManagement
                 }
             }
         }
+
+        /// <summary>
+        /// Releases nothing: each call opens and closes its own connection.
+        /// </summary>
+        public void Dispose() { }
 
         /// <summary>
         /// Finds the distinguished name of an account; null when there is none.
