@@ -45,8 +45,7 @@ Public Class PsiExceptionHandler
             Dim faultEx As ServiceModel.FaultException = ex
             AddFaultExceptionData(faultEx, newEx)
         ElseIf TypeOf ex Is Net.WebException Then
-            Dim webEx = ex
-            AddWebExceptionData(webEx, newEx)
+            AddWebExceptionData(ex, newEx)
         ElseIf TypeOf ex Is InvalidOperationException Then
             AddInvalidOperationExceptionData(ex, newEx)
         End If
