@@ -282,8 +282,6 @@ Friend Class StatusingDerived
         ' GetWebRequest runs for each call, so this check applies per request. An empty
         ' context leaves the request as the base class built it.
         If (Me.contextString <> String.Empty) Then
-            Dim wi As System.Security.Principal.WindowsIdentity
-            wi = System.Security.Principal.WindowsIdentity.GetCurrent()
             ' Carries the serialized context from SetImpersonationContext. Every request made
             ' after that call gets the same value until the context is set again.
             request.Headers.Add("PjAuth", Me.contextString)

@@ -22,7 +22,6 @@ Class ResourceDerived
         Dim request As WebRequest = MyBase.GetWebRequest(uri)
         ' An empty context sends no impersonation headers.
         If (contextString <> String.Empty) Then
-            Dim identity As WindowsIdentity = WindowsIdentity.GetCurrent(True)
             ' Carries the serialized user context the server acts on.
             request.Headers.Add("PjAuth", contextString)
             request.Headers.Add("ForwardedFrom", "/_vti_bin/psi/resource.asmx")
