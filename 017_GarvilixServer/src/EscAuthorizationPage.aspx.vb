@@ -100,10 +100,6 @@ Public Class EscAuthorizationPage
 
     Private Function GetHscInstance() As HSC
 
-        Dim appPathloginfo As String = ""
-        Dim appPath As String = Helper.GetAppPath()
-        appPathloginfo &= "appPath: " & appPath & vbCrLf
-
         Dim h As New Helper(_traceLog)
         Return New HSC(Caller.Web, h, _traceLog)
     End Function
