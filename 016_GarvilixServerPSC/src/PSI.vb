@@ -2476,7 +2476,7 @@ Public Class PSI
         End If
     End Function
 
-    Private Function setCredentials() As System.Net.NetworkCredential
+    Private Function GetPwaCredentials() As System.Net.NetworkCredential
         If String.IsNullOrEmpty(_ServerSettings.PwaUsername) Then
             ' DefaultCredentials is the identity the process runs as.
             Return CType(System.Net.CredentialCache.DefaultCredentials(), System.Net.NetworkCredential)
@@ -2485,7 +2485,7 @@ Public Class PSI
         End If
     End Function
 
-    Private Function SetUrl(servicePath As String, rootUrl As String) As String
+    Private Function CombineUrl(servicePath As String, rootUrl As String) As String
         'combine wsRoot with service path
         Dim projRoot As String = rootUrl
         ' Joins root and path with exactly one slash: a root ending in "/" plus "_vti_bin/x" gives
@@ -2538,8 +2538,8 @@ Public Class PSI
         ' Credentials are the configured PWA account, or the process's default credentials when no
         ' username is set.
         Dim proxy As T = Activator.CreateInstance(Of T)()
-        proxy.Url = SetUrl(servicePath, rootUrl)
-        proxy.Credentials = setCredentials()
+        proxy.Url = CombineUrl(servicePath, rootUrl)
+        proxy.Credentials = GetPwaCredentials()
 
         Return proxy
     End Function
@@ -2561,7 +2561,7 @@ Public Class PSI
     Private Function CreateStatusingClient() As StatusingClient
 
         'Parse the PSI Url in order to set the binding and configure the remote address of the client
-        Dim urlPSI As New Uri(SetUrl("_vti_bin/PSI/ProjectServer.svc", _ServerSettings.PwaUrl))
+        Dim urlPSI As New Uri(CombineUrl("_vti_bin/PSI/ProjectServer.svc", _ServerSettings.PwaUrl))
         ' The address is rebuilt from scheme, host, explicit port and path, which drops any query
         ' or fragment.
         Dim psiPath = urlPSI.Scheme & Uri.SchemeDelimiter & urlPSI.Host & ":" & urlPSI.Port & urlPSI.AbsolutePath
@@ -2596,7 +2596,7 @@ Public Class PSI
         'Configure the statusing client in order set the credentials for NTLM
         statClient.ClientCredentials.Windows.AllowedImpersonationLevel = System.Security.Principal.TokenImpersonationLevel.Impersonation
         statClient.ClientCredentials.Windows.AllowNtlm = True
-        statClient.ClientCredentials.Windows.ClientCredential = setCredentials()
+        statClient.ClientCredentials.Windows.ClientCredential = GetPwaCredentials()
         ' Mono's HTTP channel takes the NTLM credentials from UserName; .NET ignores them there.
         statClient.ClientCredentials.UserName.UserName = _ServerSettings.PwaUsername
         statClient.ClientCredentials.UserName.Password = _ServerSettings.PwaPassword
