@@ -2719,7 +2719,6 @@ Public Class PSI
     Private Sub HandleCorruptAssignments(assnList As List(Of Tuple(Of Guid, Guid, Decimal, String, String, DateTime)), userAccount As String)
         ' Add Update Needed change for Rem Work into Status Update
         Dim changeList As New ChangeListWrapper(_ServerSettings.LogSensitiveData)
-        Dim pid As New PidDisplayItem(251658248, "Remaining Work", ProjDataFormat.Work)
 
         For Each record In assnList
             ' actual timestamp is required !
