@@ -27,7 +27,7 @@ namespace Garvilix.Server
         public override int Priority(datasetChangeLog.ChangeLogRow rowChange)
         {
             base.Priority(rowChange);
-            if (rowChange.ChangeType == 6)
+            if (rowChange.ChangeType == (int)ChangeLogType.DeletedInESC)
                 m_conditionIsTrue = true;
             return 5;
         }

@@ -26,7 +26,7 @@ namespace Garvilix.Server
         public override int Priority(datasetChangeLog.ChangeLogRow rowChange)
         {
             base.Priority(rowChange);
-            if (rowChange.ChangeType == 3)
+            if (rowChange.ChangeType == (int)ChangeLogType.DeletedInPSC)
                 m_conditionIsTrue = true;
             return 5;
         }

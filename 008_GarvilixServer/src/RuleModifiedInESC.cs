@@ -25,7 +25,7 @@ namespace Garvilix.Server
         public override int Priority(datasetChangeLog.ChangeLogRow rowChange)
         {
             base.Priority(rowChange);
-            if (rowChange.ChangeType == 5)
+            if (rowChange.ChangeType == (int)ChangeLogType.ModifiedInESC)
                 m_conditionIsTrue = true;
             return 5;
         }

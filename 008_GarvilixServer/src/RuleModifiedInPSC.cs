@@ -26,7 +26,7 @@ namespace Garvilix.Server
         public override int Priority(datasetChangeLog.ChangeLogRow rowChange)
         {
             base.Priority(rowChange);
-            if (rowChange.ChangeType == 2) //ChangeTypePSCAppModified
+            if (rowChange.ChangeType == (int)ChangeLogType.ModifiedInPSC)
                 m_conditionIsTrue = true;
             return 3;
         }
