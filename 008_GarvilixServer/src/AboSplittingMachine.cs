@@ -180,7 +180,7 @@ namespace Garvilix.Server
 
         private bool GetSplitInfos(bool isMyTask)
         {
-            if ( userCtx.UserSettings.CreateTaskAsOutlookType == 1)
+            if ( userCtx.UserSettings.CreateTaskAsOutlookType == (int)ItemType.Task)
             {
                 return false;
             }

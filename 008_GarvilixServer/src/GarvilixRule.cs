@@ -105,7 +105,7 @@ namespace Garvilix.Server
             get { return m_conditionIsTrue; }
         }
 
-        protected bool IsTask => userCtx.UserSettings.CreateTaskAsOutlookType == 1;
+        protected bool IsTask => userCtx.UserSettings.CreateTaskAsOutlookType == (int)ItemType.Task;
 
         protected IUserSynchronizationContext userCtx { get; set; }
         protected ExchangeAppsValidator escAppsValidator { get; set; }

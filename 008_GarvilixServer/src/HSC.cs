@@ -785,7 +785,7 @@ namespace Garvilix.Server
                 {
                     // Only in appointment mode are stray category tags removed from items that
                     // have no billing information.
-                    if (userCtx.UserSettings.CreateTaskAsOutlookType == 0)
+                    if (userCtx.UserSettings.CreateTaskAsOutlookType == (int)ItemType.Appointment)
                         RemoveGarvilixCategoryForAllNoBilling(ref userCtx, escAppsValidator);
 
                     _traceLog.Verbose("escApps count: " + escApps.Apps.Count);
@@ -1097,7 +1097,7 @@ namespace Garvilix.Server
         private bool IsGoodForCleanup(ref IUserSynchronizationContext userCtx, datasetApps.AppsRow app)
         {
             var markedAsDeleted = DateTime.Today.Subtract(app.APP_END.Date).TotalDays > userCtx.UserSettings.CleanupDays;
-            var isPastRecurrentAppointment = app.APP_TYPE == 3 && (app.IsAPP_LASTOCCURRENCE_ENDNull() ||
+            var isPastRecurrentAppointment = app.APP_TYPE == (int)AppointmentType.RecurringMaster && (app.IsAPP_LASTOCCURRENCE_ENDNull() ||
                                              DateTime.Today.Subtract(app.APP_LASTOCCURRENCE_END.Date).TotalDays <= userCtx.UserSettings.CleanupDays);
             return markedAsDeleted && !isPastRecurrentAppointment;
         }
@@ -1323,7 +1323,7 @@ namespace Garvilix.Server
                 {
                     // In appointment mode (0), leftover Garvilix tasks are the old kind. In task
                     // mode, leftover appointments are.
-                    if (userCtx.UserSettings.CreateTaskAsOutlookType == 0)
+                    if (userCtx.UserSettings.CreateTaskAsOutlookType == (int)ItemType.Appointment)
                     {
                         var allTasks = EscAppsReadAndManage(ref userCtx, ItemType.Task, ref escAppsValidator);
                         if (allTasks.Apps.Count > 0)
@@ -1617,7 +1617,7 @@ namespace Garvilix.Server
                 return false;
 
             var hscApp = hscApps.Apps[0];
-            if (userSettings.CreateTaskAsOutlookType == 0)
+            if (userSettings.CreateTaskAsOutlookType == (int)ItemType.Appointment)
             {
                 if (hscApp.APP_ALL_DAY_EVENT != app.APP_ALL_DAY_EVENT)
                     return false;
@@ -1627,7 +1627,7 @@ namespace Garvilix.Server
                 return false;
             if (hscApp.APP_END != app.APP_END)
                 return false;
-            if (userSettings.CreateTaskAsOutlookType == 0)
+            if (userSettings.CreateTaskAsOutlookType == (int)ItemType.Appointment)
             {
                 if (hscApp.APP_BUSY_STATUS != app.APP_BUSY_STATUS)
                     return false;
