@@ -95,7 +95,7 @@ namespace Garvilix.Server
             _traceLog.Information(string.Format("IsSplitted = {0}", isSplitted));
 
             // Hack for Studip multiday appointments, is not split
-            if (_serverSettings.ProjectServerComponent == 0)
+            if (_serverSettings.ProjectServerComponent == ProjectServerComponent.Default)
             {
 
                 // With ProjectServerComponent 0 this replaces the result of GetSplitInfos
@@ -280,7 +280,7 @@ namespace Garvilix.Server
                             {
                                 var mappedSplitPart = (datasetSplitParts.AbosSPsRow)splitPartsCalcDate[0];
 
-                                if (_serverSettings.ProjectServerComponent != 0)
+                                if (_serverSettings.ProjectServerComponent != ProjectServerComponent.Default)
                                 {
                                     if (userCtx.UserSettings.SplitMyTasks &&
                                         IsMyTask(abo) &&
@@ -571,7 +571,7 @@ namespace Garvilix.Server
         /// </summary>
         private SplitMode GetSplitMode(bool isFirstDay, bool isFullDayWork)
         {
-            if (_serverSettings.ProjectServerComponent == 0 && _serverSettings.BodyLayoutFor != "SOLRINEX")
+            if (_serverSettings.ProjectServerComponent == ProjectServerComponent.Default && _serverSettings.BodyLayoutFor != "SOLRINEX")
             {
                 return SplitMode.SplitWorkInterval;
             }

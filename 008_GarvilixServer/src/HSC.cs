@@ -1131,10 +1131,9 @@ namespace Garvilix.Server
             var autoLinkFilter = AutoLinkFilterCreate(m_serverSettings, userCtx.UserSettings, false);
 
             // For these components the filter is built with the Abos column names (forAbos true).
-            // For the others it uses the PSC assignment column names. Component value 4 is
-            // compared as a raw number.
+            // For the others it uses the PSC assignment column names.
             if (m_serverSettings.ProjectServerComponent == ProjectServerComponent.Prc17Api
-                || m_serverSettings.ProjectServerComponent == 4L
+                || m_serverSettings.ProjectServerComponent == ProjectServerComponent.Online
                 || m_serverSettings.ProjectServerComponent == ProjectServerComponent.Prc16)
                 autoLinkFilter = AutoLinkFilterCreate(m_serverSettings, userCtx.UserSettings, true);
 
