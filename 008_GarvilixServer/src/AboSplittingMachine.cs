@@ -150,8 +150,8 @@ namespace Garvilix.Server
         /// </summary>
         private bool GetSplitAsEvent(datasetAbos.AbosRow abo)
         {
-            bool is8hOrLonger = (abo.EndDate - abo.StartDate).TotalHours < 8;
-            bool splitAsEventGpl = is8hOrLonger && _serverSettings.SplitMyTasksAsADEOnly8hOrLonger;
+            bool isShorterThan8h = (abo.EndDate - abo.StartDate).TotalHours < 8;
+            bool splitAsEventGpl = isShorterThan8h && _serverSettings.SplitMyTasksAsADEOnly8hOrLonger;
             bool splitAsEventCst = _serverSettings.SplitMyTasksAsAllDayEvents && !splitAsEventGpl;
             return splitAsEventCst;
         }

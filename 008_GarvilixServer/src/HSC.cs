@@ -1096,10 +1096,10 @@ namespace Garvilix.Server
         /// </summary>
         private bool IsGoodForCleanup(ref IUserSynchronizationContext userCtx, datasetApps.AppsRow app)
         {
-            var markedAsDeleted = DateTime.Today.Subtract(app.APP_END.Date).TotalDays > userCtx.UserSettings.CleanupDays;
-            var isPastRecurrentAppointment = app.APP_TYPE == (int)AppointmentType.RecurringMaster && (app.IsAPP_LASTOCCURRENCE_ENDNull() ||
+            var isOlderThanCleanupDays = DateTime.Today.Subtract(app.APP_END.Date).TotalDays > userCtx.UserSettings.CleanupDays;
+            var isOpenOrRecentRecurringSeries = app.APP_TYPE == (int)AppointmentType.RecurringMaster && (app.IsAPP_LASTOCCURRENCE_ENDNull() ||
                                              DateTime.Today.Subtract(app.APP_LASTOCCURRENCE_END.Date).TotalDays <= userCtx.UserSettings.CleanupDays);
-            return markedAsDeleted && !isPastRecurrentAppointment;
+            return isOlderThanCleanupDays && !isOpenOrRecentRecurringSeries;
         }
 
         /// <summary>
@@ -3983,13 +3983,13 @@ namespace Garvilix.Server
         /// </summary>
         private void SendAbsenceSafetySwitchWarningIfNecessary()
         {
-            var currentAbsenceSafetyWarningDic = new List<Guid>();
+            var warnedAboGuids = new List<Guid>();
             foreach (var absSafetyWarning in mailService.AbsenceSafetySwitchWarnings)
             {
                 var appRow = absSafetyWarning.Value.Item1;
-                if (!currentAbsenceSafetyWarningDic.Contains(appRow.ALL_ABOGUID))
+                if (!warnedAboGuids.Contains(appRow.ALL_ABOGUID))
                 {
-                    currentAbsenceSafetyWarningDic.Add(appRow.ALL_ABOGUID);
+                    warnedAboGuids.Add(appRow.ALL_ABOGUID);
 
                     datasetAbos.AbosRow abo;
                     try
