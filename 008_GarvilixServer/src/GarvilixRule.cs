@@ -401,8 +401,7 @@ namespace Garvilix.Server
 
         protected datasetAbos AboReadByAboGuid(Guid aboGuid)
         {
-            var ds = m_HSC.AboRead(aboGuid);
-            return ds;
+            return m_HSC.AboRead(aboGuid);
         }
 
         /// <summary>

@@ -555,7 +555,6 @@ namespace Garvilix.Server
                                 }
                                 catch (Exception ex)
                                 {
-                                    StringBuilder emailStringForSummary = new StringBuilder();
                                     var windowsAccountAndUserEmailStringForSummary = "<NOT KNOWN>";
                                     // The e-mail shown in the log falls back to "<NOT KNOWN>" when
                                     // the context or its address was never set, for example when
@@ -1658,7 +1657,7 @@ namespace Garvilix.Server
             _traceLog.Verbose("Repair Duplicates");
 
             MappingType mapType = MappingType.NoMap;
-            var map = FindMapping(appDup, ref mapType);
+            FindMapping(appDup, ref mapType);
 
             if (mapType == MappingType.Unique)
             {
@@ -1716,8 +1715,6 @@ namespace Garvilix.Server
                 var hscApp = (datasetApps.AppsRow)viewHscApps[curRow].Row;
                 try
                 {
-                    var winAccount = userCtx.WindowsAccount;
-
                     bool isMyTask = (bool)IsMyTask(ref userCtx, hscApp.ALL_ABOGUID);
                     bool splitMyTasks = GetSplitInfos(isMyTask, m_serverSettings, userCtx.UserSettings);
                     // All-day events are never split.
@@ -3102,7 +3099,6 @@ namespace Garvilix.Server
         /// </summary>
         private void AddAboAndUserGuidsFromMappingsAndDeleteAppsWithoutMappings(ref IUserSynchronizationContext userCtx, ref datasetApps escApps, ItemType itemType)
         {
-            var change = "";
             for (int i = escApps.Apps.Rows.Count - 1; i >= 0; i -= 1)
             {
                 var escApp = escApps.Apps[i];

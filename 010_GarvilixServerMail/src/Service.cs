@@ -1297,8 +1297,6 @@ namespace Garvilix.Server.Mail
 
             datasetHistory.HistoryRow row = rowHistory;
             int subjectLength = _serverSettings.UserNotificationsSubjectLength;
-            // Assigned but never read in this method.
-            int outputCellSubjectMaxWidth = _serverSettings.UserNotificationsSubjectLength * 10 + 15;
 
             #region Create and Delete Icons
             string iconimagePath = string.Empty;
