@@ -1715,7 +1715,7 @@ namespace Garvilix.Server
                 var hscApp = (datasetApps.AppsRow)viewHscApps[curRow].Row;
                 try
                 {
-                    bool isMyTask = (bool)IsMyTask(ref userCtx, hscApp.ALL_ABOGUID);
+                    bool isMyTask = IsMyTask(ref userCtx, hscApp.ALL_ABOGUID);
                     bool splitMyTasks = GetSplitInfos(isMyTask, m_serverSettings, userCtx.UserSettings);
                     // All-day events are never split.
                     if (hscApp.IsAPP_ALL_DAY_EVENTNull() == false && hscApp.APP_ALL_DAY_EVENT == true)
@@ -1987,20 +1987,20 @@ namespace Garvilix.Server
             var newRow = dts._ClientConfiguration.NewClientConfigurationRow();
             // The template values are cloned, so editing the new row leaves the template
             // untouched.
-            object[] arrvalues = (object[])((DataRow)dts._ClientConfiguration[0]).ItemArray.Clone();
-            ((DataRow)newRow).BeginEdit();
-            ((DataRow)newRow).ItemArray = arrvalues;
+            object[] arrvalues = (object[])dts._ClientConfiguration[0].ItemArray.Clone();
+            newRow.BeginEdit();
+            newRow.ItemArray = arrvalues;
             newRow.WindowsAccount = windowsAccount;
             if (string.IsNullOrEmpty(email) == false)
             {
                 newRow.EMailAddress = email;
             }
             newRow.UserGUID = userGuid;
-            ((DataRow)newRow).EndEdit();
+            newRow.EndEdit();
             dts._ClientConfiguration.AddClientConfigurationRow(newRow);
 
             m_IHDA.UserSettingsUpdate(newRow);
-            ((DataRow)newRow).AcceptChanges();
+            newRow.AcceptChanges();
             return userGuid;
         }
 
@@ -2179,9 +2179,9 @@ namespace Garvilix.Server
             // The stored AboGUID is copied first, so the incoming row keeps the abo's identity
             // when its values are written over the stored row.
             rowPWA.AboGUID = rowAbo.AboGUID;
-            if (((DataRow)rowPWA).ItemArray.GetHashCode() != ((DataRow)rowAbo).ItemArray.GetHashCode())
+            if (rowPWA.ItemArray.GetHashCode() != rowAbo.ItemArray.GetHashCode())
             {
-                ((DataRow)rowAbo).ItemArray = ((DataRow)rowPWA).ItemArray;
+                rowAbo.ItemArray = rowPWA.ItemArray;
                 _traceLog.Information("Updated abo: " + AboRowExtensions.ColumnsToString(rowAbo));
             }
         }
@@ -2193,7 +2193,7 @@ namespace Garvilix.Server
         private void AddAbo(datasetAbos.AbosRow rowAssn, datasetAbos dsAbos, bool AssignNewAboGuid)
         {
             var rowAbo = dsAbos.Abos.NewAbosRow();
-            ((DataRow)rowAbo).ItemArray = ((DataRow)rowAssn).ItemArray;
+            rowAbo.ItemArray = rowAssn.ItemArray;
             if (AssignNewAboGuid)
             {
                 rowAbo.AboGUID = Guid.NewGuid();
@@ -2301,7 +2301,7 @@ namespace Garvilix.Server
             if (dtsControlAbo.Abos.Count == 0)
             {
                 var rowAboNew = dsAbo.Abos.NewAbosRow();
-                ((DataRow)rowAboNew).ItemArray = (object[])((DataRow)rowAbo).ItemArray.Clone();
+                rowAboNew.ItemArray = (object[])rowAbo.ItemArray.Clone();
                 rowAboNew.AboGUID = Guid.NewGuid();
                 rowAboNew.UserGUID = userGuid;
                 rowAboNew.SetAutoLinkUserGuidNull();
@@ -2395,7 +2395,7 @@ namespace Garvilix.Server
             if(_pscAppsGenerator == null)
                 _pscAppsGenerator = new PscAppsGenerator(ref _traceLog, this, psInstanceGuid);
 
-            var asgnList = ((DataTable)userCtx.HscAbos.Abos).Rows.Cast<datasetAbos.AbosRow>().ToList();
+            var asgnList = userCtx.HscAbos.Abos.Rows.Cast<datasetAbos.AbosRow>().ToList();
             var generatorResult = _pscAppsGenerator.GenerateApps(asgnList, ref userCtx);
             _traceLog.Information(string.Format("AssignmentsToApps2 - {0}", generatorResult.Statistics));
 
@@ -2519,7 +2519,7 @@ namespace Garvilix.Server
                         for (j = 1; j <= loopTo1; j++)
                         {
                             var newRow = pscApps.AbosSPs.NewAbosSPsRow();
-                            ((DataRow)newRow).ItemArray = ((DataRow)row).ItemArray;
+                            newRow.ItemArray = row.ItemArray;
                             newRow.StartDate = date.AddDays(j);
                             newRow.EndDate = newRow.StartDate.AddMinutes(480);
                             newRow.AppGuid = Guid.NewGuid();
@@ -2556,7 +2556,7 @@ namespace Garvilix.Server
             for (int i = 0, loopTo = iDays - 1; i <= loopTo; i++)
             {
                 var row = newApps.Apps.NewAppsRow();
-                ((DataRow)row).ItemArray = ((DataRow)rowApp).ItemArray;
+                row.ItemArray = rowApp.ItemArray;
                 var date = rowApp.APP_START.AddDays(i);
                 row.ALL_Pos = i;
                 row.APP_UID = i;
