@@ -1848,8 +1848,7 @@ namespace Garvilix.Server.HDA
 
                 // ALL_FLAG is reset on every esc app, so rows left unmatched by the loop below are
                 // picked up as new afterwards.
-                var foreachLoopVar0 = escApps.Apps.Rows;
-                foreach (datasetApps.AppsRow appRow in foreachLoopVar0)
+                foreach (datasetApps.AppsRow appRow in escApps.Apps.Rows)
                     appRow.ALL_FLAG = false;
 
                 // App found in OL
@@ -1861,8 +1860,7 @@ namespace Garvilix.Server.HDA
                 _traceLog.Information(String.Format("hscApps: {0}", hscApps.Apps.Count));
 
                 int countHscApps = 0;
-                var foreachLoopVar1 = hscApps.Apps.Rows;
-                foreach (datasetApps.AppsRow hscApp in foreachLoopVar1)
+                foreach (datasetApps.AppsRow hscApp in hscApps.Apps.Rows)
                 {
                     rowHscApp = hscApp;
                     // FindRows needs the view sorted by APP_GUID. Deleted esc rows fall outside
@@ -2183,15 +2181,13 @@ namespace Garvilix.Server.HDA
                 // Data
                 var diffGram = new DiffGram();
 
-                var foreachLoopVar0 = pscApps.Apps.Rows;
-                foreach (datasetApps.AppsRow appRow in foreachLoopVar0)
+                foreach (datasetApps.AppsRow appRow in pscApps.Apps.Rows)
                     appRow.ALL_FLAG = false;
 
                 var pscView = new DataView(pscApps.Apps, "", "APP_GUID", DataViewRowState.CurrentRows);
 
                 // Update, new, or removed apps
-                var foreachLoopVar1 = hscApps.Apps.Rows;
-                foreach (datasetApps.AppsRow hscApp in foreachLoopVar1)
+                foreach (datasetApps.AppsRow hscApp in hscApps.Apps.Rows)
                 {
                     // msg is reset for each hsc app and only set in the new-app pass, so a failure
                     // there reports the subject of the app being added.
