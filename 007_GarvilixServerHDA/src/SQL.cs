@@ -1764,7 +1764,7 @@ namespace Garvilix.Server.HDA
                 {
                     return IHDA.CancelSubscriptionResult.SubscriptionNotFound;
                 }
-                return (IHDA.CancelSubscriptionResult)Conversions.ToInteger(Conversions.ToInteger(obj));
+                return (IHDA.CancelSubscriptionResult)Conversions.ToInteger(obj);
             }
             catch (Exception ex)
             {
@@ -1794,7 +1794,7 @@ namespace Garvilix.Server.HDA
                 {
                     return IHDA.CancelSubscriptionResult.SubscriptionNotFound;
                 }
-                return (IHDA.CancelSubscriptionResult)Conversions.ToInteger(Conversions.ToInteger(obj));
+                return (IHDA.CancelSubscriptionResult)Conversions.ToInteger(obj);
             }
             catch (Exception ex)
             {
