@@ -3600,7 +3600,7 @@ namespace Garvilix.Server.HDA
         private bool ValueEquals(object item1, object item2)
         {
             //convert first null value  to be same as second to avoid object type problems later
-            if ((object)item1 is string && item1.ToString().Length == 0 && (object)item2 is DBNull)
+            if (item1 is string && item1.ToString().Length == 0 && item2 is DBNull)
             {
                 return true;
             }
