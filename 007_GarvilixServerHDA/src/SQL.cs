@@ -104,12 +104,12 @@ namespace Garvilix.Server.HDA
 
             // Only the exact text "15" passes, and a null build counts as "" and fails. The
             // exception carries CurrentBuild and RequiredBuild in its Data.
-            if ((dBSchemaVersion ?? "") != "15")
+            if ((dBSchemaVersion ?? "") != SQLConstants.C_EXPECTED_DB_BUILD)
             {
                 var ae = new System.ApplicationException("Garvilix quits, because Garvilix database does not have the required version");
                 ae.HelpLink = "http://community.product.example/forums/thread/146.aspx";
                 ae.Data["CurrentBuild"] = dBSchemaVersion;
-                ae.Data["RequiredBuild"] = "15";
+                ae.Data["RequiredBuild"] = SQLConstants.C_EXPECTED_DB_BUILD;
                 throw ae;
             }
         }
