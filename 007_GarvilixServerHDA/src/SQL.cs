@@ -1344,7 +1344,6 @@ namespace Garvilix.Server.HDA
             try
             {
                 // Task fields come from the first row only; resource names come from all rows.
-                var taskRow = dtsTaskWithResources.Tables[0].Rows[0];
                 var taskName = "";
                 var projectName = "";
 
@@ -1407,11 +1406,10 @@ namespace Garvilix.Server.HDA
                     // it that argument is DBNull.
                     if (autoLink)
                     {
-                        var myUserGuid = userGuid;
                         // The arguments carry no parameter names, so their order alone binds them
                         // to the procedure's parameters.
                         dtsAboGuid = _sqldata.GetDataSet("all_insertAbo", CommandType.StoredProcedure,
-                            userGuid, wassnId, projectId, taskUid, assnUid, taskName, projectName, resources, startDate, endDate, myUserGuid);
+                            userGuid, wassnId, projectId, taskUid, assnUid, taskName, projectName, resources, startDate, endDate, userGuid);
                     }
                     else
                     {
