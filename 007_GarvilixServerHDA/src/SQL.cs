@@ -1875,9 +1875,9 @@ namespace Garvilix.Server.HDA
                         {
                             // Every column of the hsc table is read from the esc row by name, so
                             // escApps must contain all of them.
-                            var valPsc = foundRows[0].Row[column.ColumnName];
+                            var valEsc = foundRows[0].Row[column.ColumnName];
                             var valHsc = rowHscApp[column];
-                            if (!ValueEquals(valPsc, valHsc))
+                            if (!ValueEquals(valEsc, valHsc))
                             {
                                 switch (column.ColumnName ?? "")
                                 {
@@ -1910,7 +1910,7 @@ namespace Garvilix.Server.HDA
                                         {
                                             // With BodyLayoutFor "Vallenex", or from an item
                                             // without categories, no difference is reported.
-                                            if (_serverSettings.BodyLayoutFor == "Vallenex" || valPsc is DBNull)
+                                            if (_serverSettings.BodyLayoutFor == "Vallenex" || valEsc is DBNull)
                                             {
                                                 break;
                                             }
@@ -1969,7 +1969,7 @@ namespace Garvilix.Server.HDA
                                             bool newToOldOutlookConnectorWithMyTask = userSettings.CreateTaskAsOutlookType == 1; // work is only for tasks desired
                                                                                                                                  // hours exist only in Co2007+ clients
 
-                                            if (!newToOldOutlookConnectorWithMyTask || valPsc is DBNull)
+                                            if (!newToOldOutlookConnectorWithMyTask || valEsc is DBNull)
                                             {
                                                 break;
                                             }
@@ -1978,7 +1978,7 @@ namespace Garvilix.Server.HDA
                                             {
                                                 // Work changes below one unit are dropped: 7.5 to
                                                 // 8.2 is ignored, while 7.5 to 8.5 is reported.
-                                                decimal workDeltaInMin = GetWorkDeltaMin(valPsc, valHsc);
+                                                decimal workDeltaInMin = GetWorkDeltaMin(valEsc, valHsc);
                                                 if (workDeltaInMin < 1)
                                                 {
                                                     break;
@@ -1997,7 +1997,7 @@ namespace Garvilix.Server.HDA
 
                                             bool newToOldOutlookConnectorWithMyTask = userSettings.CreateTaskAsOutlookType == 1; // work is only for tasks desired
                                             // An item without a percent is no change.
-                                            if (newToOldOutlookConnectorWithMyTask && !(valPsc is DBNull))
+                                            if (newToOldOutlookConnectorWithMyTask && !(valEsc is DBNull))
 
                                                 AddDiffGramRow(diffGram,
                                                      column.ColumnName,
