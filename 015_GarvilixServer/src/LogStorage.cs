@@ -51,7 +51,7 @@ namespace Garvilix.Server
             try {
                 string fileName = Path.GetFileName(filePath);
                 BlobClient blobClient = tenantStorageContainer.GetBlobClient(fileName);
-                Response<BlobContentInfo> uploadResponse = blobClient.Upload(filePath);
+                blobClient.Upload(filePath);
                 return true;
 
             } catch {
