@@ -864,22 +864,22 @@ namespace SolbeNex.ActiveDirectory
                 throw new Exception("Value windowsAccount cannot be emtpy.");
             }
 
-            string userDn;
+            string userGuid;
             // Containing "@" is taken as a UPN; anything else is treated as DOMAIN\name.
             if (windowsAccount.Contains("@"))
             {
-                userDn = TranslateUserNames(new[] { windowsAccount }, NameFormat.UserPrincipalName, NameFormat.Guid).Select(entry => entry.Value).FirstOrDefault();
+                userGuid = TranslateUserNames(new[] { windowsAccount }, NameFormat.UserPrincipalName, NameFormat.Guid).Select(entry => entry.Value).FirstOrDefault();
             }
             else
             {
-                userDn = TranslateUserNames(new[] { windowsAccount }, NameFormat.NT4AccountName, NameFormat.Guid).Select(entry => entry.Value).FirstOrDefault();
+                userGuid = TranslateUserNames(new[] { windowsAccount }, NameFormat.NT4AccountName, NameFormat.Guid).Select(entry => entry.Value).FirstOrDefault();
             }
 
             // The translated value is a GUID string that ActiveDirectoryUser builds from.
-            if (userDn == null)
+            if (userGuid == null)
                 throw new InvalidOperationException($"Could not resolve email address of user {TraceLog.GetSensitiveDataString(windowsAccount, _ServerConfiguration.LogSensitiveData, false)}");
 
-            var user = new ActiveDirectoryUser(new Guid(userDn), Connection);
+            var user = new ActiveDirectoryUser(new Guid(userGuid), Connection);
             user.PropertiesToLoad.Add(Constants.User.ProxyAddresses);
             // Reloads from the directory, waiting up to one minute.
             user.Refresh(TimeSpan.FromMinutes(1));
