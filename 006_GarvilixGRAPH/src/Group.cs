@@ -36,15 +36,15 @@ namespace Garvilix.GRAPH
         /// </summary>
         public static List<Group> List(Oauth ctx, string query = "")
         {
-            List<Group> Users = new List<Group>();
+            List<Group> groups = new List<Group>();
 
-            var jUsersResponse = Newtonsoft.Json.Linq.JObject.Parse(ctx.RestClient.RestCall("https://graph.microsoft.com/v1.0/groups" + query, "GET", null));
+            var jGroupsResponse = Newtonsoft.Json.Linq.JObject.Parse(ctx.RestClient.RestCall("https://graph.microsoft.com/v1.0/groups" + query, "GET", null));
 
-            for (var i = 0; i < jUsersResponse["value"].Count(); i++)
+            for (var i = 0; i < jGroupsResponse["value"].Count(); i++)
             {
-                Users.Add(new Group(jUsersResponse["value"][i].ToString()));
+                groups.Add(new Group(jGroupsResponse["value"][i].ToString()));
             }
-            return Users;
+            return groups;
         }
 
         public static List<Group> SearchGroupsByKeyword(Oauth ctx, string keyword)
@@ -59,11 +59,11 @@ namespace Garvilix.GRAPH
             // consistent, so very recent changes may be missing.
             headers.Add("ConsistencyLevel","eventual");
 
-            var jUsersResponse = Newtonsoft.Json.Linq.JObject.Parse(ctx.RestClient.HttpGet(url, headers));
+            var jGroupsResponse = Newtonsoft.Json.Linq.JObject.Parse(ctx.RestClient.HttpGet(url, headers));
 
-            for (var i = 0; i < jUsersResponse["value"].Count(); i++)
+            for (var i = 0; i < jGroupsResponse["value"].Count(); i++)
             {
-                Groups.Add(new Group(jUsersResponse["value"][i].ToString()));
+                Groups.Add(new Group(jGroupsResponse["value"][i].ToString()));
             }
             return Groups;
         }
