@@ -61,14 +61,14 @@ namespace Garvilix.Server.PSC
             {
                 var statusUpdates = _prcService.GetStatusUpdatesForAssignment(abo.AssnGUID).OrderBy(x => x.TdDate);
 
-                foreach (var db in statusUpdates)
+                foreach (var statusUpdate in statusUpdates)
                 {
                     // A zero work value is kept so that a day the user cleared overrides the
                     // planned value; nonzero values below 1000 (under one hour in thousandths) are
                     // dropped.
-                    if (db.WorkValue == default(decimal) || db.WorkValue >= actualWorkMinValue)
+                    if (statusUpdate.WorkValue == default(decimal) || statusUpdate.WorkValue >= actualWorkMinValue)
                     {
-                        DateTime currentTdDate = db.TdDate.Date;
+                        DateTime currentTdDate = statusUpdate.TdDate.Date;
                         bool exists = datasetWebWork.MSP_WEB_WORK.Where(x => x.WWORK_START.Date == currentTdDate).Any();
 
                         // A pending update for a day that already has a row replaces that row's
@@ -79,17 +79,17 @@ namespace Garvilix.Server.PSC
                             datasetWebWork.MSP_WEB_WORKRow todayRow = datasetWebWork.MSP_WEB_WORK.Where(x => x.WWORK_START.Date == currentTdDate).FirstOrDefault();
                             // Status update values are already in thousandths of an hour, so they
                             // are not multiplied by 1000 as the timephased values are.
-                            todayRow.WWORK_VALUE = db.WorkValue.Value;
+                            todayRow.WWORK_VALUE = statusUpdate.WorkValue.Value;
                         }
                         else
                         {
                             datasetWebWork.MSP_WEB_WORKRow row = datasetWebWork.MSP_WEB_WORK.NewMSP_WEB_WORKRow();
                             row.WRES_ID = -1;
                             row.WASSN_ID = -1;
-                            row.WWORK_START = db.TdDate;
-                            row.WWORK_FINISH = db.TdDate;
+                            row.WWORK_START = statusUpdate.TdDate;
+                            row.WWORK_FINISH = statusUpdate.TdDate;
                             row.WWORK_TYPE = -1;
-                            row.WWORK_VALUE = db.WorkValue.Value;
+                            row.WWORK_VALUE = statusUpdate.WorkValue.Value;
                             row.WWORK_UPDATE_STATUS = -1;
                             row.WWORK_READONLY = 0;
                             row.RESERVED_DATA1 = -1;
@@ -678,8 +678,8 @@ namespace Garvilix.Server.PSC
                 return;
             }
 
-            bool publicPrCInfoWasSet = VerifyAndSetPublishedPrCInfo(item, rowAbo);
-            if (!publicPrCInfoWasSet)
+            bool publishedPrCInfoWasSet = VerifyAndSetPublishedPrCInfo(item, rowAbo);
+            if (!publishedPrCInfoWasSet)
             {
                 return;
             }
@@ -802,8 +802,8 @@ namespace Garvilix.Server.PSC
                 return;
             }
 
-            bool publicPrCInfoWasSet = VerifyAndSetPublishedPrCInfo(taskItem, rowAbo);
-            if (!publicPrCInfoWasSet)
+            bool publishedPrCInfoWasSet = VerifyAndSetPublishedPrCInfo(taskItem, rowAbo);
+            if (!publishedPrCInfoWasSet)
             {
                 return;
             }
