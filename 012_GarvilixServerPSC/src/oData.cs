@@ -1193,7 +1193,7 @@ namespace Garvilix.Server.PSC
 
         // The same one-minute threshold as the CSOM path applies here. TimeByDay gives the day of
         // each row.
-        if (amount >= 1000)
+        if (amount >= cMinutesToDatasetValue)
         {
           datasetWebWork.MSP_WEB_WORKRow tdRow = null;
           tdRow = resultDS.MSP_WEB_WORK.NewMSP_WEB_WORKRow();
