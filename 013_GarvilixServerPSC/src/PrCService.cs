@@ -37,20 +37,17 @@ namespace Garvilix.Server.PSC
 
         public DBModelFramework.Projects GetProject(Guid projectGuid)
         {
-            var project = _prcRepository.GetProject(projectGuid);
-            return project;
+            return _prcRepository.GetProject(projectGuid);
         }
 
         public IEnumerable<DBModelFramework.Projects> GetProjects(Guid userGuid)
         {
-            var projects = _prcRepository.GetProjects(userGuid);
-            return projects;
+            return _prcRepository.GetProjects(userGuid);
         }
 
         public IEnumerable<DBModelFramework.Projects> GetProjects()
         {
-            var projects = _prcRepository.GetProjects();
-            return projects;
+            return _prcRepository.GetProjects();
         }
 
         public bool IsProjectPublished(Guid projectGuid)
@@ -154,56 +151,47 @@ namespace Garvilix.Server.PSC
 
         public Resources GetResource(Guid resourceGuid, Guid projectGuid)
         {
-            var resource = _prcRepository.GetResource(resourceGuid, projectGuid);
-            return resource;
+            return _prcRepository.GetResource(resourceGuid, projectGuid);
         }
 
         public Resources GetFirstResourceByName(string resourceName)
         {
-            var resource = _prcRepository.GetResources(resourceName).FirstOrDefault();
-            return resource;
+            return _prcRepository.GetResources(resourceName).FirstOrDefault();
         }
 
         public IEnumerable<Resources> GetResources(Guid userGuid)
         {
-            var resources = _prcRepository.GetResources(userGuid);
-            return resources;
+            return _prcRepository.GetResources(userGuid);
         }
 
         public IEnumerable<Resources> GetResources()
         {
-            var resources = _prcRepository.GetResources();
-            return resources;
+            return _prcRepository.GetResources();
         }
 
         public Assignments GetAssignment(Guid assignmentGuid)
         {
-            var assignment = _prcRepository.GetAssignment(assignmentGuid);
-            return assignment;
+            return _prcRepository.GetAssignment(assignmentGuid);
         }
 
         public IEnumerable<AssignmentTDs> GetAssignmentTDsForAssignmentGuid(Guid assignmentGuid)
         {
-            var assnTds = _prcRepository.GetAssignmentTDs(assignmentGuid);
-            return assnTds;
+            return _prcRepository.GetAssignmentTDs(assignmentGuid);
         }
 
         public IEnumerable<Assignments> GetAssignmentsByResources(IEnumerable<Guid> resourceGuids)
         {
-            var assignments = _prcRepository.GetAssignments(resourceGuids);
-            return assignments;
+            return _prcRepository.GetAssignments(resourceGuids);
         }
 
         public IEnumerable<Tasks> GetTasksByResources(IEnumerable<Guid> resourceGuids)
         {
-            var tasks = _prcRepository.GetTasks(resourceGuids);
-            return tasks;
+            return _prcRepository.GetTasks(resourceGuids);
         }
 
         public Tasks GetTask(Guid taskGuid)
         {
-            var task = _prcRepository.GetTask(taskGuid);
-            return task;
+            return _prcRepository.GetTask(taskGuid);
         }
 
         public IEnumerable<Statusing> GetStatusUpdatesForProject(Guid projectGuid, DateTime periodStart, DateTime periodEnd)
@@ -219,14 +207,12 @@ namespace Garvilix.Server.PSC
 
         public IEnumerable<StatusingHistory> GetStatusUpdateHistoryForAssignment(Guid assignmentGuid)
         {
-            var history = _prcRepository.GetStatusingHistory(assignmentGuid);
-            return history;
+            return _prcRepository.GetStatusingHistory(assignmentGuid);
         }
 
         public IEnumerable<Statusing> GetStatusUpdatesByResources(IEnumerable<Guid> resourceGuids)
         {
-            var statusUpdates = _prcRepository.GetStatusing(resourceGuids);
-            return statusUpdates;
+            return _prcRepository.GetStatusing(resourceGuids);
         }
 
         public void SubmitStatusUpdates(IEnumerable<Statusing> statusUpdates)
@@ -236,14 +222,12 @@ namespace Garvilix.Server.PSC
 
         public IEnumerable<Statusing> GetStatusUpdatesForAssignment(Guid assignmentGuid)
         {
-            var statusUpdates = _prcRepository.GetStatusingByAssignment(assignmentGuid);
-            return statusUpdates;
+            return _prcRepository.GetStatusingByAssignment(assignmentGuid);
         }
 
         public IEnumerable<Configuration> GetConfiguration()
         {
-            var configuration = _prcRepository.GetConfiguration();
-            return configuration;
+            return _prcRepository.GetConfiguration();
         }
 
         public void SetAutoCommit(bool autoCommit)
