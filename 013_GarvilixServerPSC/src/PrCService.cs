@@ -146,7 +146,7 @@ namespace Garvilix.Server.PSC
             // Single quotes are doubled for the DataTable filter expression, so "o'neil" is
             // matched as o''neil; no matching row throws at index 0.
             var result = _prcRepository.GetUsers().Users.Select("WindowsAccount='" + winAccount?.Replace("'", "''") + "'")[0];
-            return (datasetUsers.UsersRow)(object)result;
+            return (datasetUsers.UsersRow)result;
         }
 
         public Resources GetResource(Guid resourceGuid, Guid projectGuid)
