@@ -546,11 +546,9 @@ namespace Garvilix.Server.PSC
             if (configuration == null)
             { return int.MaxValue; }
 
-            string defaultValue = configuration.SettingValue;
-
             try
             {
-                Int32.TryParse(defaultValue, out value);
+                Int32.TryParse(configuration.SettingValue, out value);
                 return value;
             }
             catch
