@@ -44,13 +44,13 @@ namespace Garvilix.Server.Configuration
         throw new ArgumentNullException("currentCredential");
       }
 
-      UserDialog legacYDialog = null;
+      UserDialog legacyDialog = null;
       try
       {
         if (IsLegacyOS)
         {
-          legacYDialog = new UserDialog();
-          legacYDialog.Username = currentCredential.UserName;
+          legacyDialog = new UserDialog();
+          legacyDialog.Username = currentCredential.UserName;
         }
         else
         {
@@ -66,11 +66,11 @@ namespace Garvilix.Server.Configuration
         {
           if (IsLegacyOS)
           {
-            if (legacYDialog.ShowDialog(this) != DialogResult.OK)
+            if (legacyDialog.ShowDialog(this) != DialogResult.OK)
             {
               return null; // canceled
             }
-            if (!verifyCredentials || VerifyCredential(legacYDialog.Username, legacYDialog.Password))
+            if (!verifyCredentials || VerifyCredential(legacyDialog.Username, legacyDialog.Password))
             {
               break; // user obviously chose to ignore any invalid credentials
             }
@@ -95,7 +95,7 @@ namespace Garvilix.Server.Configuration
 
         if (IsLegacyOS)
         {
-          return new NetworkCredential(legacYDialog.Username, legacYDialog.Password);
+          return new NetworkCredential(legacyDialog.Username, legacyDialog.Password);
         }
         else
         {
@@ -111,9 +111,9 @@ namespace Garvilix.Server.Configuration
       {
         // The legacy dialog is created for each call and disposed here, while the
         // QueryCredentialDialog field is reused for the control's lifetime.
-        if (legacYDialog != null)
+        if (legacyDialog != null)
         {
-          legacYDialog.Dispose();
+          legacyDialog.Dispose();
         }
       }
     }
