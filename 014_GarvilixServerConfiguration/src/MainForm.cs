@@ -51,7 +51,7 @@ namespace Garvilix.Server.Configuration
          System.Net.ServicePointManager
             .ServerCertificateValidationCallback = ServerCertificateValidationCallback;
          
-         this._traceLog = new TraceLog((Caller)0);
+         this._traceLog = new TraceLog(Caller.WindowsService);
          // The helper receives the trace log by reference, so the log must exist first. Init then
          // depends on the helper for the diagnostic flag.
          this._helper = new Helper(ref this._traceLog);
