@@ -510,7 +510,7 @@ namespace Garvilix.Server.Configuration
                     {
                         // Such accounts are accepted only when ProjectServerComponent is 2, 3 or
                         // 4.
-                        if (_Configuration.ProjectServerComponent != 3 && _Configuration.ProjectServerComponent != 4 && _Configuration.ProjectServerComponent != 2)
+                        if (_Configuration.ProjectServerComponent != (long)PSCType.CSOMOnline && _Configuration.ProjectServerComponent != (long)PSCType.oDataOnline && _Configuration.ProjectServerComponent != (long)PSCType.PrC)
                         {
                             // Keyed by formatted name, so two accounts with the same formatted
                             // name give one entry, and the last reason wins.
