@@ -148,9 +148,7 @@ namespace Garvilix.Server.Configuration
             _ConfigurationManager.RegisterConfigurationDialog(dlg);
 
             dlg.Dock = DockStyle.Fill;
-            var button = new ToolBarButton(dlg.Title) { Style = ToolBarButtonStyle.ToggleButton, Tag = dlg };
-
-            return button;
+            return new ToolBarButton(dlg.Title) { Style = ToolBarButtonStyle.ToggleButton, Tag = dlg };
         }
 
         private void DisplayProgressIndicator(bool show)
