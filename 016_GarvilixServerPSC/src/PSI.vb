@@ -99,23 +99,23 @@ Public Class PSI
 
     Public Function WebTaskRead(rowAbo As datasetAbos.AbosRow) As datasetAbos.AbosRow Implements IPSC.WebTaskRead
 
-        Dim taskGuid As Guid
+        Dim projGuid As Guid
         If Not rowAbo.IsProjGUIDNull Then
-            taskGuid = rowAbo.ProjGUID
+            projGuid = rowAbo.ProjGUID
         Else
             Throw New Exception("rowAbo.IsProjGUIDNull")
         End If
 
-        Dim projGuid As Guid
+        Dim taskGuid As Guid
         If Not rowAbo.IsTaskGUIDNull Then
-            projGuid = rowAbo.TaskGUID
+            taskGuid = rowAbo.TaskGUID
         Else
             Throw New Exception("rowAbo.IsTaskGUIDNull")
         End If
 
         Dim projName As String = String.Empty
         Dim resNames As String = String.Empty
-        Dim rowTask As ProjectDataSet.TaskRow = TaskReadWithProjNameAndResNames(projGuid, taskGuid, projName, resNames)
+        Dim rowTask As ProjectDataSet.TaskRow = TaskReadWithProjNameAndResNames(taskGuid, projGuid, projName, resNames)
         ' Nothing means the task is not in the published project, and the caller gets Nothing
         ' instead of an error.
         If rowTask Is Nothing Then
