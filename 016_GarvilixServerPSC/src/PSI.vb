@@ -1405,8 +1405,6 @@ Public Class PSI
         Try
 
             Using project As ProjectWebSvc.Project = GetWebServiceProxy(Of ProjectWebSvc.Project)(ProjectWebServicePath)
-                Dim datasetProject = New ProjectDataSet()
-
                 Return project.ReadProjectList()
             End Using
         Catch ex As Exception
@@ -1417,8 +1415,6 @@ Public Class PSI
     Private Function ProjectRead(projUid As Guid, store As ProjectWebSvc.DataStoreEnum) As ProjectDataSet
         Try
             Using project As ProjectWebSvc.Project = GetWebServiceProxy(Of ProjectWebSvc.Project)(ProjectWebServicePath)
-                Dim datasetProject As New ProjectDataSet()
-
                 Return project.ReadProject(projUid, store)
             End Using
         Catch ex As Exception
@@ -2367,8 +2363,6 @@ Public Class PSI
 
     Private Function LookupTableRead() As LookupTableDataSet
         Using work As LookupTable = GetWebServiceProxy(Of LookupTable)(LookupTableWebServicePath)
-            Dim dataset As New LookupTableDataSet()
-
             Dim xsl As LookupTableDataSet = work.ReadLookupTables(String.Empty, False, LC_ID)
             Return xsl
         End Using
@@ -2416,8 +2410,6 @@ Public Class PSI
 
     Private Function CustomFieldsRead() As CustomFieldDataSet
         Using work As CustomFields = GetWebServiceProxy(Of CustomFields)(CustomFieldsWebServicePath)
-            Dim dataset As New CustomFieldDataSet
-
             Try
                 Return work.ReadCustomFields(String.Empty, False)
 
