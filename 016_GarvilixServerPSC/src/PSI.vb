@@ -677,7 +677,7 @@ Public Class PSI
             'Assignment
             .AboGUID = rowAssn.ASSN_UID
             If Not rowAssn.IsASSN_ACT_WORKNull Then
-                .ASSN_ACT_WORK = CType(rowAssn.ASSN_ACT_WORK, Decimal)
+                .ASSN_ACT_WORK = rowAssn.ASSN_ACT_WORK
             Else
                 .ASSN_ACT_WORK = 0
             End If
@@ -685,7 +685,7 @@ Public Class PSI
             ' identified by the GUID columns.
             .ASSN_UID = -1
             If Not rowAssn.IsASSN_WORKNull Then
-                .ASSN_WORK = CType(rowAssn.ASSN_WORK, Decimal)
+                .ASSN_WORK = rowAssn.ASSN_WORK
             Else
                 .ASSN_WORK = 0
             End If
@@ -954,10 +954,10 @@ Public Class PSI
             Select Case tdWorkType
                 Case WorkType.SchWork
                     ' EAssignmentTimephasedWork.AssignmentWork
-                    tdValue = CType(row.AssignmentWork, Decimal)
+                    tdValue = row.AssignmentWork
                 Case WorkType.ActWork
                     'EAssignmentTimephasedWork.AssignmentActualWork
-                    tdValue = CType(row.AssignmentActualWork, Decimal)
+                    tdValue = row.AssignmentActualWork
                 Case Else
                     Throw New NotSupportedException()
             End Select
@@ -967,8 +967,8 @@ Public Class PSI
                 Dim newRow As datasetWebWork.MSP_WEB_WORKRow = result.MSP_WEB_WORK.NewMSP_WEB_WORKRow
                 With newRow
                     ' Each row covers one day, so start and finish carry the same TimeByDay value.
-                    .WWORK_START = CType(row.TimeByDay, DateTime)
-                    .WWORK_FINISH = CType(row.TimeByDay, DateTime)
+                    .WWORK_START = row.TimeByDay
+                    .WWORK_FINISH = row.TimeByDay
                     .WWORK_VALUE = tdValue
                     ' The legacy integer columns have no PSI counterpart and are filled with -1.
                     ' WWORK_READONLY is 0.
@@ -992,7 +992,7 @@ Public Class PSI
         'Daten lesen der Arbeit
         Dim datenMsRead As datasetWebWork = ReadTD(user, userSettings, abo, WorkType.ActWork)
         ' Matches rows from midnight of TDDate up to, but not including, midnight of the next day.
-        Dim fil As String = String.Format("WWORK_START>='{0}' AND WWORK_START<'{1}'", CType(TDDate, Date).Date, CType(TDDate, Date).Date.AddDays(1))
+        Dim fil As String = String.Format("WWORK_START>='{0}' AND WWORK_START<'{1}'", TDDate.Date, TDDate.Date.AddDays(1))
         Dim sor As String = ""
         Dim view As New DataView(datenMsRead.MSP_WEB_WORK, fil, sor, DataViewRowState.CurrentRows)
         If view.Count = 1 Then
