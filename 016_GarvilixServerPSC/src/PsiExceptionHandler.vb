@@ -56,7 +56,7 @@ Public Class PsiExceptionHandler
         newEx.Data("PwaUsername") = _serverSettings.PwaUsername
         ' SspUrl and PwaSiteGuid are recorded only when ProjectServerComponent is 12. Other
         ' values record just the PWA URL and user name.
-        If _serverSettings.ProjectServerComponent = 12 Then
+        If _serverSettings.ProjectServerComponent = ServerConst.ProjectServerComponent.P12 Then
             newEx.Data("SspUrl") = _serverSettings.SspUrl
             newEx.Data("PwaSiteGuid") = _serverSettings.PwaSiteGuid
         End If
@@ -103,9 +103,9 @@ Public Class PsiExceptionHandler
                 ' With no label on the page, a configuration hint is stored instead. Values
                 ' other than 12, 14 and 15 add nothing.
                 Select Case _serverSettings.ProjectServerComponent
-                    Case 12
+                    Case ServerConst.ProjectServerComponent.P12
                         newEx.Data("WebpageException") = "Wrong PwaUrl or SspUrl configured"
-                    Case 14, 15
+                    Case ServerConst.ProjectServerComponent.P14, ServerConst.ProjectServerComponent.P15
                         newEx.Data("WebpageException") = "Wrong PwaUrl configured"
                 End Select
             End If
