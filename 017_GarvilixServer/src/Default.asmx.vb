@@ -868,8 +868,6 @@ Public Class Webservice
     ''' <remarks>Used to read matching Outlook items before slots are reserved. Will only return appointments if the project is not ancored yet. </remarks>
     <System.Web.Services.WebMethod()>
     Public Function GetAllAppointmentsOfProject(projectGuid As Guid) As ProjectAppointmentList
-        Dim result As New ProjectAppointmentList
-
         Try
             Return GetHscInstance.GetAllAppointmentsOfProject(projectGuid)
         Catch exc As Exception
