@@ -357,15 +357,15 @@ Public Class EscAuthorizationPage
     End Function
 
     Private Function ValidateUserCredentials(domain As String, context As PrincipalContext) As Boolean
-        Dim permissionsGranted As Boolean = context.ValidateCredentials(_userCtx.WindowsAccount, PasswordTextBox.Text)
+        Dim credentialsValid As Boolean = context.ValidateCredentials(_userCtx.WindowsAccount, PasswordTextBox.Text)
 
-        LogMessage("Credential validation completed with result: " & permissionsGranted.ToString())
-        LogActionDone("Credential validation: " & permissionsGranted.ToString())
-        If permissionsGranted = False Then
+        LogMessage("Credential validation completed with result: " & credentialsValid.ToString())
+        LogActionDone("Credential validation: " & credentialsValid.ToString())
+        If credentialsValid = False Then
             Throw New UnauthorizedAccessException(domain)
         End If
 
-        Return permissionsGranted
+        Return credentialsValid
     End Function
 
     Private Sub GetContextForNorneno(ByRef domain As String, serverSettings As ConfigData.ConfigRow, ByRef context As PrincipalContext)
