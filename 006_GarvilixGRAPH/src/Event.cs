@@ -327,8 +327,7 @@ namespace Garvilix.GRAPH
             var evProps = data["singleValueExtendedProperties"];
             if (evProps != null)
             {
-                // Every check is run for every property, so one property id can fill more than one
-                // field.
+                // Every check is run for every property; each property id fills its own field.
                 foreach (var prop in evProps)
                 {
                     if ((string)prop["id"] == "String {00062008-0000-0000-c000-000000000046} Id 0x8535")
@@ -336,22 +335,22 @@ namespace Garvilix.GRAPH
                         this.BillingInformationString = (string)prop["value"];
                     }
 
-                    if ((string)prop["id"] == "String {00062003-0000-0000-C000-000000000046} Id 0x8535")
+                    if ((string)prop["id"] == Const.ExtendedProperties.ActualWork)
                     {
                         this.ActualWorkString = (string)prop["value"];
                     }
 
-                    if ((string)prop["id"] == "String {00062003-0000-0000-C000-000000000046} Id 0x8535")
+                    if ((string)prop["id"] == Const.ExtendedProperties.TotalWork)
                     {
                         this.TotalWorkString = (string)prop["value"];
                     }
 
-                    if ((string)prop["id"] == "String {00062002-0000-0000-C000-000000000046} Id 0x8535")
+                    if ((string)prop["id"] == Const.ExtendedProperties.Location)
                     {
                         this.LocationString = (string)prop["value"];
                     }
 
-                    if ((string)prop["id"] == "String {00062003-0000-0000-C000-000000000046} Id 0x8535")
+                    if ((string)prop["id"] == Const.ExtendedProperties.PercentComplete)
                     {
                         this.PercentCompleteString = (string)prop["value"];
                     }
@@ -368,10 +367,10 @@ namespace Garvilix.GRAPH
 
             // Extensions are not supported by Graph at the moment, the legacy extensions can only be expanded.
             string costCenterProp = "id eq 'String {00062008-0000-0000-c000-000000000046} Id 0x8535'";
-            string actualWorkProp = " or id eq 'String {00062003-0000-0000-C000-000000000046} Id 0x8535'";
-            string totalWorkProp = " or id eq 'String {00062003-0000-0000-C000-000000000046} Id 0x8535'";
-            string locationProp = " or id eq 'String {00062002-0000-0000-C000-000000000046} Id 0x8535'";
-            string percentCompleteProp = " or id eq 'String {00062003-0000-0000-C000-000000000046} Id 0x8535'";
+            string actualWorkProp = " or id eq '" + Const.ExtendedProperties.ActualWork + "'";
+            string totalWorkProp = " or id eq '" + Const.ExtendedProperties.TotalWork + "'";
+            string locationProp = " or id eq '" + Const.ExtendedProperties.Location + "'";
+            string percentCompleteProp = " or id eq '" + Const.ExtendedProperties.PercentComplete + "'";
             string parameterString = "?$top=100&$count=true&$expand=singleValueExtendedProperties($filter=" + costCenterProp + actualWorkProp + totalWorkProp + locationProp + percentCompleteProp + ")";
 
             // The caller's filter is appended as is, so it must already be a valid OData
@@ -427,10 +426,10 @@ namespace Garvilix.GRAPH
         {
             // Remember that Extension is not supported by Graph at the moment, the legacy extensions can only be expanded.
             string costCenterProp = "id eq 'String {00062008-0000-0000-c000-000000000046} Id 0x8535'";
-            string actualWorkProp = " or id eq 'String {00062003-0000-0000-C000-000000000046} Id 0x8535'";
-            string totalWorkProp = " or id eq 'String {00062003-0000-0000-C000-000000000046} Id 0x8535'";
-            string locationProp = " or id eq 'String {00062002-0000-0000-C000-000000000046} Id 0x8535'";
-            string percentCompleteProp = " or id eq 'String {00062003-0000-0000-C000-000000000046} Id 0x8535'";
+            string actualWorkProp = " or id eq '" + Const.ExtendedProperties.ActualWork + "'";
+            string totalWorkProp = " or id eq '" + Const.ExtendedProperties.TotalWork + "'";
+            string locationProp = " or id eq '" + Const.ExtendedProperties.Location + "'";
+            string percentCompleteProp = " or id eq '" + Const.ExtendedProperties.PercentComplete + "'";
             string parameterString = "?$top=500&$expand=singleValueExtendedProperties($filter=" + costCenterProp + actualWorkProp + totalWorkProp + locationProp + percentCompleteProp + ")";
 
             string userUrl = GetUserUrl(user);

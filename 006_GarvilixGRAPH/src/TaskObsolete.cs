@@ -248,25 +248,25 @@ namespace Garvilix.GRAPH
                     }
 
                     //ActualWork
-                    if ((string)property["id"] == "String {00062003-0000-0000-C000-000000000046} Id 0x8535")
+                    if ((string)property["id"] == Const.ExtendedProperties.ActualWork)
                     {
                         ActualWorkString = (string)property["value"];
                     }
 
                     //TotalWork
-                    if ((string)property["id"] == "String {00062003-0000-0000-C000-000000000046} Id 0x8535")
+                    if ((string)property["id"] == Const.ExtendedProperties.TotalWork)
                     {
                         TotalWorkString = (string)property["value"];
                     }
 
                     //Location
-                    if ((string)property["id"] == "String {00062002-0000-0000-C000-000000000046} Id 0x8535")
+                    if ((string)property["id"] == Const.ExtendedProperties.Location)
                     {
                         LocationString = (string)property["value"];
                     }
 
                     //PercentComplete
-                    if ((string)property["id"] == "String {00062003-0000-0000-C000-000000000046} Id 0x8535")
+                    if ((string)property["id"] == Const.ExtendedProperties.PercentComplete)
                     {
                         PercentCompleteString = (string)property["value"];
                     }
@@ -284,10 +284,10 @@ namespace Garvilix.GRAPH
             List<Event> list = new List<Event>();
 
             string singleValueExtendedProperties = "id eq 'String {00062008-0000-0000-c000-000000000046} Id 0x8535'"; 
-            singleValueExtendedProperties +=" or id eq 'String {00062003-0000-0000-C000-000000000046} Id 0x8535'";
-            singleValueExtendedProperties += " or id eq 'String {00062003-0000-0000-C000-000000000046} Id 0x8535'";
-            singleValueExtendedProperties += " or id eq 'String {00062002-0000-0000-C000-000000000046} Id 0x8535'";
-            singleValueExtendedProperties += " or id eq 'String {00062003-0000-0000-C000-000000000046} Id 0x8535'";
+            singleValueExtendedProperties +=" or id eq '" + Const.ExtendedProperties.ActualWork + "'";
+            singleValueExtendedProperties += " or id eq '" + Const.ExtendedProperties.TotalWork + "'";
+            singleValueExtendedProperties += " or id eq '" + Const.ExtendedProperties.Location + "'";
+            singleValueExtendedProperties += " or id eq '" + Const.ExtendedProperties.PercentComplete + "'";
 
             // The expand filter makes the service return only these extended properties with each
             // item, and the JSON constructor reads them back by the same ids.
