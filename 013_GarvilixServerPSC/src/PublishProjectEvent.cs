@@ -454,9 +454,9 @@ namespace Garvilix.Server.PSC
             foreach (var sta in statusesOfproject)
             {
                 // The selected statuses are marked as belonging to items no longer in planning
-                // before their entries are changed in the context.
+                // before they are removed from the context below.
                 sta.Status = (short)Static.StatusServer.SynchronisationStatus.PreviousUpdateItemNoLongerInPlanning;
-                _dbState.Statusing.Add(sta);
+                _dbState.Statusing.Attach(sta);
             }
 
             foreach (var sta in statusesOfproject)

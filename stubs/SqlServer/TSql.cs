@@ -1053,6 +1053,19 @@ namespace Garvilix.Stubs.SqlServer
                 int comma = expr.FindIndex(x => x.IsOp(","));
                 if (comma > 0) type = TypeOf(expr.GetRange(2, comma - 2));
             }
+            else if (expr.Count >= 4 && expr[0].Is("CASE") && expr[^1].Is("END"))
+            {
+                // A CASE takes the type of its first THEN value, e.g. cast(1 as bit) of EF's Any().
+                int d = 0, then = -1, stop = 1;
+                for (; stop < expr.Count - 1; stop++)
+                {
+                    if (expr[stop].IsOp("(")) d++;
+                    else if (expr[stop].IsOp(")")) d--;
+                    else if (d == 0 && expr[stop].Is("THEN")) then = stop;
+                    else if (d == 0 && then >= 0 && (expr[stop].Is("WHEN") || expr[stop].Is("ELSE"))) break;
+                }
+                if (then > 0) type = Classify(expr.GetRange(then + 1, stop - then - 1), varType).Item1;
+            }
             else if (expr.Count >= 3 && expr[1].IsOp("(") && Match(expr, 1, expr.Count) == expr.Count - 1)
             {
                 switch (expr[0].Text.ToUpperInvariant())

@@ -252,6 +252,23 @@ namespace Garvilix.Server.PSC.Tests
         }
 
         [Fact]
+        public void PublishProject_Again_DeletesThePendingStatusUpdatesOfItsAssignments()
+        {
+            var plan = Publish("greta");
+            using (var service = _db.Service())
+            {
+                service.SubmitStatusUpdates(new[] { StatusUpdate(plan, StatusUpdateStatus.Created, Guid.NewGuid()) });
+            }
+
+            new PublishProjectEvent(plan.State(), _db.Settings()).PublishProject();
+
+            using (var service = _db.Service())
+            {
+                Assert.Empty(service.GetStatusUpdatesForAssignment(plan.AssignmentGuid));
+            }
+        }
+
+        [Fact]
         public void DeleteProjectPlan_WithCommit_RemovesThePlan()
         {
             var plan = Publish("dieter");
