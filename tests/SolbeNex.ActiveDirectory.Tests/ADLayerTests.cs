@@ -100,6 +100,21 @@ namespace SolbeNex.ActiveDirectory.Tests
         }
 
         [Fact]
+        public void AssignAbosAsksTheDomainControllerMappedToTheDomainOfTheName()
+        {
+            var config = _Directory.Config;
+            using (var layer = new ADLayer(config, config.ActiveDirectoryDomainController, config.UseTlsForActiveDirectoryAccess))
+            {
+                var dn = new[] { "/o=Garvilix/ou=GARVILIX/cn=Recipients/cn=jdoe" };
+                Assert.Single(layer.ResolveExchangeDistinguishedNames(dn));
+
+                // Nothing listens on port 1, so the lookup fails once it goes to the mapped controller.
+                layer.ADServerMapping = "<ActiveDirectoryServerMappings><ActiveDirectoryServerMapping Domainname=\"GARVILIX\" DomainController=\"127.0.0.1:1\" /></ActiveDirectoryServerMappings>";
+                Assert.ThrowsAny<Exception>(() => layer.ResolveExchangeDistinguishedNames(dn));
+            }
+        }
+
+        [Fact]
         public void AssignAbosRejectsALegacyExchangeDnThatIsNoUser()
         {
             var config = _Directory.Config;

@@ -183,8 +183,8 @@ namespace SolbeNex.ActiveDirectory
                     if (_Connection != null)
                         return _Connection;
 
-                    // Built with the server value current at first use; changing Server later does
-                    // not rebuild it.
+                    // Built with the server value current at first use; changing Server clears it,
+                    // so the next use connects to the new server.
                     var connection = new Connection(_Server, DirectoryIdentifierType.DnsDomain, _UseTls,
                         GetNetworkCredentials());
                     // Requires a global catalog server, which the forest-wide lookups that use
@@ -243,10 +243,12 @@ namespace SolbeNex.ActiveDirectory
         public string Server
         {
             get { return _Server; }
-            // Clearing the cached root entries forces them to be rebuilt against the new server on
-            // next access.
+            // Clearing the cached root entries and a connection to another server forces them to
+            // be rebuilt against the new server on next access.
             set
             {
+                if (value != _Server)
+                    Dispose();
                 _Server = value;
                 //force re-initialize
                 _ConfigurationNamingContext = null;
@@ -428,8 +430,8 @@ namespace SolbeNex.ActiveDirectory
                     // configured value is restored when the call ends.
                     Server = mapping == null ? defaultDomainController : mapping.DomainController;
 
-                    // Connection was created on first use, so the mapped server chosen above does not
-                    // change which server this query goes to.
+                    // Setting Server above drops a connection to another server, so this query goes
+                    // to the mapped server.
                     PrincipalResolver r = new PrincipalResolver(Connection)
                     {
                         SearchRoot = "",
