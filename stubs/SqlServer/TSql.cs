@@ -1056,13 +1056,12 @@ namespace Garvilix.Stubs.SqlServer
             else if (expr.Count >= 4 && expr[0].Is("CASE") && expr[^1].Is("END"))
             {
                 // A CASE takes the type of its first THEN value, e.g. cast(1 as bit) of EF's Any().
-                int d = 0, then = -1, stop = 1;
+                int then = -1, stop = 1;
                 for (; stop < expr.Count - 1; stop++)
                 {
-                    if (expr[stop].IsOp("(")) d++;
-                    else if (expr[stop].IsOp(")")) d--;
-                    else if (d == 0 && expr[stop].Is("THEN")) then = stop;
-                    else if (d == 0 && then >= 0 && (expr[stop].Is("WHEN") || expr[stop].Is("ELSE"))) break;
+                    if (expr[stop].IsOp("(")) stop = Match(expr, stop, expr.Count);
+                    else if (expr[stop].Is("THEN")) then = stop;
+                    else if (then >= 0 && (expr[stop].Is("WHEN") || expr[stop].Is("ELSE"))) break;
                 }
                 if (then > 0) type = Classify(expr.GetRange(then + 1, stop - then - 1), varType).Item1;
             }
